@@ -1,0 +1,4 @@
+Partial Class onOffBTN
+    Inherits System.Windows.Forms.CheckBox
+
+End Class

@@ -1,0 +1,53 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents btnFontInc As System.Windows.Forms.Button
+    Friend WithEvents btnFontDec As System.Windows.Forms.Button
+    Friend WithEvents btnDefault As System.Windows.Forms.Button
+    Friend WithEvents HelpProvider1 As System.Windows.Forms.HelpProvider
+    Friend WithEvents SlideCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents removedFLP As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents dropMessage As System.Windows.Forms.Label
+    Friend WithEvents applyBtn As System.Windows.Forms.Button
+    Friend WithEvents btn02 As System.Windows.Forms.Button
+    Friend WithEvents btn05 As System.Windows.Forms.Button
+    Friend WithEvents btn06 As System.Windows.Forms.Button
+    Friend WithEvents btn01 As System.Windows.Forms.Button
+    Friend WithEvents f8L As System.Windows.Forms.Label
+    Friend WithEvents f8 As System.Windows.Forms.Label
+    Friend WithEvents f7L As System.Windows.Forms.Label
+    Friend WithEvents f7 As System.Windows.Forms.Label
+    Friend WithEvents f6L As System.Windows.Forms.Label
+    Friend WithEvents f6 As System.Windows.Forms.Label
+    Friend WithEvents f5L As System.Windows.Forms.Label
+    Friend WithEvents f5 As System.Windows.Forms.Label
+    Friend WithEvents f4L As System.Windows.Forms.Label
+    Friend WithEvents f4 As System.Windows.Forms.Label
+    Friend WithEvents f3L As System.Windows.Forms.Label
+    Friend WithEvents f3 As System.Windows.Forms.Label
+    Friend WithEvents f2L As System.Windows.Forms.Label
+    Friend WithEvents f2 As System.Windows.Forms.Label
+    Friend WithEvents f1L As System.Windows.Forms.Label
+    Friend WithEvents f1 As System.Windows.Forms.Label
+    Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents DataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuRings As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuWindreader As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuScoringArea As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuHwz As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuFlightWinds As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuWPtools As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadLastToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SaveAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CleanUpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

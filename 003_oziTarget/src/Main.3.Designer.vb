@@ -1,0 +1,53 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ReadmetxtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FLP As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents f9L As System.Windows.Forms.Label
+    Friend WithEvents f9 As System.Windows.Forms.Label
+    Friend WithEvents f11L As System.Windows.Forms.Label
+    Friend WithEvents f11 As System.Windows.Forms.Label
+    Friend WithEvents f10L As System.Windows.Forms.Label
+    Friend WithEvents f10 As System.Windows.Forms.Label
+    Friend WithEvents heldTextbox As System.Windows.Forms.TextBox
+    Friend WithEvents btn04 As System.Windows.Forms.Button
+    Friend WithEvents btn03 As System.Windows.Forms.Button
+    Friend WithEvents KeypadFLP As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents key1 As System.Windows.Forms.Label
+    Friend WithEvents key2 As System.Windows.Forms.Label
+    Friend WithEvents key3 As System.Windows.Forms.Label
+    Friend WithEvents key4 As System.Windows.Forms.Label
+    Friend WithEvents key5 As System.Windows.Forms.Label
+    Friend WithEvents key6 As System.Windows.Forms.Label
+    Friend WithEvents key7 As System.Windows.Forms.Label
+    Friend WithEvents key8 As System.Windows.Forms.Label
+    Friend WithEvents key9 As System.Windows.Forms.Label
+    Friend WithEvents key0 As System.Windows.Forms.Label
+    Friend WithEvents keyDec As System.Windows.Forms.Label
+    Friend WithEvents keyCA As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents f12L As System.Windows.Forms.Label
+    Friend WithEvents f12 As System.Windows.Forms.Label
+    Public WithEvents FWindsDS As oziTarget.fWinds
+    Friend WithEvents CheckForUpdateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RecentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents transitLBL As System.Windows.Forms.Label
+    Friend WithEvents fSizeLbl As System.Windows.Forms.Label
+    Friend WithEvents stdSizes As System.Windows.Forms.ComboBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents ContextStrip As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents T_ALT As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents T_AGL As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents T_ELV As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents T_DRP As System.Windows.Forms.TableLayoutPanel
+End Class

@@ -1,0 +1,52 @@
+Partial Class WPreposition
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents N2_Btn As System.Windows.Forms.Button
+    Friend WithEvents N1_Btn As System.Windows.Forms.Button
+    Friend WithEvents E2_btn As System.Windows.Forms.Button
+    Friend WithEvents W1_Btn As System.Windows.Forms.Button
+    Friend WithEvents W2_Btn As System.Windows.Forms.Button
+    Friend WithEvents S1_Btn As System.Windows.Forms.Button
+    Friend WithEvents S2_Btn As System.Windows.Forms.Button
+    Friend WithEvents eastingNew As System.Windows.Forms.TextBox
+    Friend WithEvents northingNew As System.Windows.Forms.TextBox
+    Friend WithEvents wpName As System.Windows.Forms.TextBox
+    Friend WithEvents move10m_Btn As System.Windows.Forms.Button
+    Friend WithEvents mDataum As System.Windows.Forms.TextBox
+    Friend WithEvents wzone As System.Windows.Forms.TextBox
+    Friend WithEvents dEast As System.Windows.Forms.TextBox
+    Friend WithEvents dNorth As System.Windows.Forms.TextBox
+    Friend WithEvents move100m_Btn As System.Windows.Forms.Button
+    Friend WithEvents move1km_Btn As System.Windows.Forms.Button
+    Friend WithEvents moveReset_Btn As System.Windows.Forms.Button
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents E1_Btn As System.Windows.Forms.Button
+    Friend WithEvents btnMove As System.Windows.Forms.Button
+    Friend WithEvents FLP As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents wpName_main As System.Windows.Forms.Label
+    Friend WithEvents wpNorth_Main As System.Windows.Forms.Label
+    Friend WithEvents wpEast_Main As System.Windows.Forms.Label
+    Friend WithEvents btnSelect As System.Windows.Forms.Button
+    Friend WithEvents BtnNew As System.Windows.Forms.Button
+    Friend WithEvents btnDone As System.Windows.Forms.Button
+    Friend WithEvents mma As System.Windows.Forms.TextBox
+    Friend WithEvents keypadBtn As System.Windows.Forms.Label
+    Friend WithEvents wpElev_Main As System.Windows.Forms.Label
+    Friend WithEvents KeypadFLP As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents key1 As System.Windows.Forms.Label
+    Friend WithEvents key2 As System.Windows.Forms.Label
+    Friend WithEvents key3 As System.Windows.Forms.Label
+    Friend WithEvents key4 As System.Windows.Forms.Label
+    Friend WithEvents key5 As System.Windows.Forms.Label
+    Friend WithEvents key6 As System.Windows.Forms.Label
+    Friend WithEvents key7 As System.Windows.Forms.Label
+    Friend WithEvents key8 As System.Windows.Forms.Label
+    Friend WithEvents key9 As System.Windows.Forms.Label
+    Friend WithEvents keyCA As System.Windows.Forms.Label
+    Friend WithEvents key0 As System.Windows.Forms.Label
+    Friend WithEvents keyTab As System.Windows.Forms.Label
+    Friend WithEvents keyTab2 As System.Windows.Forms.Label
+    Friend WithEvents btnPickonMap As System.Windows.Forms.Button
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+End Class

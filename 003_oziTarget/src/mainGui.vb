@@ -1,0 +1,181 @@
+Partial Public Class Main
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+
+#Region "Moving Widgets and buttons on the generated GUI"
+    ''' <summary>
+    ''' Rearange parent and location of the moved widgets
+    ''' </summary>
+    Private Sub Layout_Order()
+        ' Layout is suspended so moving all the panels between the two flow panels causes one
+        ' layout pass instead of one per move.
+        Me.SuspendLayout()
+        ' Each panel needs both "<Name>_v" and "<Name>_o" defined in the settings, because the
+        ' settings indexer throws for an unknown name.
+        For Each cntl As Control In {T_ALT, T_SPD, T_DTG, T_HDG, T_BRG, T_TRN, T_WPT, T_ETE, T_DRP, T_AGL, T_ELV, T_HOLD, T_TRANSIT, T_VSI, T_Logger, T_CPA, T_TRF}
+            If My.Settings.Item(cntl.Name & "_v") Then
+                cntl.Parent = FLP
+                FLP.Controls.SetChildIndex(cntl, My.Settings.Item(cntl.Name & "_o"))
+            Else
+                cntl.Parent = removedFLP
+            End If
+        Next
+        Dim tables As New List(Of TableLayoutPanel)
+        ' The indexes set in the first loop count only the panels added so far, so they are
+        ' applied again once every visible panel is in FLP. The panels are copied to a list first
+        ' so the reordering does not run while FLP.Controls is being enumerated.
+        For Each cntl As Control In FLP.Controls
+            If TypeOf cntl Is TableLayoutPanel Then tables.Add(DirectCast(cntl, TableLayoutPanel))
+        Next
+        For Each tlp As TableLayoutPanel In tables
+            FLP.Controls.SetChildIndex(tlp, My.Settings.Item(tlp.Name & "_o"))
+        Next
+        ' Temporarily disable all VSI code
+        My.Settings.T_VSI_o = 2000
+        ' VSI is moved out of FLP after the restore, so a saved visible state cannot bring it
+        ' back.
+        My.Settings.T_VSI_v = False
+        T_VSI.Parent = removedFLP
+
+        Me.ResumeLayout()
+        Me.Refresh()
+    End Sub
+    ''' <summary>
+    ''' Remember the layout of the tableLayoutPanels after moving
+    ''' </summary>
+    ''' <remarks>
+    ''' o - order
+    ''' v - visibility
+    ''' </remarks>
+    Private Sub Layout_Save_Positions()
+        For Each cntl As Control In {T_ALT, T_SPD, T_DTG, T_HDG, T_BRG, T_TRN, T_WPT, T_ETE, T_DRP, T_AGL, T_ELV, T_HOLD, T_TRANSIT, T_VSI, T_Logger, T_CPA, T_TRF}
+            If cntl.Parent Is FLP Then
+                My.Settings.Item(cntl.Name & "_v") = True
+                My.Settings.Item(cntl.Name & "_o") = FLP.Controls.GetChildIndex(cntl)
+            Else
+                My.Settings.Item(cntl.Name & "_v") = False
+                My.Settings.Item(cntl.Name & "_o") = removedFLP.Controls.GetChildIndex(cntl)
+            End If
+        Next
+        ' These run after the loop so VSI is always saved as hidden, whatever the loop wrote for
+        ' it.
+        My.Settings.T_VSI_o = 20
+        My.Settings.T_VSI_v = False
+        My.Settings.T_VSI_o = 20
+        My.Settings.T_VSI_v = False
+        My.Settings.Save()
+    End Sub
+    ''' <summary>
+    ''' assign Event Handlers for tableLayoutPanel moving
+    ''' </summary>
+    Private Sub Layout_Move_setup()
+        ' Only panels that are in FLP at this point get a handler on the panel itself. Panels in
+        ' removedFLP are hooked only through their children below.
+        For Each child As Control In FLP.Controls
+            AddHandler child.MouseDown, New MouseEventHandler(AddressOf childs_MouseDown)
+        Next
+        ' Clicks over a child control go to that child and not to the panel, so each direct child
+        ' needs the handler too. Deeper nested controls get none. Each call adds the handlers
+        ' again, so this must run only once.
+        For Each child As Control In T_ALT.Controls
+            AddHandler child.MouseDown, New MouseEventHandler(AddressOf childs_MouseDown)
+        Next
+        For Each child As Control In T_SPD.Controls
+            AddHandler child.MouseDown, New MouseEventHandler(AddressOf childs_MouseDown)
+        Next
+        For Each child As Control In T_DTG.Controls
+            AddHandler child.MouseDown, New MouseEventHandler(AddressOf childs_MouseDown)
+        Next
+        For Each child As Control In T_HDG.Controls
+            AddHandler child.MouseDown, New MouseEventHandler(AddressOf childs_MouseDown)
+        Next
+        For Each child As Control In T_BRG.Controls
+            AddHandler child.MouseDown, New MouseEventHandler(AddressOf childs_MouseDown)
+        Next
+        For Each child As Control In T_TRN.Controls
+            AddHandler child.MouseDown, New MouseEventHandler(AddressOf childs_MouseDown)
+        Next
+        For Each child As Control In T_WPT.Controls
+            AddHandler child.MouseDown, New MouseEventHandler(AddressOf childs_MouseDown)
+        Next
+        For Each child As Control In T_ETE.Controls
+            AddHandler child.MouseDown, New MouseEventHandler(AddressOf childs_MouseDown)
+        Next
+        For Each child As Control In T_DRP.Controls
+            AddHandler child.MouseDown, New MouseEventHandler(AddressOf childs_MouseDown)
+        Next
+        For Each child As Control In T_AGL.Controls
+            AddHandler child.MouseDown, New MouseEventHandler(AddressOf childs_MouseDown)
+        Next
+        For Each child As Control In T_ELV.Controls
+            AddHandler child.MouseDown, New MouseEventHandler(AddressOf childs_MouseDown)
+        Next
+        For Each child As Control In T_VSI.Controls
+            AddHandler child.MouseDown, New MouseEventHandler(AddressOf childs_MouseDown)
+        Next
+        For Each child As Control In T_CPA.Controls
+            AddHandler child.MouseDown, New MouseEventHandler(AddressOf childs_MouseDown)
+        Next
+        For Each child As Control In T_TRF.Controls
+            AddHandler child.MouseDown, New MouseEventHandler(AddressOf childs_MouseDown)
+        Next
+        For Each child As Control In T_Logger.Controls
+            AddHandler child.MouseDown, New MouseEventHandler(AddressOf childs_MouseDown)
+        Next
+        For Each child As Control In T_TRANSIT.Controls
+            AddHandler child.MouseDown, New MouseEventHandler(AddressOf childs_MouseDown)
+        Next
+        For Each child As Control In T_HOLD.Controls
+            AddHandler child.MouseDown, New MouseEventHandler(AddressOf childs_MouseDown)
+        Next
+        AddHandler btn01.Paint, AddressOf ButtonPaint
+        AddHandler btn03.Paint, AddressOf ButtonPaint
+        AddHandler btn02.Paint, AddressOf ButtonPaint
+        AddHandler btn05.Paint, AddressOf ButtonPaint
+        AddHandler btn06.Paint, AddressOf ButtonPaint
+        AddHandler btn04.Paint, AddressOf ButtonPaint
+    End Sub
+#End Region
+    ''' <summary>
+    ''' Check whether the window location is within the available screen
+    ''' </summary>
+    Private Sub checkScreenPosition()
+        ' Bounds come from the primary screen's working area, measured from a 0,0 origin.
+        winW = My.Computer.Screen.WorkingArea.Width
+        winH = My.Computer.Screen.WorkingArea.Height
+        Dim onScreen As Boolean = True
+        If Me.Location.X < 0 Or Me.Location.X > (winW - Me.Width) Then onScreen = False
+        If Me.Location.Y < 0 Or Me.Location.Y > (winH - Me.Height) Then onScreen = False
+        If Not onScreen Then
+            If Me.Location.X < 0 Then
+                Me.Location = New Point(0, Me.Location.Y)
+            End If
+            ' The top edge is clamped to 1, not 0, so a window at Y 0 is also moved.
+            If Me.Location.Y < 1 Then
+                Me.Location = New Point(Me.Location.X, 1)
+            End If
+            ' Example: with winW 1920 and Width 400, any X above 1520 becomes 1521. A window wider
+            ' than the working area ends with a negative X, because this check runs after the
+            ' left-edge check.
+            If Me.Location.X > (winW - Me.Width) Then
+                Me.Location = New Point(winW - Me.Width + 1, Me.Location.Y)
+            End If
+            If Me.Location.Y > (winH - Me.Height) Then
+                Me.Location = New Point(Me.Location.X, winH - Me.Height + 1)
+            End If
+        End If
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+End Class
