@@ -189,6 +189,12 @@ Partial Public Class Main
     'mefwork
     Private _extensions As IEnumerable(Of Lazy(Of IMethod, IMetaName))
 
+    Public Shared OEfound, mode, ext2, VCdone, datumcheck As Boolean
+    Public Shared mapdatum, mapName, ext2Status, OTL_Key, osk As String
+    Public Shared hsh As New Hashtable
+    Public Shared wr As New windreader.wRDataTable
+    Public Shared wrs As New windreader.wRsDataTable
+
 #End Region
 
     Private components As System.ComponentModel.IContainer
@@ -226,5 +232,29 @@ Partial Public Class Main
     Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CtrOnScreenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuRings2 As ToolStripMenuItem
+
+    ''' <summary>
+    ''' Opens and closes the layout editing panel and the drop zone for hidden fields.
+    ''' </summary>
+    Public Sub customiseOpen()
+        My.Settings.mainEdit = True
+        CustPanel2.Visible = True
+        removedFLP.Visible = True
+    End Sub
+    Public Sub customiseClose()
+        My.Settings.mainEdit = False
+        SlideCheck.Checked = False
+        CustPanel2.Visible = False
+        removedFLP.Visible = False
+    End Sub
+    ''' <summary>
+    ''' Switch the host's moving-map position feed off and on, around bulk waypoint changes.
+    ''' </summary>
+    Public Shared Sub pauseMM()
+        oziPositionFeedOFF()
+    End Sub
+    Public Shared Sub resumeMM()
+        oziPositionFeedON()
+    End Sub
 
 End Class

@@ -136,6 +136,31 @@ Partial Public Class Main
         AddHandler btn06.Paint, AddressOf ButtonPaint
         AddHandler btn04.Paint, AddressOf ButtonPaint
     End Sub
+    ''' <summary>
+    ''' Drags the panel under the mouse while Move Fields is on; otherwise, while the layout is
+    ''' being edited, selects the field whose colour and font the editing buttons change.
+    ''' </summary>
+    Private Sub childs_MouseDown(sender As Object, e As MouseEventArgs)
+        If TypeOf sender Is MenuStrip Then Exit Sub
+        Dim panel As Control = If(TypeOf sender Is TableLayoutPanel, sender, sender.Parent)
+        If slide Then
+            dragtype = panel.GetType
+            dragcursor = Cursor.Current
+            panel.DoDragDrop(panel, DragDropEffects.Move)
+        ElseIf CustPanel2.Visible And Not TypeOf sender Is TableLayoutPanel Then
+            indexNo = sender
+        End If
+    End Sub
+    ''' <summary>
+    ''' Paints an icon button as its image on a plain face.
+    ''' </summary>
+    Private Sub ButtonPaint(sender As Object, e As PaintEventArgs)
+        Dim btn As Button = sender
+        e.Graphics.Clear(btn.BackColor)
+        If btn.Image IsNot Nothing Then
+            e.Graphics.DrawImage(btn.Image, (btn.Width - btn.Image.Width) \ 2, (btn.Height - btn.Image.Height) \ 2)
+        End If
+    End Sub
 #End Region
     ''' <summary>
     ''' Check whether the window location is within the available screen
