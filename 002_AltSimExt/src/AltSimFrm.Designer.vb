@@ -36,6 +36,7 @@ Partial Class AltSimFrm
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.VersionTSM = New System.Windows.Forms.ToolStripMenuItem
         Me.Slow = New System.Windows.Forms.ToolStripMenuItem
+        Me.CloseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TrackBar1 = New System.Windows.Forms.TrackBar
         Me.Label4 = New System.Windows.Forms.Label
         CType(Me.ROC, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -158,9 +159,9 @@ Partial Class AltSimFrm
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VersionTSM, Me.Slow})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VersionTSM, Me.Slow, Me.CloseToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
-        Me.ContextMenuStrip1.Size = New System.Drawing.Size(120, 48)
+        Me.ContextMenuStrip1.Size = New System.Drawing.Size(120, 70)
         '
         'VersionTSM
         '
@@ -176,6 +177,12 @@ Partial Class AltSimFrm
         Me.Slow.Name = "Slow"
         Me.Slow.Size = New System.Drawing.Size(119, 22)
         Me.Slow.Text = "Slow Mode"
+        '
+        'CloseToolStripMenuItem
+        '
+        Me.CloseToolStripMenuItem.Name = "CloseToolStripMenuItem"
+        Me.CloseToolStripMenuItem.Size = New System.Drawing.Size(119, 22)
+        Me.CloseToolStripMenuItem.Text = "Close"
         '
         'TrackBar1
         '
@@ -248,4 +255,5 @@ Partial Class AltSimFrm
     Friend WithEvents TrackBar1 As System.Windows.Forms.TrackBar
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Slow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

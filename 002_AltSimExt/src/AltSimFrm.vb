@@ -20,7 +20,7 @@ Partial Public Class AltSimFrm
         My.Settings.Save()
     End Sub
 
-    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
         Main.AltSim = False
         Me.Hide()
 

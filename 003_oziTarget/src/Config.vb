@@ -8,7 +8,7 @@ Imports System.IO
 Partial Public Class Config
     Inherits System.Windows.Forms.Form
 
-    Private Sub Config_Load(sender As Object, e As System.EventArgs)
+    Private Sub Config_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         ' The culture is set on the whole UI thread, so it stays in force after this window
         ' closes.
         Thread.CurrentThread.CurrentCulture = New CultureInfo("En", True) ' sets the decimal seperator to ".".
@@ -25,7 +25,7 @@ Partial Public Class Config
     ''' Settings are saved before the unit values are copied into Main, so Main and the saved file
     ''' agree.
     ''' </summary>
-    Private Sub frmConfig_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub frmConfig_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         savePrefs()
         Main._AltUnits = My.Settings.AltitudeUnits
         Main._SpeedUnits = My.Settings.SpeedUnits
@@ -70,7 +70,7 @@ Partial Public Class Config
         Me.Close()
     End Sub
 
-    Private Sub heldColour_Click(sender As Object, e As System.EventArgs)
+    Private Sub heldColour_Click(sender As Object, e As System.EventArgs) Handles heldColour.Click, TransitLC.Click, targetLineC.Click, FWCurrent.Click, FWselected.Click, WRselected.Click
 
         Dim colorDialog1 = New ColorDialog()
         Dim ctrl As Control = CType(sender, System.Windows.Forms.Control)
@@ -95,6 +95,8 @@ Partial Public Class Config
             oziSetTrackColor(Main.T35, ColourToRGB(My.Settings.targetLineC.ToArgb()))
         End If
 
+        ' FWCurrent, FWselected and WRselected reach their settings through their BackColor
+        ' bindings alone.
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
@@ -105,11 +107,11 @@ Partial Public Class Config
     End Sub
 
 
-    Private Sub TransitLW_Validating(sender As Object, e As CancelEventArgs)
+    Private Sub TransitLW_Validating(sender As Object, e As CancelEventArgs) Handles NumericUpDown2.Validating
         oziSetTrackWidth(Main.T07, Convert.ToInt32(My.Settings.transitLW))
     End Sub
 
-    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         My.Settings.mainEdit = True
         Main.customiseOpen()
         ' Right edge of Main plus a 10 pixel gap, e.g. Main at X 100 and 400 wide gives 510. This
@@ -162,6 +164,92 @@ Partial Public Class Config
         End If
 
 
+    End Sub
+
+    ''' <summary>
+    ''' The chosen folder becomes SaveFolder; updateVars then points Main.saveData at it.
+    ''' </summary>
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        FolderBrowserDialog1.SelectedPath = My.Settings.SaveFolder
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            My.Settings.SaveFolder = FolderBrowserDialog1.SelectedPath
+            updateVars()
+        End If
+    End Sub
+
+    Private Sub OTL_SecKey_TextChanged(sender As Object, e As EventArgs) Handles OTL_SecKey.TextChanged
+        My.Settings.OTL_Key = OTL_SecKey.Text
+        Main.OTL_Key = OTL_SecKey.Text
+    End Sub
+
+    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
+        If TabControl1.SelectedTab Is Tracking Then
+            checkTracking()
+            updateTrackingTab()
+        End If
+        If TabControl1.SelectedTab Is Arrows Then gradientShow.Invalidate()
+    End Sub
+
+    ''' <summary>
+    ''' What OnOffBTN3 and the marks gr1 to gr6 were for is not known; they only redraw the scale,
+    ''' as a change of the top or bottom altitude does.
+    ''' </summary>
+    Private Sub scale_Changed(sender As Object, e As EventArgs) Handles OnOffBTN3.CheckedChanged, gr1.Click, gr2.Click, gr3.Click, gr4.Click, gr5.Click, gr6.Click, NumericUpDown7.ValueChanged, NumericUpDown13.ValueChanged
+        gradientShow.Invalidate()
+    End Sub
+
+    ''' <summary>
+    ''' The scale runs from arrowAMin at the left edge to arrowAMax at the right, each column in the
+    ''' colour that Maths.colourAltitude gives its altitude. gr1 to gr6 show the altitudes at each
+    ''' fifth of it.
+    ''' </summary>
+    Private Sub gradientShow_Paint(sender As Object, e As PaintEventArgs) Handles gradientShow.Paint
+        Dim mn As Double = My.Settings.arrowAMin
+        Dim range As Double = My.Settings.arrowAMax - My.Settings.arrowAMin
+        Dim colour As Color
+        Dim w As Integer = gradientShow.Width
+        For x As Integer = 0 To w - 1
+            colourAltitude(mn + range * x / (w - 1), colour)
+            Using p As New Pen(colour)
+                e.Graphics.DrawLine(p, x, 0, x, gradientShow.Height)
+            End Using
+        Next
+        Dim marks() As Label = {gr1, gr2, gr3, gr4, gr5, gr6}
+        For i As Integer = 0 To 5
+            marks(i).Text = Math.Round(mn + range * i / 5).ToString()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The tracking settings and the Pro tools work only with a tracking subscription
+    ''' (Main.ext2, set by Maths.checkRego); the status lines above them stay readable.
+    ''' </summary>
+    Sub checkTracking()
+        TableLayoutPanel10.Enabled = Main.ext2
+    End Sub
+
+    ''' <summary>
+    ''' Shows the tracking ID and key and the subscription's state, as Maths.DressAboutBox words it.
+    ''' </summary>
+    Sub updateTrackingTab()
+        OTL_TrackingID.Text = My.Settings.OTL_Id
+        OTL_SecKey.Text = My.Settings.OTL_Key
+        If Main.ext2 Then
+            OTL_Message1.Text = "Tracking subscribed until"
+            OTL_Message2.Text = TrackingExpiryDate(My.Settings.OTL_Exp)
+            OTL_Message3.Text = Main.OTL_days & " days left"
+            OTL_Notes_Lbl.Text = ""
+        Else
+            If Main.ext2Status = "Expired" Then
+                OTL_Message1.Text = "Tracking subscription expired"
+                OTL_Message2.Text = TrackingExpiryDate(My.Settings.OTL_Exp)
+            Else
+                OTL_Message1.Text = "No Live Tracking subscription"
+                OTL_Message2.Text = ""
+            End If
+            OTL_Message3.Text = ""
+            OTL_Notes_Lbl.Text = "Register a subscription in Help > About / Registration."
+        End If
     End Sub
 
 End Class

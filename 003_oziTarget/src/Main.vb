@@ -257,4 +257,245 @@ Partial Public Class Main
         oziPositionFeedON()
     End Sub
 
+    ''' <summary>
+    ''' The instrument loop (Timer1, every 100 ms): timer1Count (Tasks2's follow timer counts on
+    ''' it), the panel f1-f13 from the host's position feed, the altitude alarm and the flight
+    ''' winds. The Maths functions called here also set the unit captions f3L, f4L, f5L, f9L
+    ''' and f13L.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        timer1Count += 1
+        flightwindsData = FWindsDS.fWindsT
+
+        ' While AltSim (002) runs, its simulated altitude stands for the GPS altitude in ALT and AGL.
+        Dim alt As Double = _Altitude
+        If AltSim Then alt = _simAlt
+        f1.Text = CStr(Maths.displayAltitude(alt))
+        f2.Text = CStr(Math.Round(Maths.speedConv(_Speed), 1))
+        f3.Text = Maths.Dtg(_Dist)
+        f4.Text = CStr(Maths.precision(Maths.MagOrTrue(_Track)))
+        f5.Text = CStr(Maths.precision(Maths.MagOrTrue(_Bearing)))
+        ' TurnVal sets _turnVal, which eteCalc and CPA read, so it runs before them.
+        f6.Text = Maths.Turn(_Track, _Bearing) & " " & CStr(Maths.precision(Maths.TurnVal(_Track, _Bearing)))
+        f7.Text = _WptName
+        ' eteCalc gives 99999 s when there is no time to go (no speed or distance, or turning away).
+        _ete = Maths.eteCalc(_Dist)
+        If _ete.TotalSeconds = 99999 Then
+            f8.Text = "---"
+        Else
+            f8.Text = Maths.EteTime(_ete.TotalMinutes)
+        End If
+        f9.Text = Maths.dropAngleCalc(_Speed)
+        oziGetElevation(_Lat, _Lon, Elevation, eFilename, eResolution)
+        f10.Text = CStr(Maths.displayAltitude(Elevation))
+        f11.Text = CStr(Maths.displayAltitude2(alt - Elevation))
+        f12.Text = CStr(vario)
+        f13.Text = Maths.CPAdist(Maths.CPA())
+
+        ' Altitude alarm: level 1 past AltW1, level 2 past AltW2, none while AltWtype is "None".
+        ' The warning window reads the level; it opens when the level rises from 0 and closes
+        ' when the level falls back to 0.
+        Dim level As Integer = 0
+        If My.Settings.AltWtype <> "None" Then
+            If Maths.displayAltitude(_Altitude) > My.Settings.AltW2 Then
+                level = 2
+            ElseIf Maths.displayAltitude(_Altitude) > My.Settings.AltW1 Then
+                level = 1
+            End If
+        End If
+        If level > 0 And altAlarmLevel = 0 Then warning.Show()
+        If level = 0 And altAlarmLevel > 0 Then warning.Close()
+        altAlarmLevel = level
+
+        ' Flight winds: the balloon drifts with the wind, so its track and speed on entering an
+        ' altitude step (fwindSteps) are the wind there, in the units the Windreader reads them
+        ' in (get_flightwinds). A later reading at the same step replaces the earlier one.
+        If My.Settings.fwRecording Then
+            Dim stepAlt As Double = Maths.snapTo(Maths.displayAltitude(_Altitude), My.Settings.fwindSteps, 0)
+            If CStr(stepAlt) <> FWalt Then
+                Dim dir As Double = Maths.MagOrTrue(_Track)
+                If My.Settings.fWindTF Then dir = Maths.calcRecip(dir)
+                dir = Maths.precision(dir)
+                Dim spd As Double = Math.Round(Maths.speedConv(_Speed), 1)
+                FWalt = CStr(stepAlt)
+                FWdir = CStr(dir)
+                FWspd = CStr(spd)
+                Dim row As fWinds.fWindsTRow = FWindsDS.fWindsT.Rows.Cast(Of fWinds.fWindsTRow).FirstOrDefault(Function(r) r.Alt = stepAlt)
+                If row Is Nothing Then row = CType(FWindsDS.fWindsT.Rows.Add(0, False, stepAlt), fWinds.fWindsTRow)
+                row.Dir = dir
+                row.Spd = spd
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Heading hold: btn01 holds the current heading and draws it ahead of the current position,
+    ''' btn03 draws the held heading through the navigated waypoint, btn02 clears it. The line is
+    ''' track T16 (heldScale km, heldColour). The heading is shown magnetic or true as the panel
+    ''' is (magtrue) and drawn true.
+    ''' </summary>
+    Private Sub btn01_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn01.Click
+        _held = Maths.precision(Maths.MagOrTrue(_Track))
+        heldTextbox.Text = CStr(_held)
+        Maths.Calibration(_Lat, _Lon)
+        Maths.lineCalcCurrent(T16, "Held heading", My.Settings.heldScale, heldTrue(), My.Settings.heldColour.ToArgb, 2)
+    End Sub
+
+    Private Sub btn02_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn02.Click
+        oziClearTrack(T16)
+        oziRefreshMap()
+        heldTextbox.Text = ""
+    End Sub
+
+    Private Sub btn03_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn03.Click
+        ' The form does not validate by itself (AutoValidate is off), so the typed heading is
+        ' checked here.
+        If Not heldValid() Then
+            heldTextbox.Focus()
+            Exit Sub
+        End If
+        ' lineCalc draws through _wgsLat/_wgsLon; WptLocation gives the waypoint in WGS 84.
+        Maths.WptLocation()
+        _wgsLat = _wptLat
+        _wgsLon = _wptLon
+        Maths.lineCalc(T16, "Held heading", My.Settings.heldScale, heldTrue(), My.Settings.heldColour.ToArgb, 2, False)
+        oziRefreshMap()
+    End Sub
+
+    ' The held heading as the map takes it: true. TrueToMag undoes MagOrTrue's magnetic variation.
+    Private Function heldTrue() As Double
+        If My.Settings.magtrue = "Magnetic" Then Return Maths.TrueToMag(_held)
+        Return _held
+    End Function
+
+    ' A held heading is a number from 0 to 360.
+    Private Function heldValid() As Boolean
+        Dim h As Double
+        Return Double.TryParse(heldTextbox.Text, h) AndAlso h >= 0 AndAlso h <= 360
+    End Function
+
+    ''' <summary>
+    ''' The heading box, also the keypad's target (eRing, with its text in last, as in Tasks2).
+    ''' </summary>
+    Private Sub heldTextbox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles heldTextbox.Enter
+        heldTextbox.BackColor = Color.Honeydew
+        last = heldTextbox.Text
+        eRing = sender
+    End Sub
+
+    Private Sub heldTextbox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles heldTextbox.Leave
+        heldTextbox.BackColor = Color.White
+    End Sub
+
+    Private Sub heldTextbox_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles heldTextbox.MouseClick
+        last = heldTextbox.Text
+        eRing = sender
+    End Sub
+
+    Private Sub heldTextbox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles heldTextbox.TextChanged
+        eRing = sender
+        last = heldTextbox.Text
+        If heldValid() Then _held = CDbl(heldTextbox.Text)
+    End Sub
+
+    ' An empty box holds nothing and passes; anything else must be a heading.
+    Private Sub heldTextbox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles heldTextbox.Validating
+        e.Cancel = heldTextbox.Text <> "" AndAlso Not heldValid()
+    End Sub
+
+    ''' <summary>
+    ''' Keypad for the heading box: btn04 opens and closes it, or starts the Windows on-screen
+    ''' keyboard when the Keypad setting is not "Original" (as Tasks2 does); Label2 closes it.
+    ''' </summary>
+    Private Sub btn04_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn04.Click
+        If My.Settings.Keypad = "Original" Then
+            keypadOpen = Not keypadOpen
+            KeypadFLP.Visible = keypadOpen
+        Else
+            If Environment.Is64BitOperatingSystem Then
+                Dim previousState As Long
+                ' WOW64 file-system redirection is turned off only for the launch and restored
+                ' straight after. If turning it off fails, no keyboard is started.
+                If Wow64DisableWow64FsRedirection(previousState) Then
+                    System.Diagnostics.Process.Start(osk)
+                    Wow64EnableWow64FsRedirection(previousState)
+                End If
+            Else
+                System.Diagnostics.Process.Start(osk)
+            End If
+            heldTextbox.Select()
+        End If
+    End Sub
+
+    Private Sub Label2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label2.Click
+        KeypadFLP.Visible = False
+        keypadOpen = False
+    End Sub
+
+    Private Sub key_MouseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles key0.MouseUp, key1.MouseUp, key2.MouseUp,
+        key3.MouseUp, key4.MouseUp, key5.MouseUp, key6.MouseUp, key7.MouseUp, key8.MouseUp, key9.MouseUp, keyDec.MouseUp
+        If Not TypeOf eRing Is TextBox Then eRing = heldTextbox
+        Dim c As Char = sender.Text
+        ' A second "." is ignored.
+        If c = "."c AndAlso last IsNot Nothing AndAlso last.IndexOf(c) <> -1 Then Exit Sub
+        Dim uscText As TextBox = CType(eRing, TextBox)
+        data = last & c
+        uscText.Text = data
+        uscText.Focus()
+        uscText.Select(uscText.Text.Length, 0)
+        last = data
+    End Sub
+
+    Private Sub keyCA_MouseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles keyCA.MouseUp
+        If Not TypeOf eRing Is TextBox Then eRing = heldTextbox
+        Dim uscText As TextBox = CType(eRing, TextBox)
+        uscText.Text = ""
+        last = Nothing
+        data = Nothing
+        uscText.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Transit: btn05 draws the transit arc around the navigated waypoint (Maths.navTransit:
+    ''' track T07, the "Transit" waypoint and transitLBL); btn06 clears them.
+    ''' </summary>
+    Private Sub btn05_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn05.Click
+        Maths.navTransit()
+    End Sub
+
+    Private Sub btn06_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn06.Click
+        oziClearTrack(T07)
+        oziDeleteWpByName("Transit")
+        oziRefreshMap()
+        transitLBL.Text = "TRANSIT point"
+    End Sub
+
+    ''' <summary>
+    ''' Log Point: the time, position, grid and altitude go into the flight report (fLog) and as
+    ''' a line into the log file, and onto the map as waypoint "Log n" when flightLogMarker is set.
+    ''' </summary>
+    Private Sub logBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles logBtn.Click
+        fLog = FWindsDS.Flightreport
+        Dim t As Date = Now
+        ' The grid is read in the map's datum and grid system, as the map shows it.
+        Maths.toMAP(_Lat, _Lon)
+        Maths.LL2Grid(_gridSystem, Maths.llNew.lat, Maths.llNew.lon)
+        Dim grid As String = (_Zone & " " & Maths.trimGrid(_Easting, 0) & " " & Maths.trimGrid(_Northing, 1)).Trim
+        Dim alt As Double = Maths.displayAltitude(_Altitude)
+        fLog.AddFlightreportRow(t, _Lat, _Lon, grid, alt, "")
+        logFile.WriteLine(t.ToString("yyyy-MM-dd HH:mm:ss") & "," & Format(_Lat, "0.000000") & "," & Format(_Lon, "0.000000") & "," & grid & "," & CStr(alt))
+        logFile.Flush()
+        If My.Settings.flightLogMarker Then
+            oziCreateWP("Log" & fLog.Count, -1, _Lat, _Lon, Maths.m2f(_Altitude), -1, -1, -1, -1, -1, -1, 0, t.ToString("HH:mm:ss"), -1, -1, -1)
+            oziRefreshMap()
+        End If
+    End Sub
+
+    Private Sub FlightReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FlightReportToolStripMenuItem.Click
+        fLog = FWindsDS.Flightreport
+        FlightReport.ReportGrid.DataSource = fLog
+        FlightReport.Show()
+        FlightReport.Activate()
+    End Sub
+
 End Class

@@ -126,6 +126,7 @@ Partial Public Class WPreposition
     ' Control of form
     Private toolMode As String  ' controls which toolbox is on view
     Private wpUpdate As Boolean = False
+    Private pickOnMap As Boolean = False    ' Make WPT takes the position from the next map click
 
     ''' <summary>
     ''' InitializeComponent must run before any control is touched; until it does, every WithEvents

@@ -118,9 +118,9 @@ Partial Public Class Winds
             If drawing.ContainsKey(Trk2 + 12) = True Then Cleanup()
         End If
 
-        ' One grid row is not counted, so fewer than three grid rows draws nothing; a layer depth
-        ' needs two altitudes.
-        dgvCount = windsDGV.RowCount - 1
+        ' The grid has no new-row line, so every grid row is a reading; fewer than two draws
+        ' nothing, as a layer depth needs two altitudes.
+        dgvCount = windsDGV.RowCount
         ' leave if there is no data to draw ?
         If dgvCount < 2 Then Return
 
@@ -208,7 +208,7 @@ Partial Public Class Winds
         End If
 
 
-        If My.Settings.WindsSpd = "Kts" Then
+        If My.Settings.WindsSpd = "Knots" Then
             For Each drv In dv
                 drv("Spd") = kts2ms(drv("Spd"))
             Next
@@ -394,7 +394,7 @@ Partial Public Class Winds
         End If
 
 
-        If My.Settings.WindsSpd = "Kts" Then
+        If My.Settings.WindsSpd = "Knots" Then
             For Each drv In dv
                 drv("Spd") = kts2ms(drv("Spd"))
             Next
@@ -643,7 +643,7 @@ Partial Public Class Winds
     End Sub
 
     ' used to select vertical scale
-    Private Sub wp1_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub wp1_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles wp1_btn.Click, wp2_btn.Click, wp3_btn.Click, wp4_btn.Click
 
         If sender Is wp1_btn Then
             ' The four buttons set the vertical speed read by both draw routines to 200, 400, 600
@@ -681,7 +681,7 @@ Partial Public Class Winds
 
     End Sub
 
-    Private Sub BTN_GetFW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BTN_GetFW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_GetFW.Click
         get_flightwinds()
 
     End Sub
@@ -721,7 +721,7 @@ Partial Public Class Winds
 
     End Sub
 
-    Private Sub WindP__SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub WindP__SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WindP_DrawCB.SelectedIndexChanged
         ' Option Compare Text makes this check and the unit checks in the draw routines
         ' case-insensitive.
         If WindP_DrawCB.Text = "1 Colour" Then
@@ -750,7 +750,7 @@ Partial Public Class Winds
         End If
 
     End Sub
-    Private Sub WindP_TrkWidth_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WindP_TrkWidth_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindP_TrkWidth.Scroll
         Dim n As Integer
         If Main.OEfound = False Then Return
 
@@ -765,7 +765,7 @@ Partial Public Class Winds
         oziRefreshMap()
 
     End Sub
-    Private Sub Button1_Click_4(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click_4(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         My.Settings.WindsMV = CStr(My.Settings.magVar)
     End Sub
 

@@ -1,7 +1,7 @@
 Module WindsImport
     ''' <summary>
-    ''' These values persist across rows and imports. A row with fewer than three numeric fields
-    ''' keeps the missing values from the row before.
+    ''' These values persist across rows and imports. A line with no numeric field adds no row; one
+    ''' with fewer than three keeps the missing values from the row before.
     ''' </summary>
     Private Alt As Double
     Private Spd As Double
@@ -92,12 +92,12 @@ Module WindsImport
                                 Counter += 1
                             End If
                         Next
-                        'add results to datatable
+                        'add results to datatable; a line without a number (a header) adds none
                         r = Main.wr.NewRow
                         r.Alt = Alt
                         r.Dir = Dir
                         r.Spd = Spd
-                        Main.wr.Rows.Add(r)
+                        If Counter > 1 Then Main.wr.Rows.Add(r)
 
                     Catch ex As FileIO.MalformedLineException
 
@@ -176,12 +176,12 @@ Module WindsImport
                         End If
                     Next
 
-                    'add results to datatable
+                    'add results to datatable; a line without a number (a header) adds none
                     r = Main.wr.NewRow
                     r.Alt = Alt
                     r.Dir = Dir
                     r.Spd = Spd
-                    Main.wr.Rows.Add(r)
+                    If Counter > 1 Then Main.wr.Rows.Add(r)
 
 
                 Catch ex As FileIO.MalformedLineException
@@ -238,12 +238,12 @@ Module WindsImport
                                 Counter += 1
                             End If
                         Next
-                        'add results to datatable
+                        'add results to datatable; a line without a number (a header) adds none
                         r = Main.wr.NewRow
                         r.Alt = Alt
                         r.Dir = Dir
                         r.Spd = Spd
-                        Main.wr.Rows.Add(r)
+                        If Counter > 1 Then Main.wr.Rows.Add(r)
 
                     Catch ex As FileIO.MalformedLineException
 
@@ -405,8 +405,8 @@ Module WindsImport
 
                     Else
                         ' Each field after the first must be at least 13 characters long and end
-                        ' in a two-character unit. A shorter field throws an exception that the
-                        ' MalformedLineException catch does not handle.
+                        ' in a two-character unit after a number; any other field ends the header
+                        ' read with a message.
                         Dim TempStringHolder As String = currentField.Substring(13)
                         Main.Elevation = CDbl(Trim(TempStringHolder.Remove(TempStringHolder.Length - 2)))  'remove last 2 charataces (ft or m)
                         ' Math.Round uses banker's rounding. If the text after the first 13
@@ -426,6 +426,8 @@ Module WindsImport
 
             Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
                 MsgBox("Line " & ex.Message & "is not valid and will be skipped.")
+            Catch ex As Exception
+                MsgBox("The header line is not valid and will be skipped.")
             End Try
         End Using
     End Sub

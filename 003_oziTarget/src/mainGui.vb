@@ -144,10 +144,9 @@ Partial Public Class Main
         If TypeOf sender Is MenuStrip Then Exit Sub
         Dim panel As Control = If(TypeOf sender Is TableLayoutPanel, sender, sender.Parent)
         If slide Then
-            dragtype = panel.GetType
             dragcursor = Cursor.Current
             panel.DoDragDrop(panel, DragDropEffects.Move)
-        ElseIf CustPanel2.Visible And Not TypeOf sender Is TableLayoutPanel Then
+        ElseIf My.Settings.mainEdit And Not TypeOf sender Is TableLayoutPanel Then
             indexNo = sender
         End If
     End Sub
@@ -160,6 +159,118 @@ Partial Public Class Main
         If btn.Image IsNot Nothing Then
             e.Graphics.DrawImage(btn.Image, (btn.Width - btn.Image.Width) \ 2, (btn.Height - btn.Image.Height) \ 2)
         End If
+    End Sub
+    ''' <summary>
+    ''' Adjust layout, from the Help menu and the right-click menu.
+    ''' </summary>
+    Private Sub AdjustLayout_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click, ToolStripMenuItem3.Click
+        customiseOpen()
+    End Sub
+
+    Private Sub applyBtn_Click(sender As Object, e As EventArgs) Handles applyBtn.Click
+        Layout_Save_Positions()
+        customiseClose()
+        My.Settings.Save()
+    End Sub
+
+    Private Sub SlideCheck_CheckedChanged(sender As Object, e As EventArgs) Handles SlideCheck.CheckedChanged
+        slide = SlideCheck.Checked
+    End Sub
+
+    Private Sub FLP_DragEnter(sender As Object, e As DragEventArgs) Handles FLP.DragEnter, FLP.DragOver, removedFLP.DragEnter, removedFLP.DragOver
+        If e.Data.GetDataPresent(GetType(TableLayoutPanel)) Then e.Effect = DragDropEffects.Move
+    End Sub
+    ''' <summary>
+    ''' A panel dropped on FLP takes the place of the panel under the mouse (or goes last); one
+    ''' dropped on removedFLP goes out of view. The new positions are saved at once.
+    ''' </summary>
+    Private Sub FLP_DragDrop(sender As Object, e As DragEventArgs) Handles FLP.DragDrop, removedFLP.DragDrop
+        Dim panel As Control = e.Data.GetData(GetType(TableLayoutPanel))
+        Dim target As FlowLayoutPanel = sender
+        Dim under As Control = target.GetChildAtPoint(target.PointToClient(New Point(e.X, e.Y)))
+        panel.Parent = target
+        If under IsNot Nothing AndAlso under IsNot panel Then target.Controls.SetChildIndex(panel, target.Controls.GetChildIndex(under))
+        Cursor.Current = dragcursor
+        Layout_Save_Positions()
+    End Sub
+
+    Private Sub fields_Click(sender As Object, e As EventArgs) Handles f1.Click, f2.Click, f3.Click, f4.Click, f5.Click, f6.Click, f7.Click, f8.Click, f9.Click, f10.Click, f11.Click, f12.Click, f13.Click
+        If My.Settings.mainEdit Then
+            indexNo = sender
+            cPicker.BackColor = indexNo.BackColor
+        End If
+    End Sub
+    ''' <summary>
+    ''' The selected field's colour goes to its panel's labels and to its T_X_c setting.
+    ''' </summary>
+    Private Sub cPicker_Click(sender As Object, e As EventArgs) Handles cPicker.Click
+        If indexNo Is Nothing Then Exit Sub
+        Using dlg As New ColorDialog With {.Color = indexNo.BackColor}
+            If dlg.ShowDialog() <> DialogResult.OK Then Exit Sub
+            setFieldColour(indexNo.Parent, dlg.Color)
+            cPicker.BackColor = dlg.Color
+        End Using
+    End Sub
+
+    Private Sub setFieldColour(panel As Control, colour As Color)
+        My.Settings.Item(panel.Name & "_c") = colour
+        For Each lbl As Control In panel.Controls
+            If TypeOf lbl Is Label Then lbl.BackColor = colour
+        Next
+    End Sub
+
+    Private Sub btnFontInc_Click(sender As Object, e As EventArgs) Handles btnFontInc.Click, btnFontDec.Click
+        If indexNo Is Nothing Then Exit Sub
+        Dim size As Single = indexNo.Font.Size + If(sender Is btnFontInc, 1, -1)
+        If size >= 6 Then setFieldFont(indexNo, size)
+    End Sub
+
+    Private Sub setFieldFont(field As Control, size As Single)
+        field.Font = New Font(field.Font.FontFamily, size, field.Font.Style)
+        My.Settings.Item(field.Parent.Name & "_f") = field.Font
+    End Sub
+
+
+    Private Sub stdSizes_SelectedIndexChanged(sender As Object, e As EventArgs) Handles stdSizes.SelectedIndexChanged
+        Dim size As Single = {10, 14, 20}(Math.Max(stdSizes.SelectedIndex, 0))
+        For Each field As Control In {f1, f2, f3, f4, f5, f6, f7, f8, f9, f10, f11, f12, f13}
+            setFieldFont(field, size)
+        Next
+        My.Settings.mainScale = stdSizes.Text
+    End Sub
+    ''' <summary>
+    ''' The default of a setting, as its DefaultSettingValue attribute gives it.
+    ''' </summary>
+    Private Function defaultSetting(name As String) As Object
+        Dim prop As Configuration.SettingsProperty = My.Settings.Properties(name)
+        Return ComponentModel.TypeDescriptor.GetConverter(prop.PropertyType).ConvertFromInvariantString(prop.DefaultValue)
+    End Function
+
+    Private Sub btnDefault_Click(sender As Object, e As EventArgs) Handles btnDefault.Click
+        For Each field As Control In {f1, f2, f3, f4, f5, f6, f7, f8, f9, f10, f11, f12, f13}
+            setFieldColour(field.Parent, defaultSetting(field.Parent.Name & "_c"))
+            setFieldFont(field, CType(defaultSetting(field.Parent.Name & "_f"), Font).Size)
+        Next
+    End Sub
+    ''' <summary>
+    ''' Reset, from the right-click menu: default order, visibility, colours and fonts.
+    ''' </summary>
+    Private Sub ToolStripMenuItem4_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem4.Click
+        For Each cntl As Control In {T_ALT, T_SPD, T_DTG, T_HDG, T_BRG, T_TRN, T_WPT, T_ETE, T_DRP, T_AGL, T_ELV, T_HOLD, T_TRANSIT, T_VSI, T_Logger, T_CPA, T_TRF}
+            My.Settings.Item(cntl.Name & "_o") = defaultSetting(cntl.Name & "_o")
+            My.Settings.Item(cntl.Name & "_v") = defaultSetting(cntl.Name & "_v")
+        Next
+        btnDefault_Click(sender, e)
+        Layout_Order()
+        Layout_Save_Positions()
+    End Sub
+
+    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
+        Config.Show()
+    End Sub
+
+    Private Sub CtrOnScreenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CtrOnScreenToolStripMenuItem.Click
+        checkScreenPosition()
     End Sub
 #End Region
     ''' <summary>

@@ -87,6 +87,8 @@ Partial Class MainFrm
         Me.Osk3 = New System.Windows.Forms.Button()
         Me.Osk2 = New System.Windows.Forms.Button()
         Me.Osk1 = New System.Windows.Forms.Button()
+        Me.makeWPTbtn = New System.Windows.Forms.Button()
+        Me.Button6 = New System.Windows.Forms.Button()
         Me.ContextMenuStrip1.SuspendLayout()
         CType(Me.DGV1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel2.SuspendLayout()
@@ -437,14 +439,17 @@ Partial Class MainFrm
         Me.TLP1.Controls.Add(Me.settingsBtn, 2, 1)
         Me.TLP1.Controls.Add(Me.OnOffBTN1, 0, 0)
         Me.TLP1.Controls.Add(Me.descentLBL, 0, 2)
+        Me.TLP1.Controls.Add(Me.makeWPTbtn, 0, 4)
+        Me.TLP1.Controls.Add(Me.Button6, 2, 4)
         Me.TLP1.Location = New System.Drawing.Point(3, 3)
         Me.TLP1.Name = "TLP1"
-        Me.TLP1.RowCount = 4
+        Me.TLP1.RowCount = 5
         Me.TLP1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 30.0!))
         Me.TLP1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 30.0!))
         Me.TLP1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 30.0!))
         Me.TLP1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 30.0!))
-        Me.TLP1.Size = New System.Drawing.Size(140, 120)
+        Me.TLP1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 30.0!))
+        Me.TLP1.Size = New System.Drawing.Size(140, 150)
         Me.TLP1.TabIndex = 115
         'Button3
         Me.Button3.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
@@ -503,6 +508,41 @@ Partial Class MainFrm
         Me.Button1.TabStop = False
         Me.Button1.Text = My.MySettings.Default.PS3
         Me.Button1.UseVisualStyleBackColor = False
+        'makeWPTbtn
+        Me.makeWPTbtn.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.makeWPTbtn.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.TLP1.SetColumnSpan(Me.makeWPTbtn, 2)
+        Me.makeWPTbtn.FlatAppearance.BorderSize = 0
+        Me.makeWPTbtn.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightBlue
+        Me.makeWPTbtn.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightBlue
+        Me.makeWPTbtn.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.makeWPTbtn.Location = New System.Drawing.Point(1, 121)
+        Me.makeWPTbtn.Margin = New System.Windows.Forms.Padding(1)
+        Me.makeWPTbtn.Name = "makeWPTbtn"
+        Me.makeWPTbtn.Size = New System.Drawing.Size(91, 28)
+        Me.makeWPTbtn.TabIndex = 116
+        Me.makeWPTbtn.TabStop = False
+        Me.makeWPTbtn.Text = "Start WPT"
+        Me.makeWPTbtn.UseVisualStyleBackColor = False
+        'Button6
+        Me.Button6.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Button6.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Button6.FlatAppearance.BorderSize = 0
+        Me.Button6.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightBlue
+        Me.Button6.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightBlue
+        Me.Button6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button6.Location = New System.Drawing.Point(94, 121)
+        Me.Button6.Margin = New System.Windows.Forms.Padding(1)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(45, 28)
+        Me.Button6.TabIndex = 117
+        Me.Button6.TabStop = False
+        Me.Button6.Text = "Draw"
+        Me.Button6.UseVisualStyleBackColor = False
         'TLP2
         Me.TLP2.AutoSize = True
         Me.TLP2.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
@@ -529,7 +569,7 @@ Partial Class MainFrm
         Me.TLP2.Controls.Add(Me.Label12, 0, 10)
         Me.TLP2.Controls.Add(Me.Label13, 0, 11)
         Me.TLP2.Controls.Add(Me.Label15, 0, 8)
-        Me.TLP2.Location = New System.Drawing.Point(3, 129)
+        Me.TLP2.Location = New System.Drawing.Point(3, 159)
         Me.TLP2.Name = "TLP2"
         Me.TLP2.RowCount = 12
         Me.TLP2.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 22.0!))
@@ -754,7 +794,7 @@ Partial Class MainFrm
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Notes.AutoSize = True
         Me.Notes.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.Notes.Location = New System.Drawing.Point(1, 441)
+        Me.Notes.Location = New System.Drawing.Point(1, 471)
         Me.Notes.Margin = New System.Windows.Forms.Padding(1)
         Me.Notes.Name = "Notes"
         Me.Notes.Size = New System.Drawing.Size(144, 13)
@@ -770,7 +810,7 @@ Partial Class MainFrm
         Me.MainP.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
         Me.MainP.Location = New System.Drawing.Point(2, 2)
         Me.MainP.Name = "MainP"
-        Me.MainP.Size = New System.Drawing.Size(146, 455)
+        Me.MainP.Size = New System.Drawing.Size(146, 485)
         Me.MainP.TabIndex = 117
         'Nosk
         Me.Nosk.AutoSize = True
@@ -816,6 +856,7 @@ Partial Class MainFrm
         Me.OskBack.Name = "OskBack"
         Me.OskBack.Size = New System.Drawing.Size(46, 46)
         Me.OskBack.TabIndex = 11
+        Me.OskBack.Text = "<"
         Me.OskBack.UseVisualStyleBackColor = False
         'Osk0
         Me.Osk0.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
@@ -1098,4 +1139,6 @@ Partial Class MainFrm
     Friend WithEvents Osk2 As System.Windows.Forms.Button
     Friend WithEvents Osk1 As System.Windows.Forms.Button
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents makeWPTbtn As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
 End Class

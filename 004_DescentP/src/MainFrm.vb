@@ -82,6 +82,9 @@ Public Class MainFrm
 
     Public projected As pWpts
     Private calDone As Boolean = False
+    ' The settings box the number pad types into: the last one entered, since the pad's keys
+    ' take the focus.
+    Private oskBox As TextBox
 
 
     Private Sub Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -169,7 +172,7 @@ Public Class MainFrm
     End Sub
 
 
-    Private Sub makeWPTbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub makeWPTbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles makeWPTbtn.Click
 
         MSCCallBackPtr = AddressOf Me.newWPTCallback
         oziMapSingleClickON(MSCCallBackPtr)
@@ -211,8 +214,9 @@ Public Class MainFrm
 
         WGS(lat, lon)
 
-        wgsLat = llNew.lat
-        wgsLon = llNew.lon
+        ' WGS leaves its result in oziTarget's Maths.llNew, not in the MathsExt field of that name.
+        wgsLat = Maths.llNew.lat
+        wgsLon = Maths.llNew.lon
 
         ' Every earlier "Descent Start" waypoint is removed first, so only one is left on the map.
         clearWpts()
@@ -349,8 +353,11 @@ Public Class MainFrm
             td = fAlt
         Next
         If mRad > 0 Then
-            ' drawCircle receives mRad divided by 1000, so 25 is passed as 0.025.
+            ' drawCircle receives mRad divided by 1000, so 25 is passed as 0.025. It is oziTarget's
+            ' and appends to Maths.plotStr, so its points are carried over into this plot.
+            Maths.plotStr = ""
             drawCircle(30, lati, loni, mRad / 1000)
+            plotStr = plotStr & Maths.plotStr
         End If
     End Sub
     Private Sub drawClimb(vSpeed As Double, mRad As Integer)
@@ -446,7 +453,7 @@ Public Class MainFrm
         End Select
         Return y
     End Function
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If dgvcount >= 2 Then
             drawScaled()
         End If
@@ -463,6 +470,16 @@ Public Class MainFrm
         End If
 
         updateTrk()
+    End Sub
+    Private Sub saColour_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saColour.Click
+
+        Dim colourDialog1 As New ColorDialog()
+
+        colourDialog1.Color = saColour.BackColor
+        If colourDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            ' BackColor is bound to My.Settings.saColour, which rowAddBtn gives the saved line.
+            saColour.BackColor = colourDialog1.Color
+        End If
     End Sub
 
 
@@ -524,6 +541,27 @@ Public Class MainFrm
 
         Else
             TLP2.Visible = True
+        End If
+    End Sub
+
+    Private Sub PS1_Enter(sender As Object, e As EventArgs) Handles PS1.Enter, PS2.Enter, PS3.Enter, pointsTxt.Enter
+        ' The number pad opens beside the settings for the box entered.
+        oskBox = sender
+        Nosk.Visible = True
+    End Sub
+
+    Private Sub Osk1_Click(sender As Object, e As EventArgs) Handles Osk1.Click, Osk2.Click, Osk3.Click, Osk4.Click, Osk5.Click, Osk6.Click, Osk7.Click, Osk8.Click, Osk9.Click, Osk0.Click
+        ' The key's text is its digit. The box is bound to its setting, so the setting follows.
+        oskBox.Text = oskBox.Text & sender.Text
+    End Sub
+
+    Private Sub OskClear_Click(sender As Object, e As EventArgs) Handles OskClear.Click
+        oskBox.Text = ""
+    End Sub
+
+    Private Sub OskBack_Click(sender As Object, e As EventArgs) Handles OskBack.Click
+        If oskBox.Text.Length > 0 Then
+            oskBox.Text = oskBox.Text.Substring(0, oskBox.Text.Length - 1)
         End If
     End Sub
 

@@ -2,7 +2,7 @@ Imports System.ComponentModel.Composition
 Imports System.Windows.Forms
 Imports oziTarget.Main
 
-<ComponentModel.Composition.Export(GetType(IMethod))>
+<Export(GetType(IMethod))>
 <ExportMetadata("MyName", "Stopwatch")>
 Public Class StopwatchExt : Implements IMethod
 

@@ -204,7 +204,14 @@ Public Class StopwatchFrm
     End Sub
 
     Private Sub StopwatchFrm_MouseLeave(sender As Object, e As EventArgs) Handles Me.MouseLeave
-        Panel1.Visible = False
+        ' While Settings is ticked the panel stays shown.
+        Panel1.Visible = ShowSettings.Checked
+    End Sub
+
+    Private Sub ShowSettings_Click(sender As Object, e As EventArgs) Handles ShowSettings.Click
+        ' Ticked, the panel stays shown without the mouse over the form; unticked, it follows
+        ' the mouse again.
+        Panel1.Visible = ShowSettings.Checked
     End Sub
 
 

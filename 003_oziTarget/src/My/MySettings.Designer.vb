@@ -4577,6 +4577,18 @@ Namespace My
                 Me("wToOnly") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://updates.example/oziTarget/version.txt")>  _
+        Public Property UpdateURL() As String
+            Get
+                Return CType(Me("UpdateURL"),String)
+            End Get
+            Set
+                Me("UpdateURL") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
