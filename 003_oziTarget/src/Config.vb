@@ -167,12 +167,13 @@ Partial Public Class Config
     End Sub
 
     ''' <summary>
-    ''' The chosen folder becomes SaveFolder; updateVars then points Main.saveData at it.
+    ''' The chosen folder goes into datapath, whose binding stores it in SaveFolder; updateVars then
+    ''' points Main.saveData at it.
     ''' </summary>
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         FolderBrowserDialog1.SelectedPath = My.Settings.SaveFolder
         If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
-            My.Settings.SaveFolder = FolderBrowserDialog1.SelectedPath
+            datapath.Text = FolderBrowserDialog1.SelectedPath
             updateVars()
         End If
     End Sub
@@ -191,8 +192,8 @@ Partial Public Class Config
     End Sub
 
     ''' <summary>
-    ''' What OnOffBTN3 and the marks gr1 to gr6 were for is not known; they only redraw the scale,
-    ''' as a change of the top or bottom altitude does.
+    ''' What OnOffBTN3 and a click on the marks gr1 to gr6 were for is not known; they only redraw
+    ''' the scale, as a change of the top or bottom altitude does.
     ''' </summary>
     Private Sub scale_Changed(sender As Object, e As EventArgs) Handles OnOffBTN3.CheckedChanged, gr1.Click, gr2.Click, gr3.Click, gr4.Click, gr5.Click, gr6.Click, NumericUpDown7.ValueChanged, NumericUpDown13.ValueChanged
         gradientShow.Invalidate()

@@ -8,7 +8,7 @@ Public Class FlightWinds
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents fwDGV As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .RowHeadersVisible = False,
-        .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill, .SelectionMode = DataGridViewSelectionMode.FullRowSelect}
+        .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill, .AutoGenerateColumns = False, .SelectionMode = DataGridViewSelectionMode.FullRowSelect}
     Friend WithEvents drawBtn As New Button With {.Text = "Draw", .AutoSize = True}
     Friend WithEvents clearBtn As New Button With {.Text = "Clear", .AutoSize = True}
 
@@ -25,7 +25,10 @@ Public Class FlightWinds
         Text = "Flight Winds"
         FormBorderStyle = FormBorderStyle.SizableToolWindow
         StartPosition = FormStartPosition.Manual
-        ClientSize = New Size(240, 320)
+        ClientSize = New Size(300, 320)
+        For Each c As String In {"Alt", "Dir", "Spd"}
+            fwDGV.Columns.Add(New DataGridViewTextBoxColumn With {.Name = c, .DataPropertyName = c})
+        Next
         Dim buttons As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .AutoSize = True}
         buttons.Controls.AddRange({drawBtn, clearBtn})
         Controls.Add(fwDGV)
@@ -45,10 +48,8 @@ Public Class FlightWinds
         ' the magnetic/true that these settings name, as the Windreader's Get Flight Winds labels
         ' them.
         fwDGV.DataSource = Main.FWindsDS.fWindsT
-        fwDGV.Columns("Colour").Visible = False
-        fwDGV.Columns("Selected").Visible = False
         fwDGV.Columns("Alt").HeaderText = "Alt (" & My.Settings.AltitudeUnits & ")"
-        fwDGV.Columns("Dir").HeaderText = "Dir (" & If(My.Settings.fWindTF, "From", "To") & ", " & My.Settings.magtrue.Substring(0, 1) & ")"
+        fwDGV.Columns("Dir").HeaderText = "Dir (" & If(My.Settings.fWindTF, "From", "To") & " " & My.Settings.magtrue & ")"
         fwDGV.Columns("Spd").HeaderText = "Spd (" & My.Settings.SpeedUnits & ")"
         fwDGV.DefaultCellStyle.SelectionBackColor = My.Settings.FWselected
         fwDGV.DefaultCellStyle.SelectionForeColor = fwDGV.DefaultCellStyle.ForeColor

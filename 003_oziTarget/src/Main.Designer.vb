@@ -1360,7 +1360,7 @@ Partial Class Main
         Me.T_ELV.Name = "T_ELV"
         Me.T_ELV.RowCount = 2
         Me.T_ELV.RowStyles.Add(New System.Windows.Forms.RowStyle)
-        Me.T_ELV.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.T_ELV.RowStyles.Add(New System.Windows.Forms.RowStyle)
         Me.T_ELV.Size = New System.Drawing.Size(100, 38)
         Me.T_ELV.TabIndex = 2
         'f10L
@@ -1391,7 +1391,7 @@ Partial Class Main
         Me.T_AGL.Name = "T_AGL"
         Me.T_AGL.RowCount = 2
         Me.T_AGL.RowStyles.Add(New System.Windows.Forms.RowStyle)
-        Me.T_AGL.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.T_AGL.RowStyles.Add(New System.Windows.Forms.RowStyle)
         Me.T_AGL.Size = New System.Drawing.Size(100, 38)
         Me.T_AGL.TabIndex = 3
         'f11L

@@ -175,6 +175,7 @@ Partial Public Class WPreposition
             pickOnMap = False
             clickwarning_lbl.Visible = False
             btnPickonMap.BackColor = Color.LightSteelBlue
+            btnMakeWpt.BackColor = Color.LightSteelBlue
             KeypadFLP.Visible = False
         End If
         BtnNew.BackColor = If(mode = "New", Color.PaleTurquoise, Color.LightSteelBlue)
@@ -314,10 +315,14 @@ Partial Public Class WPreposition
         fontSize2.Enabled = Not d
     End Sub
 
-    ' Both colour boxes show WpTools_Bc.
+    ' Both colour boxes are bound to WpTools_Bc, which takes the colour from them; both are set,
+    ' as a changed setting does not reach its other box under Mono.
     Private Sub bColour_Click(sender As Object, e As EventArgs) Handles bColour.Click, bColour2.Click
         Dim a As New ColorDialog With {.Color = My.Settings.WpTools_Bc}
-        If a.ShowDialog = Windows.Forms.DialogResult.OK Then My.Settings.WpTools_Bc = a.Color
+        If a.ShowDialog = Windows.Forms.DialogResult.OK Then
+            bColour.BackColor = a.Color
+            bColour2.BackColor = a.Color
+        End If
     End Sub
 
 #Region "New waypoint"
@@ -434,6 +439,7 @@ Partial Public Class WPreposition
         End If
         newWptName = wpName.Text.Trim
         OziDotNet.oziCreateWP(newWptName, -1, lat, lon, -777, -1, -1, -1, -1, fc, bc, CInt(Val(mma.Text)), "Made by oziTarget", fs, -1, -1)
+        If CtrOnNew.Checked Then OziDotNet.oziCenterMapAtPosition(lat, lon)
         OziDotNet.oziRefreshMap()
         wpElev.Text = newWptName & " made"
     End Sub
@@ -456,9 +462,10 @@ Partial Public Class WPreposition
             OziDotNet.LastNorthing = thisNorthing
         End SyncLock
 
-        ' One click makes one waypoint.
+        ' One click makes one waypoint, and none once Pick on map has been turned off or left.
         OziDotNet.oziMapSingleClickOFF()
         btnMakeWpt.BackColor = Color.LightSteelBlue
+        If Not pickOnMap Then Exit Sub
 
         ' The click comes with a UTM grid; another map grid is worked out from lat/lon.
         Dim clickEast As Double = thisEasting

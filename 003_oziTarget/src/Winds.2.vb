@@ -208,7 +208,7 @@ Partial Public Class Winds
         End If
 
 
-        If My.Settings.WindsSpd = "Knots" Then
+        If My.Settings.WindsSpd = "Kts" Then
             For Each drv In dv
                 drv("Spd") = kts2ms(drv("Spd"))
             Next
@@ -394,7 +394,7 @@ Partial Public Class Winds
         End If
 
 
-        If My.Settings.WindsSpd = "Knots" Then
+        If My.Settings.WindsSpd = "Kts" Then
             For Each drv In dv
                 drv("Spd") = kts2ms(drv("Spd"))
             Next
@@ -708,7 +708,8 @@ Partial Public Class Winds
         End If
 
         Main.wrs(0).AltUnits = My.Settings.AltitudeUnits
-        Main.wrs(0).SpdUnits = My.Settings.SpeedUnits
+        ' the Windreader names knots Kts
+        Main.wrs(0).SpdUnits = Replace(My.Settings.SpeedUnits, "Knots", "Kts")
         Main.wrs(0).AglAmsl = "AMSL"
         Main.wrs(0).Elevation = ""
         Main.wrs(0).MagVariation = CStr(My.Settings.magVar)

@@ -101,7 +101,7 @@ Partial Public Class Winds
 
         ' Option Compare Text makes these setting comparisons ignore case. Any other unit leaves
         ' the speeds as stored.
-        If My.Settings.WindsSpd = "Knots" Then
+        If My.Settings.WindsSpd = "Kts" Then
             For Each drow In v
                 drow("Spd") = kts2ms(drow("Spd"))
             Next

@@ -148,11 +148,6 @@ Partial Public Class Winds
             Main.hsh.Add(Me.Name, "Open")
         End If
         My.Settings.Open_windreader = True
-        WindsD_TF.Text = My.Settings.WindsTF
-        WindsD_MT.Text = My.Settings.WindsMT
-        WindsD_Spd.Text = My.Settings.WindsSpd
-        WindsD_Alt.Text = My.Settings.WindsAlt
-        WindsD_Agl.Text = My.Settings.Winds_agl
         OTMV.Text = CStr(My.Settings.magVar)
         windsDGV.Height = My.Settings.windsSize
         ' Wind lines drawn while the window was last open can still be cleared.
@@ -162,7 +157,6 @@ Partial Public Class Winds
         Next
         WindPathTbl.Enabled = True
         ImportUpdate()
-        Autosetcolours()
         loadingDone = True
     End Sub
 
@@ -180,8 +174,8 @@ Partial Public Class Winds
 
     ''' <summary>
     ''' Shows Main.wr and its settings row Main.wrs(0) after they change. A value the row holds is
-    ''' shown in the settings panel; an empty one takes the panel's, so the row, the panel and the
-    ''' unit settings read by the drawing code agree.
+    ''' shown in the settings panel; an empty one takes the default reading settings (Winds_D_*) or
+    ''' the panel's, so the row, the panel and the unit settings read by the drawing code agree.
     ''' </summary>
     Private Sub ImportUpdate()
         windsDGV.DataSource = Main.wr
@@ -189,11 +183,11 @@ Partial Public Class Winds
         If Main.wrs.Rows.Count = 0 Then Main.wrs.Rows.Add()
         With Main.wrs(0)
             winds_iD.Text = .Id
-            If .DirToFrom <> "" Then WindsD_TF.Text = .DirToFrom
-            If .DirMagTrue <> "" Then WindsD_MT.Text = .DirMagTrue
-            If .SpdUnits <> "" Then WindsD_Spd.Text = .SpdUnits
-            If .AltUnits <> "" Then WindsD_Alt.Text = .AltUnits
-            If .AglAmsl <> "" Then WindsD_Agl.Text = .AglAmsl
+            WindsD_TF.Text = If(.DirToFrom <> "", .DirToFrom, My.Settings.Winds_D_TF)
+            WindsD_MT.Text = If(.DirMagTrue <> "", .DirMagTrue, My.Settings.Winds_D_MT)
+            WindsD_Spd.Text = If(.SpdUnits <> "", .SpdUnits, My.Settings.Winds_D_Spd)
+            WindsD_Alt.Text = If(.AltUnits <> "", .AltUnits, My.Settings.Winds_D_Alt)
+            WindsD_Agl.Text = If(.AglAmsl <> "", .AglAmsl, My.Settings.Winds_D_Agl)
             If .Elevation <> "" Then winds_elev.Text = .Elevation
             If .MagVariation <> "" Then winds_MV.Text = .MagVariation
             .Elevation = winds_elev.Text
@@ -285,7 +279,7 @@ Partial Public Class Winds
 
     Private Sub rowAddBtn_Click(sender As Object, e As EventArgs) Handles rowAddBtn.Click, keyAdd.Click
         Dim r As windreader.wRRow = Main.wr.NewRow
-        r.Colour = My.Settings.wrDrawColour.ToArgb
+        r.Colour = fwLineC.BackColor.ToArgb
         Main.wr.Rows.Add(r)
         windsDGV.CurrentCell = windsDGV(Alt.Index, windsDGV.RowCount - 1)
     End Sub
@@ -366,8 +360,8 @@ Partial Public Class Winds
         Select Case WindsD_Spd.Text
             Case "Km/h"
                 Recalc("Spd", AddressOf kph2kts)
-                WindsD_Spd.Text = "Knots"
-            Case "Knots"
+                WindsD_Spd.Text = "Kts"
+            Case "Kts"
                 Recalc("Spd", AddressOf kts2ms)
                 WindsD_Spd.Text = "M/S"
             Case Else
@@ -452,6 +446,7 @@ Partial Public Class Winds
     ''' <summary>
     ''' One line of Scale km per Selected reading, each on its own track from Trk1 up, in the line
     ''' colour (Same) or the reading's (Table). New clears the lines drawn before; Add keeps them.
+    ''' The line settings are read from their controls, which a change of the setting follows.
     ''' </summary>
     Private Sub DrawWindLines()
         If lastWindsDrawing = "current" Then
@@ -460,7 +455,7 @@ Partial Public Class Winds
             WGS(lastwindslat, lastWindslon)
             Calibration(llNew.lat, llNew.lon)
         End If
-        If My.Settings.WRadd = False Then ClearWindLines()
+        If AddNewBtn.Checked = False Then ClearWindLines()
         Dim first As Boolean = True
         windsDGV.EndEdit()
         For Each r As DataRow In Main.wr.Rows
@@ -468,15 +463,15 @@ Partial Public Class Winds
                 Dim d As Double = r("Dir")
                 ' lines point the way the wind blows to
                 If My.Settings.WindsTF = "From" Then d = calcRecip(d)
-                Dim c As Integer = My.Settings.wrDrawColour.ToArgb
-                If My.Settings.wrDrawColourChoice = False AndAlso Not IsDBNull(r("Colour")) Then c = r("Colour")
+                Dim c As Integer = fwLineC.BackColor.ToArgb
+                If OnOffBTN2.Checked = False AndAlso Not IsDBNull(r("Colour")) Then c = r("Colour")
                 Dim name As String = "Wind " & r("Alt").ToString
                 If lastWindsDrawing = "current" Then
-                    lineCalcCurrent(Trk1 + drawn, name, My.Settings.windScale, d, c, My.Settings.windLW)
-                ElseIf My.Settings.wToOnly Then
-                    lineCalcToOnly(Trk1 + drawn, name, My.Settings.windScale, d, c, My.Settings.windLW, first)
+                    lineCalcCurrent(Trk1 + drawn, name, WindLineLength.Value, d, c, taWidth.Value)
+                ElseIf OnOffBTN1.Checked Then
+                    lineCalcToOnly(Trk1 + drawn, name, WindLineLength.Value, d, c, taWidth.Value, first)
                 Else
-                    lineCalc(Trk1 + drawn, name, My.Settings.windScale, d, c, My.Settings.windLW, first)
+                    lineCalc(Trk1 + drawn, name, WindLineLength.Value, d, c, taWidth.Value, first)
                 End If
                 drawn += 1
                 first = False

@@ -353,7 +353,7 @@ Module WindsImport
 
                 If InStr(currentRow, "[ft]", CompareMethod.Text) > 0 Then Winds.windSet.AltUnits = "Feet"
                 If InStr(currentRow, "[m]", CompareMethod.Text) > 0 Then Winds.windSet.AltUnits = "Meters"
-                If InStr(currentRow, "[kn]", CompareMethod.Text) > 0 Then Winds.windSet.SpdUnits = "Knots"
+                If InStr(currentRow, "[kn]", CompareMethod.Text) > 0 Then Winds.windSet.SpdUnits = "Kts"
                 If InStr(currentRow, "[m/s]", CompareMethod.Text) > 0 Then Winds.windSet.SpdUnits = "M/S"
                 If InStr(currentRow, "[km/h]", CompareMethod.Text) > 0 Then Winds.windSet.SpdUnits = "Km/H"
 
@@ -363,7 +363,7 @@ Module WindsImport
                 If InStr(currentRow, "(ft amsl)", CompareMethod.Text) > 0 Then Winds.windSet.AltUnits = "Feet"
                 If InStr(currentRow, "(m amsl)", CompareMethod.Text) > 0 Then Winds.windSet.AltUnits = "Meters"
 
-                If InStr(currentRow, "(kn)", CompareMethod.Text) > 0 Then Winds.windSet.SpdUnits = "Knots"
+                If InStr(currentRow, "(kn)", CompareMethod.Text) > 0 Then Winds.windSet.SpdUnits = "Kts"
                 If InStr(currentRow, "(m/s)", CompareMethod.Text) > 0 Then Winds.windSet.SpdUnits = "M/S"
                 If InStr(currentRow, "(km/h)", CompareMethod.Text) > 0 Then Winds.windSet.SpdUnits = "Km/H"
 

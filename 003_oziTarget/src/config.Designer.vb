@@ -255,7 +255,6 @@ Partial Public Class Config
         Me.KeypadOption.Controls.Add(Me.TableLayoutPanel7, 0, 11)
         Me.KeypadOption.SetColumnSpan(Me.TableLayoutPanel7, 3)
         Me.Label2.Text = "Directions"
-        Me.magTrue.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.magTrue.Items.AddRange(New Object() {"Magnetic", "True"})
         Me.magTrue.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "magtrue", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label24.Text = "Mag. variation"
@@ -265,35 +264,27 @@ Partial Public Class Config
         Me.NumericUpDown1.DataBindings.Add(New System.Windows.Forms.Binding("Value", My.MySettings.Default, "magVar", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Button1.Text = "From map"
         Me.Label19.Text = "Altitude"
-        Me.altitudeUnits.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.altitudeUnits.Items.AddRange(New Object() {"Feet", "Meters"})
         Me.altitudeUnits.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "AltitudeUnits", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label23.Text = "Height (AGL)"
-        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox1.Items.AddRange(New Object() {"Feet", "Meters"})
         Me.ComboBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "aglUnits", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label17.Text = "Speed"
-        Me.speedUnitsCb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.speedUnitsCb.Items.AddRange(New Object() {"Km/h", "Knots"})
         Me.speedUnitsCb.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "SpeedUnits", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label18.Text = "Distance"
-        Me.DTGUnitsCb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.DTGUnitsCb.Items.AddRange(New Object() {"Km", "Nm"})
         Me.DTGUnitsCb.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "DTGUnits", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label21.Text = "Task rings"
-        Me.TaskRingUnits.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.TaskRingUnits.Items.AddRange(New Object() {"M", "Km", "Nm"})
         Me.TaskRingUnits.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "taskUnits", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label22.Text = "Dir. precision"
-        Me.DirPrecision.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.DirPrecision.Items.AddRange(New Object() {"0", "0.0"})
         Me.DirPrecision.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "DirPrecision", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label43.Text = "Grid figures"
-        Me.gridDisplay.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.gridDisplay.Items.AddRange(New Object() {"3/3", "4/4", "5/5"})
         Me.gridDisplay.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "gridDisplay", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label85.Text = "Keypad"
-        Me.KeypadOptions.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.KeypadOptions.Items.AddRange(New Object() {"Original", "Windows"})
         Me.KeypadOptions.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "Keypad", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label4.Text = "Main layout"
@@ -309,7 +300,6 @@ Partial Public Class Config
         Me.TableLayoutPanel7.Controls.Add(Me.Label15, 0, 2)
         Me.TableLayoutPanel7.Controls.Add(Me.trkOffset, 1, 2)
         Me.Label13.Text = "Drop clinometer"
-        Me.mClino.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.mClino.Items.AddRange(New Object() {"90 Down", "0 Down"})
         Me.mClino.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "mClino", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label14.Text = "Marker speed"
@@ -403,7 +393,6 @@ Partial Public Class Config
         Me.NumericUpDown2.Maximum = New Decimal(New Integer() {10, 0, 0, 0})
         Me.NumericUpDown2.DataBindings.Add(New System.Windows.Forms.Binding("Value", My.MySettings.Default, "transitLW", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label28.Text = "Target line"
-        Me.targetLineT.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.targetLineT.Items.AddRange(New Object() {"ID Only", "Line Only", "Line & ID"})
         Me.targetLineT.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "targetLineT", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label5.Text = "Target colour"
@@ -463,7 +452,6 @@ Partial Public Class Config
         Me.TableLayoutPanel5.Controls.Add(Me.Label37, 0, 2)
         Me.TableLayoutPanel5.Controls.Add(Me.NumericUpDown4, 1, 2)
         Me.Label29.Text = "Altitude alarm"
-        Me.AltAlarmType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.AltAlarmType.Items.AddRange(New Object() {"None", "Visual only", "Visual and sound"})
         Me.AltAlarmType.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "AltWtype", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label38.Text = "Warning at"
@@ -491,7 +479,6 @@ Partial Public Class Config
         Me.OTL_Message3.Dock = System.Windows.Forms.DockStyle.Top
         Me.OTL_Notes_Lbl.Dock = System.Windows.Forms.DockStyle.Top
         Me.PilotCrew_CB.Visible = False
-        Me.PilotCrew_CB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.PilotCrew_CB.Items.AddRange(New Object() {"Pilot", "Crew"})
         Me.PilotCrew_CB.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "OTL_PilotCrew", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.HWZrefresh.Visible = False
@@ -569,34 +556,28 @@ Partial Public Class Config
         Me.TableLayoutPanel12.Controls.Add(Me.Label63, 0, 6)
         Me.TableLayoutPanel12.Controls.Add(Me.WRselected, 1, 6)
         Me.Label56.Text = "Altitude"
-        Me.CB_Alt.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.CB_Alt.Items.AddRange(New Object() {"Feet", "Meters"})
         Me.CB_Alt.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "Winds_D_Alt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label57.Text = "Speed"
-        Me.CB_spd.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.CB_spd.Items.AddRange(New Object() {"Km/h", "Kts", "M/S"})
         Me.CB_spd.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "Winds_D_Spd", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label58.Text = "Height"
-        Me.CB_agl.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.CB_agl.Items.AddRange(New Object() {"AGL", "AMSL"})
         Me.CB_agl.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "Winds_D_Agl", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label59.Text = "Directions"
-        Me.TF.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.TF.Items.AddRange(New Object() {"To", "From"})
         Me.TF.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "Winds_D_TF", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label60.Text = "North"
-        Me.MT.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.MT.Items.AddRange(New Object() {"Magnetic", "True"})
         Me.MT.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "Winds_D_MT", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label62.Text = "Column order"
-        Me.ColumnOrder.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ColumnOrder.Items.AddRange(New Object() {"ALT-DIR-SPD", "ALT-SPD-DIR"})
         Me.ColumnOrder.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "WindColumnOrder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label63.Text = "Selected row"
         Me.WRselected.DataBindings.Add(New System.Windows.Forms.Binding("BackColor", My.MySettings.Default, "WRselected", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         '
         'Arrows: the wind arrows and the altitude colour scale (gradientShow, marked by gr1 to gr6)
-        'that Maths.colourAltitude spreads between arrowAMin and arrowAMax. Labels 64-66, 69,
+        'that Maths.colourAltitude spreads between arrowAMin and arrowAMax. Labels 64-66, 69, 71 and
         '73-81 have no text; OnOffBTN3 has no setting (see Config.vb).
         '
         Me.Arrows.Text = "Arrows"
@@ -630,13 +611,18 @@ Partial Public Class Config
         Me.NumericUpDown7.DataBindings.Add(New System.Windows.Forms.Binding("Value", My.MySettings.Default, "arrowAMin", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label70.Text = "Top speed"
         Me.NumericUpDown14.DataBindings.Add(New System.Windows.Forms.Binding("Value", My.MySettings.Default, "arrowSpdMax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.Label71.Text = "Scale"
         Me.TableLayoutPanel14.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.TableLayoutPanel14.Size = New System.Drawing.Size(420, 60)
+        Me.TableLayoutPanel14.Size = New System.Drawing.Size(480, 60)
         Me.TableLayoutPanel14.ColumnCount = 6
         Me.TableLayoutPanel14.RowCount = 2
+        Me.TableLayoutPanel14.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
+        Me.TableLayoutPanel14.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
+        Me.TableLayoutPanel14.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
+        Me.TableLayoutPanel14.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
+        Me.TableLayoutPanel14.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
+        Me.TableLayoutPanel14.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.AutoSize))
         Me.TableLayoutPanel14.Controls.Add(Me.gradientShow, 0, 0)
-        Me.TableLayoutPanel14.SetColumnSpan(Me.gradientShow, 6)
+        Me.TableLayoutPanel14.SetColumnSpan(Me.gradientShow, 5)
         Me.TableLayoutPanel14.Controls.Add(Me.gr1, 0, 1)
         Me.TableLayoutPanel14.Controls.Add(Me.gr2, 1, 1)
         Me.TableLayoutPanel14.Controls.Add(Me.gr3, 2, 1)
@@ -644,6 +630,7 @@ Partial Public Class Config
         Me.TableLayoutPanel14.Controls.Add(Me.gr5, 4, 1)
         Me.TableLayoutPanel14.Controls.Add(Me.gr6, 5, 1)
         Me.gradientShow.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.gr6.AutoSize = True
         '
         'TabControl1
         '
@@ -655,17 +642,16 @@ Partial Public Class Config
         Me.TabControl1.Controls.Add(Me.Tracking)
         Me.TabControl1.Controls.Add(Me.Windreader)
         Me.TabControl1.Controls.Add(Me.Arrows)
-        Me.TabControl1.Multiline = True
-        Me.TabControl1.Size = New System.Drawing.Size(440, 500)
+        Me.TabControl1.Size = New System.Drawing.Size(500, 470)
         '
         'settingsSaveBtn
         '
-        Me.settingsSaveBtn.Location = New System.Drawing.Point(355, 508)
+        Me.settingsSaveBtn.Location = New System.Drawing.Point(415, 477)
         Me.settingsSaveBtn.Text = "Save"
         '
         'Config
         '
-        Me.ClientSize = New System.Drawing.Size(440, 540)
+        Me.ClientSize = New System.Drawing.Size(500, 508)
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.settingsSaveBtn)
         Me.DataBindings.Add(New System.Windows.Forms.Binding("Location", My.MySettings.Default, "LP_config", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))

@@ -231,8 +231,8 @@ Partial Public Class Main
     End Sub
 
 
-    Private Sub stdSizes_SelectedIndexChanged(sender As Object, e As EventArgs) Handles stdSizes.SelectedIndexChanged
-        Dim size As Single = {10, 14, 20}(Math.Max(stdSizes.SelectedIndex, 0))
+    Private Sub stdSizes_SelectedIndexChanged(sender As Object, e As EventArgs) Handles stdSizes.SelectionChangeCommitted
+        Dim size As Single = {14, 18, 24}(Math.Max(stdSizes.SelectedIndex, 0))
         For Each field As Control In {f1, f2, f3, f4, f5, f6, f7, f8, f9, f10, f11, f12, f13}
             setFieldFont(field, size)
         Next

@@ -34,6 +34,7 @@ Namespace OziDotNet
             Public Symbol As Integer
             Public Lat, Lon, Altitude As Double
             Public Description As String
+            Public MapDisplayFormat, ForeColor, BackColor, ProximityDistance, FontSize, FontStyle, SymbolSize As Integer
         End Class
 
         Public Structure StandInTrackPoint
@@ -238,7 +239,8 @@ Namespace OziDotNet
         Public Function oziCreateWP(ByVal Name As String, ByVal Symbol As Integer, ByVal lat As Double, ByVal lon As Double, ByVal Altitude As Double, ByVal wpDate As Double,
                                     ByVal MapDisplayFormat As Integer, ByVal PointerDirection As Integer, ByVal GarminDisplayFormat As Integer, ByVal ForeColor As Integer, ByVal BackColor As Integer,
                                     ByVal ProximityDistance As Integer, ByVal Description As String, ByVal FontSize As Integer, ByVal FontStyle As Integer, ByVal SymbolSize As Integer) As Integer
-            Waypoints.Add(New StandInWaypoint With {.Name = Name, .Symbol = Symbol, .Lat = lat, .Lon = lon, .Altitude = Altitude, .Description = Description})
+            Waypoints.Add(New StandInWaypoint With {.Name = Name, .Symbol = Symbol, .Lat = lat, .Lon = lon, .Altitude = Altitude, .Description = Description,
+                          .MapDisplayFormat = MapDisplayFormat, .ForeColor = ForeColor, .BackColor = BackColor, .ProximityDistance = ProximityDistance, .FontSize = FontSize, .FontStyle = FontStyle, .SymbolSize = SymbolSize})
             Return Waypoints.Count
         End Function
 
@@ -259,14 +261,15 @@ Namespace OziDotNet
         ''' <summary>
         ''' Writes the waypoints as a .wpt file: 4 header lines, then one line for each waypoint
         ''' (number, name, lat, lon, date, symbol, status, display format, colours, description,
-        ''' pointer, Garmin format, proximity, altitude).
+        ''' pointer, Garmin format, proximity, altitude, font size, font style, symbol size).
         ''' </summary>
         Public Function oziSaveWPfile(ByVal FileName As String) As Integer
             Dim sb As New Text.StringBuilder
             sb.Append("OziExplorer Waypoint File Version 1.1" & vbCrLf & "WGS 84" & vbCrLf & "Reserved 2" & vbCrLf & "Reserved 3" & vbCrLf)
             For i As Integer = 0 To Waypoints.Count - 1
                 Dim w As StandInWaypoint = Waypoints(i)
-                sb.Append(String.Format(inv, "{0},{1},{2:0.000000},{3:0.000000},,{4},1,3,0,65535,{5},0,0,0,{6}", i + 1, w.Name, w.Lat, w.Lon, w.Symbol, w.Description, w.Altitude) & vbCrLf)
+                sb.Append(String.Format(inv, "{0},{1},{2:0.000000},{3:0.000000},,{4},1,{5},{6},{7},{8},0,0,{9},{10},{11},{12},{13}", i + 1, w.Name, w.Lat, w.Lon, w.Symbol,
+                          w.MapDisplayFormat, w.ForeColor, w.BackColor, w.Description, w.ProximityDistance, w.Altitude, w.FontSize, w.FontStyle, w.SymbolSize) & vbCrLf)
             Next
             File.WriteAllText(FileName, sb.ToString)
             Return 0
@@ -347,6 +350,10 @@ Namespace OziDotNet
         End Function
 
         Public Function oziRefreshMap() As Integer
+            Return 0
+        End Function
+
+        Public Function oziCenterMapAtPosition(ByVal lat As Double, ByVal lon As Double) As Integer
             Return 0
         End Function
 

@@ -8,4 +8,15 @@ Module UI
     Public Sub Raise(target As Object, onMethod As String, e As EventArgs)
         target.GetType().GetMethod(onMethod, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
     End Sub
+
+    ''' <summary>
+    ''' Closes a shown Main and the About window its unregistered Load opened; mode is True only
+    ''' while About closes, so closing it doesn't end the test process.
+    ''' </summary>
+    Public Sub CloseMain(f As oziTarget.Main)
+        oziTarget.Main.mode = True
+        Application.OpenForms("About")?.Close()
+        f.Close()
+        oziTarget.Main.mode = False
+    End Sub
 End Module

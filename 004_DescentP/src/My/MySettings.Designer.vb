@@ -179,9 +179,9 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("6")>  _
-        Public Property points() As Integer
+        Public Property points() As String
             Get
-                Return CType(Me("points"),Integer)
+                Return CType(Me("points"),String)
             End Get
             Set
                 Me("points") = value

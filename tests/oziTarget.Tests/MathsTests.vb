@@ -1,0 +1,24 @@
+Imports oziTarget
+
+''' <summary>
+''' Grid references as the program makes them: Maths.LL2Grid through the host stand-in, then trimGrid.
+''' </summary>
+Public Class MathsTests
+    <Fact>
+    Public Sub AUtmPositionBecomesItsFourFigureGridReference()
+        Main.mapdatum = "WGS 84"
+        Main._gridSystem = 1
+        LL2Grid(1, 51.5, 0.0)
+        Assert.Equal("31U", Main._Zone)
+        Assert.Equal("9178", trimGrid(Main._Easting, 0))
+        Assert.Equal("0970", trimGrid(Main._Northing, 1))
+    End Sub
+
+    <Fact>
+    Public Sub AnotherDatumIsRefusedAndShowsNoGridReference()
+        Main.mapdatum = "European 1950"
+        LL2Grid(1, 51.5, 0.0)
+        Assert.Equal("xxxx", trimGrid(Main._Easting, 0))
+        Main.mapdatum = "WGS 84"
+    End Sub
+End Class
