@@ -267,13 +267,13 @@ Public Class Tasks2
     End Sub
 
     ''' <summary>
-    ''' Both grids are bound through tasks.DefaultView, which is shared. ReadWPTfile reuses that
-    ''' same view with a Wpt filter, so this TaskNo filter has to be set again afterwards. TaskNo is
-    ''' stored as text, so the filter compares strings; taskNumber 3 becomes TaskNo = '3'.
+    ''' The task grid gets a fresh view of tasks each time: under Mono the shared tasks.DefaultView
+    ''' miscounts rows that are added while it is filtered. TaskNo is stored as text, so the
+    ''' filter compares strings; taskNumber 3 becomes TaskNo = '3'.
     ''' </summary>
     Private Sub filterTasks(x As String)
         Dim dv As New DataView
-        dv = tasks.DefaultView
+        dv.Table = tasks
         dv.RowFilter = "TaskNo = '" & x & "'"
         If dv.Count > 0 Then
             taskDGV.DataSource = dv
@@ -281,7 +281,7 @@ Public Class Tasks2
         Else
             ' With no rows, the grid is unbound, so Rows.Count is 0 for the draw buttons and the
             ' follow timer.
-            taskDGV.DataSource = ""
+            taskDGV.DataSource = Nothing
             DataGridView1.DataSource = tasks
         End If
         ' Every filter change rewrites tasks.xml, so adds, deletes and follow updates are saved at

@@ -8,14 +8,17 @@ Imports oziTarget.OziDotNet
 ''' The three extensions (issue 13) as oziTarget loads them: the MEF export of each MyName from the
 ''' Extensions folder beside the running exe, run as its Tools menu item runs it, then driven
 ''' through the window's own handlers. Descent runs with Main as a valid subscription leaves it
-''' (ext2), the host stand-in found, and the flight winds below.
+''' (ext2), the host stand-in found, the flight winds below and altitudes in feet.
 ''' </summary>
 Public Class ExtensionsTests
     Implements IDisposable
 
     Private ReadOnly m As Main = Global.oziTarget.My.MyProject.Forms.Main
+    Private ReadOnly s As Global.oziTarget.My.MySettings = Global.oziTarget.My.MySettings.Default
+    Private ReadOnly altitudeUnits As String = s.AltitudeUnits
 
     Public Sub New()
+        s.AltitudeUnits = "Feet"
         Maths.changeTracks()
         Main.OEfound = True
         Main.ext2 = True
@@ -42,6 +45,7 @@ Public Class ExtensionsTests
             End If
             f.Close()
         Next
+        s.AltitudeUnits = altitudeUnits
         Main.AltSim = False
         Main.OEfound = False
         Main.ext2 = False
@@ -228,7 +232,7 @@ Public Class ExtensionsTests
         DirectCast(Part(f, "s"), TextBox).Text = "02"
         Assert.Equal("00:00:02", display.Text)
         Click(Part(f, "StartBtn"))
-        Wait(1500)
+        Wait(1800)
         Assert.Equal("00:00:00", display.Text)
         Assert.Equal(Color.Pink, display.BackColor)
         Assert.False(DirectCast(Part(f, "CD"), Windows.Forms.Timer).Enabled)

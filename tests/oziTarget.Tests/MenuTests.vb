@@ -111,6 +111,14 @@ Public Class MenuTests
         Assert.Equal(2, Tracks(1).Points.Count)
     End Sub
 
+    ''' <summary>
+    ''' Task Rings' own Draw Rings: the farthest point of track T08 from Goal.
+    ''' </summary>
+    Private Function DrawRings(t As Tasks2) As Double
+        Click(t.ringBTN)
+        Return Tracks(Main.T08).Points.Max(Function(p) Maths.distHalversine(51.5, -0.12, p.Lat, p.Lon))
+    End Function
+
     <Fact>
     Public Sub TaskRingsDrawsRingsAroundAClickedWaypointInOneWindow()
         Click(m.MenuRings)
@@ -122,9 +130,13 @@ Public Class MenuTests
             t.TR1.Text = "1"
             Click(t.wptSel1)
             oziStandInInput("objectclick Goal")
-            Click(t.ringBTN)
-            Dim far As Double = Tracks(Main.T08).Points.Max(Function(p) Maths.distHalversine(51.5, -0.12, p.Lat, p.Lon))
-            Assert.InRange(far, 990, 1010)
+            Assert.InRange(DrawRings(t), 990, 1010)
+            ' A load while the window is open leaves it showing and drawing the loaded task.
+            Click(m.SaveAllToolStripMenuItem)
+            Click(m.LoadLastToolStripMenuItem)
+            t = Global.oziTarget.My.MyProject.Forms.Tasks2
+            Assert.Equal(1, t.taskDGV.Rows.Count)
+            Assert.InRange(DrawRings(t), 990, 1010)
         Finally
             t.TR1.Text = r1
             t.Close()
