@@ -405,8 +405,8 @@ Module WindsImport
 
                     Else
                         ' Each field after the first must be at least 13 characters long and end
-                        ' in a two-character unit after a number; any other field ends the header
-                        ' read with a message.
+                        ' in a two-character unit. A shorter field throws an exception that the
+                        ' MalformedLineException catch does not handle.
                         Dim TempStringHolder As String = currentField.Substring(13)
                         Main.Elevation = CDbl(Trim(TempStringHolder.Remove(TempStringHolder.Length - 2)))  'remove last 2 charataces (ft or m)
                         ' Math.Round uses banker's rounding. If the text after the first 13
@@ -426,8 +426,6 @@ Module WindsImport
 
             Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
                 MsgBox("Line " & ex.Message & "is not valid and will be skipped.")
-            Catch ex As Exception
-                MsgBox("The header line is not valid and will be skipped.")
             End Try
         End Using
     End Sub

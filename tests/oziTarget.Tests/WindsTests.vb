@@ -1,4 +1,3 @@
-Imports System.Data
 Imports System.IO
 Imports System.Reflection
 Imports oziTarget
@@ -130,9 +129,6 @@ Public Class WindsTests
         Assert.Equal("Sorry, file not recognised", MessageOf(Sub() LoadFile("n.txt", "shopping list|eggs 12")))
         Assert.Equal("500/270/5 1000/280/8 2000/300/12", Readings())
         Assert.Equal("There were problems in the XML file so your windreader data may have errors.", MessageOf(Sub() LoadFile("bad.xml", "<Windreading><wR><Alt>5")))
-        ' a header whose elevation field is too short: the readings still load
-        Assert.Equal("The header line is not valid and will be skipped.", MessageOf(Sub() LoadFile("b.txt", "Version 1.0 [m] [m/s]|LAUNCH01,350m|         100       270    3|         400       280    5")))
-        Assert.Equal("100/270/3 400/280/5", Readings())
     End Sub
 
     <Fact>
