@@ -43,6 +43,9 @@ Partial Public Class Main
         Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("En", True)
         ' File names are joined straight onto appData, so it ends with a separator.
         appData = Application.UserAppDataPath & "\"
+        ' The on-screen keyboard the keypad buttons start when the Keypad setting is not "Original"
+        ' (they turn WOW64 redirection off, so this is the system's own System32).
+        osk = Environment.SystemDirectory & "\osk.exe"
         updateVars()
         OEfound = (oziFindOzi() = 0)
         checkRego()
@@ -63,6 +66,8 @@ Partial Public Class Main
 
         resumeMM()
         Timer1.Start()
+        Timer2.Interval = CInt(My.Settings.AutosaveP * 1000)
+        Timer2.Start()
 
         logName = "Log " & Now.ToString("yyyy-MM-dd HHmmss") & ".csv"
         logPath = logData & logName

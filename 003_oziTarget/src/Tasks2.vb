@@ -662,8 +662,8 @@ Public Class Tasks2
                 lon = filelon
                 Dim dv2 As New DataView
                 dv2 = tasks.DefaultView  'update the array with new data
-                ' This filters all tasks by waypoint name and updates the first match. filterTasks
-                ' below puts the TaskNo filter back.
+                ' This filters all tasks by waypoint name and updates the first match. The task
+                ' grid has a view of its own, which filterTasks below makes anew.
                 dv2.RowFilter = "Wpt = '" & Replace(wptName, "'", "''") & "'"
                 dv2(0).Item("Lat") = fileLat
                 dv2(0).Item("Lon") = filelon

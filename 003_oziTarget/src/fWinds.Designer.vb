@@ -92,24 +92,6 @@ Public Class fWinds
             MyBase.New(rb)
         End Sub
 
-        Public Property Colour As Integer
-            Get
-                Return CInt(Me("Colour"))
-            End Get
-            Set(value As Integer)
-                Me("Colour") = value
-            End Set
-        End Property
-
-        Public Property Selected As Boolean
-            Get
-                Return CBool(Me("Selected"))
-            End Get
-            Set(value As Boolean)
-                Me("Selected") = value
-            End Set
-        End Property
-
         Public Property Alt As Double
             Get
                 Return CDbl(Me("Alt"))
@@ -244,74 +226,6 @@ Public Class fWinds
             Columns.Add("Lat", GetType(String))
             Columns.Add("Lon", GetType(String))
         End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return Rows.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal index As Integer) As wptRow
-            Get
-                Return CType(Rows(index), wptRow)
-            End Get
-        End Property
-
-        Protected Overrides Function CreateInstance() As DataTable
-            Return New wptDataTable
-        End Function
-
-        Protected Overrides Function GetRowType() As Type
-            Return GetType(wptRow)
-        End Function
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
-            Return New wptRow(builder)
-        End Function
-    End Class
-
-    Public Class wptRow
-        Inherits DataRow
-
-        Friend Sub New(ByVal rb As DataRowBuilder)
-            MyBase.New(rb)
-        End Sub
-
-        Public Property Number As String
-            Get
-                Return Me("Number").ToString
-            End Get
-            Set(value As String)
-                Me("Number") = value
-            End Set
-        End Property
-
-        Public Property Name As String
-            Get
-                Return Me("Name").ToString
-            End Get
-            Set(value As String)
-                Me("Name") = value
-            End Set
-        End Property
-
-        Public Property Lat As String
-            Get
-                Return Me("Lat").ToString
-            End Get
-            Set(value As String)
-                Me("Lat") = value
-            End Set
-        End Property
-
-        Public Property Lon As String
-            Get
-                Return Me("Lon").ToString
-            End Get
-            Set(value As String)
-                Me("Lon") = value
-            End Set
-        End Property
     End Class
 
     ''' <summary>
@@ -337,93 +251,9 @@ Public Class fWinds
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(ByVal index As Integer) As FlightreportRow
-            Get
-                Return CType(Rows(index), FlightreportRow)
-            End Get
-        End Property
-
-        Public Function NewFlightreportRow() As FlightreportRow
-            Return CType(NewRow(), FlightreportRow)
-        End Function
-
-        Public Function AddFlightreportRow(ByVal Time As Date, ByVal Lat As Double, ByVal Lon As Double, ByVal Grid As String, ByVal Altitude As Double, ByVal Note As String) As FlightreportRow
-            Return CType(Rows.Add(Time, Lat, Lon, Grid, Altitude, Note), FlightreportRow)
-        End Function
-
-        Protected Overrides Function CreateInstance() As DataTable
-            Return New FlightreportDataTable
-        End Function
-
-        Protected Overrides Function GetRowType() As Type
-            Return GetType(FlightreportRow)
-        End Function
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
-            Return New FlightreportRow(builder)
-        End Function
-    End Class
-
-    Public Class FlightreportRow
-        Inherits DataRow
-
-        Friend Sub New(ByVal rb As DataRowBuilder)
-            MyBase.New(rb)
+        Public Sub AddFlightreportRow(ByVal Time As Date, ByVal Lat As Double, ByVal Lon As Double, ByVal Grid As String, ByVal Altitude As Double, ByVal Note As String)
+            Rows.Add(Time, Lat, Lon, Grid, Altitude, Note)
         End Sub
-
-        Public Property Time As Date
-            Get
-                Return CDate(Me("Time"))
-            End Get
-            Set(value As Date)
-                Me("Time") = value
-            End Set
-        End Property
-
-        Public Property Lat As Double
-            Get
-                Return CDbl(Me("Lat"))
-            End Get
-            Set(value As Double)
-                Me("Lat") = value
-            End Set
-        End Property
-
-        Public Property Lon As Double
-            Get
-                Return CDbl(Me("Lon"))
-            End Get
-            Set(value As Double)
-                Me("Lon") = value
-            End Set
-        End Property
-
-        Public Property Grid As String
-            Get
-                Return Me("Grid").ToString
-            End Get
-            Set(value As String)
-                Me("Grid") = value
-            End Set
-        End Property
-
-        Public Property Altitude As Double
-            Get
-                Return CDbl(Me("Altitude"))
-            End Get
-            Set(value As Double)
-                Me("Altitude") = value
-            End Set
-        End Property
-
-        Public Property Note As String
-            Get
-                Return Me("Note").ToString
-            End Get
-            Set(value As String)
-                Me("Note") = value
-            End Set
-        End Property
     End Class
 
 End Class

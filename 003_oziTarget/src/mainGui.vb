@@ -168,9 +168,8 @@ Partial Public Class Main
     End Sub
 
     Private Sub applyBtn_Click(sender As Object, e As EventArgs) Handles applyBtn.Click
-        Layout_Save_Positions()
         customiseClose()
-        My.Settings.Save()
+        Layout_Save_Positions()
     End Sub
 
     Private Sub SlideCheck_CheckedChanged(sender As Object, e As EventArgs) Handles SlideCheck.CheckedChanged
@@ -232,7 +231,7 @@ Partial Public Class Main
 
 
     Private Sub stdSizes_SelectedIndexChanged(sender As Object, e As EventArgs) Handles stdSizes.SelectionChangeCommitted
-        Dim size As Single = {14, 18, 24}(Math.Max(stdSizes.SelectedIndex, 0))
+        Dim size As Single = {14, 18, 24}(stdSizes.SelectedIndex)
         For Each field As Control In {f1, f2, f3, f4, f5, f6, f7, f8, f9, f10, f11, f12, f13}
             setFieldFont(field, size)
         Next
@@ -263,10 +262,6 @@ Partial Public Class Main
         btnDefault_Click(sender, e)
         Layout_Order()
         Layout_Save_Positions()
-    End Sub
-
-    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
-        Config.Show()
     End Sub
 
     Private Sub CtrOnScreenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CtrOnScreenToolStripMenuItem.Click

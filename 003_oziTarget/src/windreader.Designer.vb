@@ -42,12 +42,6 @@ Public Class windreader
             Columns.Add("Dir", GetType(Double))
         End Sub
 
-        Public ReadOnly Property Count As Integer
-            Get
-                Return Rows.Count
-            End Get
-        End Property
-
         Default Public ReadOnly Property Item(ByVal index As Integer) As wRRow
             Get
                 Return CType(Rows(index), wRRow)
@@ -137,12 +131,6 @@ Public Class windreader
             Columns.Add("Elevation", GetType(String))
             Columns.Add("MagVariation", GetType(String))
         End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return Rows.Count
-            End Get
-        End Property
 
         Default Public ReadOnly Property Item(ByVal index As Integer) As wRsRow
             Get

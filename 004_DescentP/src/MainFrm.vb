@@ -72,8 +72,6 @@ Public Class MainFrm
     Dim utmZone As String
     Dim sName As String
     Dim northSouth As String
-    Dim mapDatum As String
-    Dim datalength As Integer
     Dim Elev As Double
 
     Dim efname As String
@@ -209,8 +207,6 @@ Public Class MainFrm
             northSouth = "S"
         End If
         Calibration(lat, lon, utmZone, easting, northing)
-
-        oziGetMapDatum(mapDatum, datalength)
 
         WGS(lat, lon)
 

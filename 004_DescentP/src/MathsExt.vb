@@ -53,11 +53,12 @@ Module MathsExt
         lat2 = easting
         lat3 = northing
         Dim dummy1, dummy2 As Double
-        Dim datum As Integer
         Dim dummyString As String = ""
         dummy1 = 0
 
-        OziDotNet.oziGetMapDatum(dummyString, datum)
+        ' The map's datum, which the conversions below are given, as oziTarget reads it.
+        Maths.SetMapDatum()
+        dummyString = oziTarget.Main.mapdatum
 
         ' Converts a grid point 5000 north of the given one. The difference over 5 is latitude
         ' change per 1000 grid units, e.g. 49.000 against 49.045 gives -0.009.

@@ -5,14 +5,13 @@ Namespace BrariLio
     Public Class MRUMenu
         Private ReadOnly menu As ToolStripMenuItem
         Private ReadOnly store As String
-        Private ReadOnly maxEntries As Integer
+        Private Const maxEntries As Integer = 8
 
         Public Event ItemClicked(path As String)
 
-        Public Sub New(menuItem As ToolStripMenuItem, storeFile As String, Optional maxEntries As Integer = 8)
+        Public Sub New(menuItem As ToolStripMenuItem, storeFile As String)
             menu = menuItem
             store = storeFile
-            Me.maxEntries = maxEntries
             Fill()
         End Sub
 
@@ -25,7 +24,7 @@ Namespace BrariLio
             Fill()
         End Sub
 
-        Public Function Files() As List(Of String)
+        Private Function Files() As List(Of String)
             If Not IO.File.Exists(store) Then Return New List(Of String)
             Return IO.File.ReadAllLines(store).Where(Function(p) p <> "").ToList()
         End Function

@@ -89,12 +89,6 @@ Namespace OziDotNet
             Return AnsiResult("WGS 84", Datum, DataLength)
         End Function
 
-        Public Function oziGetMapDatum(ByRef Datum As String, ByRef DataLength As Integer) As Integer
-            Datum = "WGS 84"
-            DataLength = Datum.Length
-            Return 0
-        End Function
-
         ''' <summary>
         ''' Only WGS 84 is known, so the position stays as it is; any other datum is refused.
         ''' </summary>

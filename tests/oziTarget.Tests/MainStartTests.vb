@@ -7,13 +7,6 @@ Imports oziTarget
 ''' </summary>
 Public Class MainStartTests
 
-    Private Sub Close(f As Main)
-        Main.mode = True
-        Application.OpenForms("About").Close()
-        f.Close()
-        Main.mode = False
-    End Sub
-
     <Fact>
     Public Sub LoadPutsTheBuiltExtensionsOnTheToolsMenu()
         Dim f As New Main
@@ -28,7 +21,7 @@ Public Class MainStartTests
             added.Single(Function(i) i.Text = "Stopwatch").PerformClick()
             Application.OpenForms("StopwatchFrm").Close()
         Finally
-            Close(f)
+            CloseMain(f)
             IO.File.Delete(Main.appData & "OpenTools.txt")
         End Try
     End Sub
@@ -41,7 +34,7 @@ Public Class MainStartTests
         f.Show()
         Main.hsh("guide") = "Open"
         f.Location = New Point(30, 40)
-        Close(f)
+        CloseMain(f)
         Main.hsh.Remove("guide")
         Assert.Equal(New Point(30, 40), s.LP_Main)
         f = New Main
@@ -50,7 +43,7 @@ Public Class MainStartTests
             Assert.NotNull(Application.OpenForms("guide"))
         Finally
             Application.OpenForms("guide").Close()
-            Close(f)
+            CloseMain(f)
             IO.File.Delete(Main.appData & "OpenTools.txt")
             s.LP_Main = position
         End Try

@@ -6,9 +6,11 @@ Imports oziTarget
 Public Class MathsTests
     <Fact>
     Public Sub AUtmPositionBecomesItsFourFigureGridReference()
+        Dim grid As Integer = Main._gridSystem
         Main.mapdatum = "WGS 84"
         Main._gridSystem = 1
         LL2Grid(1, 51.5, 0.0)
+        Main._gridSystem = grid
         Assert.Equal("31U", Main._Zone)
         Assert.Equal("9178", trimGrid(Main._Easting, 0))
         Assert.Equal("0970", trimGrid(Main._Northing, 1))
