@@ -412,18 +412,26 @@ Partial Public Class Main
             keypadOpen = Not keypadOpen
             KeypadFLP.Visible = keypadOpen
         Else
-            If Environment.Is64BitOperatingSystem Then
-                Dim previousState As Long
-                ' WOW64 file-system redirection is turned off only for the launch and restored
-                ' straight after. If turning it off fails, no keyboard is started.
-                If Wow64DisableWow64FsRedirection(previousState) Then
-                    System.Diagnostics.Process.Start(osk)
-                    Wow64EnableWow64FsRedirection(previousState)
-                End If
-            Else
-                System.Diagnostics.Process.Start(osk)
-            End If
+            startOsk()
             heldTextbox.Select()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Starts the Windows on-screen keyboard (Main.osk), for every keypad button whose Keypad
+    ''' setting is not "Original".
+    ''' </summary>
+    Public Shared Sub startOsk()
+        If Environment.Is64BitOperatingSystem Then
+            Dim previousState As Long
+            ' WOW64 file-system redirection is turned off only for the launch and restored
+            ' straight after. If turning it off fails, no keyboard is started.
+            If Wow64DisableWow64FsRedirection(previousState) Then
+                System.Diagnostics.Process.Start(osk)
+                Wow64EnableWow64FsRedirection(previousState)
+            End If
+        Else
+            System.Diagnostics.Process.Start(osk)
         End If
     End Sub
 

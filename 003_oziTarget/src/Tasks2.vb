@@ -198,17 +198,7 @@ Public Class Tasks2
                 KeypadFLP.Visible = False
             End If
         Else
-            If Environment.Is64BitOperatingSystem Then
-                Dim previousState As Long
-                ' WOW64 file-system redirection is turned off only for the launch and restored
-                ' straight after. If turning it off fails, no keyboard is started.
-                If Main.Wow64DisableWow64FsRedirection(previousState) Then
-                    System.Diagnostics.Process.Start(Main.osk)
-                    Main.Wow64EnableWow64FsRedirection(previousState)
-                End If
-            Else
-                System.Diagnostics.Process.Start(Main.osk)
-            End If
+            Main.startOsk()
             TR1.Select()
         End If
     End Sub

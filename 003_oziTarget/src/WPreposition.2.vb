@@ -624,15 +624,7 @@ Partial Public Class WPreposition
         If My.Settings.Keypad = "Original" Then
             KeypadFLP.Visible = Not KeypadFLP.Visible
         Else
-            If Environment.Is64BitOperatingSystem Then
-                Dim previousState As Long
-                If Main.Wow64DisableWow64FsRedirection(previousState) Then
-                    System.Diagnostics.Process.Start(Main.osk)
-                    Main.Wow64EnableWow64FsRedirection(previousState)
-                End If
-            Else
-                System.Diagnostics.Process.Start(Main.osk)
-            End If
+            Main.startOsk()
             dEast.Select()
         End If
     End Sub
