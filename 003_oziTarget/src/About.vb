@@ -153,6 +153,8 @@ Public NotInheritable Class About
     ''' </summary>
     Private Sub About_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Main.mode = False Then
+            ' Mono's Application.Exit raises this FormClosing again; removed first, the handler runs once.
+            RemoveHandler Me.FormClosing, AddressOf About_FormClosing
             Application.Exit()
             End
         End If

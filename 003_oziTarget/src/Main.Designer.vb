@@ -545,11 +545,11 @@ Partial Class Main
         oziTarget_My_MySettings.wrLoadBtn = True
         oziTarget_My_MySettings.WRselected = System.Drawing.Color.NavajoWhite
         oziTarget_My_MySettings.wToOnly = False
-        Me.f9.BackColor = oziTarget_My_MySettings.T_DRP_c
-        Me.f9.DataBindings.Add(New System.Windows.Forms.Binding("BackColor", oziTarget_My_MySettings, "T_DRP_c", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.f9.DataBindings.Add(New System.Windows.Forms.Binding("Font", oziTarget_My_MySettings, "T_DRP_f", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.f9.BackColor = My.MySettings.Default.T_DRP_c
+        Me.f9.DataBindings.Add(New System.Windows.Forms.Binding("BackColor", My.MySettings.Default, "T_DRP_c", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.f9.DataBindings.Add(New System.Windows.Forms.Binding("Font", My.MySettings.Default, "T_DRP_f", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.f9.DataBindings.Add(New System.Windows.Forms.Binding("ForeColor", My.MySettings.Default, "T_DRP_tc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.f9.Font = oziTarget_My_MySettings.T_DRP_f
+        Me.f9.Font = My.MySettings.Default.T_DRP_f
         Me.f9.ForeColor = My.MySettings.Default.T_DRP_tc
         Me.f9.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.f9.Location = New System.Drawing.Point(0, 13)
@@ -1154,7 +1154,7 @@ Partial Class Main
         Me.f1.AutoSize = True
         Me.f1.BackColor = My.MySettings.Default.T_ALT_c
         Me.f1.CausesValidation = False
-        Me.f1.DataBindings.Add(New System.Windows.Forms.Binding("BackColor", My.MySettings.Default, "T_ALT_c", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.f1.DataBindings.Add(New System.Windows.Forms.Binding("BackColor", My.MySettings.Default, "T_ALT_c", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.f1.DataBindings.Add(New System.Windows.Forms.Binding("Font", My.MySettings.Default, "T_ALT_f", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.f1.DataBindings.Add(New System.Windows.Forms.Binding("ForeColor", My.MySettings.Default, "T_ALT_tc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.f1.Font = My.MySettings.Default.T_ALT_f
@@ -2031,14 +2031,14 @@ Partial Class Main
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.CustPanel2.SetColumnSpan(Me.stdSizes, 3)
-        Me.stdSizes.DataBindings.Add(New System.Windows.Forms.Binding("Text", oziTarget_My_MySettings, "mainScale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.stdSizes.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "mainScale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.stdSizes.FormattingEnabled = True
         Me.stdSizes.Items.AddRange(New Object() {"Small", "Medium", "Large"})
         Me.stdSizes.Location = New System.Drawing.Point(3, 77)
         Me.stdSizes.Name = "stdSizes"
         Me.stdSizes.Size = New System.Drawing.Size(84, 21)
         Me.stdSizes.TabIndex = 229
-        Me.stdSizes.Text = oziTarget_My_MySettings.mainScale
+        Me.stdSizes.Text = My.MySettings.Default.mainScale
         'fSizeLbl
         Me.fSizeLbl.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _

@@ -291,6 +291,8 @@ Partial Public Class Main
         f11.Text = CStr(Maths.displayAltitude2(alt - Elevation))
         f12.Text = CStr(vario)
         f13.Text = Maths.CPAdist(Maths.CPA())
+        ' With no waypoint being navigated to there is no distance, bearing or turn to show.
+        If _WptName = "" Then f3.Text = "" : f5.Text = "" : f6.Text = ""
 
         ' Altitude alarm: level 1 past AltW1, level 2 past AltW2, none while AltWtype is "None".
         ' The warning window reads the level; it opens when the level rises from 0 and closes
@@ -305,12 +307,20 @@ Partial Public Class Main
         End If
         If level > 0 And altAlarmLevel = 0 Then warning.Show()
         If level = 0 And altAlarmLevel > 0 Then warning.Close()
+        ' While the alarm is on, f1 flashes: every half second its own colour (f1Colour) and red
+        ' take turns; it has its own colour again when the alarm ends. Its BackColor binding never
+        ' writes back, so the red stays out of T_ALT_c.
+        If level > 0 And altAlarmLevel = 0 Then f1Colour = f1.BackColor
+        If level > 0 And timer1Count Mod 5 = 0 Then flash = Not flash
+        If level > 0 Then f1.BackColor = If(flash, Color.Red, f1Colour)
+        If level = 0 And altAlarmLevel > 0 Then f1.BackColor = f1Colour : flash = False
         altAlarmLevel = level
 
         ' Flight winds: the balloon drifts with the wind, so its track and speed on entering an
         ' altitude step (fwindSteps) are the wind there, in the units the Windreader reads them
-        ' in (get_flightwinds). A later reading at the same step replaces the earlier one.
-        If My.Settings.fwRecording Then
+        ' in (get_flightwinds). A later reading at the same step replaces the earlier one. Nothing
+        ' is recorded before the host has given a position.
+        If My.Settings.fwRecording And _Lat <> 0 Then
             Dim stepAlt As Double = Maths.snapTo(Maths.displayAltitude(_Altitude), My.Settings.fwindSteps, 0)
             If CStr(stepAlt) <> FWalt Then
                 Dim dir As Double = Maths.MagOrTrue(_Track)

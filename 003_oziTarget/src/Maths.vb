@@ -636,7 +636,7 @@ Public Module Maths
         Dim tanU1 As Decimal = (1 - f) * Math.Tan(lat1)
         Dim cosU1 As Decimal = 1 / Math.Sqrt(1 + tanU1 * tanU1)
         Dim sinU1 As Decimal = tanU1 * cosU1
-        Dim sigma1 As Decimal = Math.Atan2(cosAlpha1, tanU1)
+        Dim sigma1 As Decimal = Math.Atan2(tanU1, cosAlpha1)
         Dim sinAlpha As Decimal = cosU1 * sinAlpha1
         Dim cosSqAlpha As Decimal = 1 - sinAlpha * sinAlpha
         Dim uSq As Decimal = cosSqAlpha * (radiusEarthMetres * radiusEarthMetres - semiMinorMetres * semiMinorMetres) / (semiMinorMetres * semiMinorMetres)

@@ -111,6 +111,7 @@ Public Class InstrumentTests
         Tick()
         Assert.Equal("", m.f7.Text)
         Assert.Equal("---", m.f8.Text)
+        Assert.Equal({"", "", ""}, {m.f3.Text, m.f5.Text, m.f6.Text})
     End Sub
 
     Private Function WarningOpen() As Boolean
@@ -127,10 +128,19 @@ Public Class InstrumentTests
         Fix(2900, 45)          ' 9514 ft, past AltW2 9500
         Tick()
         Assert.Equal(2, Main.altAlarmLevel)
+        ' f1 flashes red and its own colour in turn; its colour setting stays as it was.
+        Dim own As Color = s.T_ALT_c, seen As New HashSet(Of Color)
+        For i = 1 To 10
+            Tick()
+            seen.Add(m.f1.BackColor)
+        Next
+        Assert.Equal({Color.Red, own}, seen.OrderBy(Function(c) c <> Color.Red))
+        Assert.Equal(own, s.T_ALT_c)
         Fix(1000, 45)
         Tick()
         Assert.Equal(0, Main.altAlarmLevel)
         Assert.False(WarningOpen())
+        Assert.Equal(own, m.f1.BackColor)
         s.AltWtype = "None"
         Fix(2900, 45)
         Tick()
@@ -236,6 +246,9 @@ Public Class InstrumentTests
     <Fact>
     Public Sub FlightWindsRecordOneRowPerAltitudeStep()
         Dim t As fWinds.fWindsTDataTable = m.FWindsDS.fWindsT
+        Feed("fix 0 0")             ' no position yet
+        Tick()
+        Assert.Equal(0, t.Count)
         Fix(30, 45)                 ' 98 ft: step 100
         Tick()
         Tick()

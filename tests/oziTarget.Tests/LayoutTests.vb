@@ -14,7 +14,7 @@ Public Class LayoutTests
         f.ToolStripMenuItem1.PerformClick()
         UI.Raise(f.removedFLP, "OnDragDrop", Drop(f.T_SPD, f.removedFLP))
         UI.Raise(f.FLP, "OnDragDrop", Drop(f.T_CPA, f.FLP, f.T_ALT))
-        UI.Raise(f.f3, "OnClick", EventArgs.Empty)
+        UI.Raise(f.f9, "OnClick", EventArgs.Empty)
         UI.Raise(f.btnFontInc, "OnClick", EventArgs.Empty)
         UI.Raise(f.applyBtn, "OnClick", EventArgs.Empty)
     End Sub
@@ -32,7 +32,7 @@ Public Class LayoutTests
         Try
             Assert.Same(f.removedFLP, f.T_SPD.Parent)
             Assert.True(f.FLP.Controls.GetChildIndex(f.T_CPA) < f.FLP.Controls.GetChildIndex(f.T_ALT))
-            Assert.Equal(15.0!, f.f3.Font.Size)
+            Assert.Equal(15.0!, f.f9.Font.Size)
         Finally
             f.ToolStripMenuItem4.PerformClick()
             CloseMain(f)
@@ -48,8 +48,8 @@ Public Class LayoutTests
             f.ToolStripMenuItem4.PerformClick()
             Assert.Same(f.FLP, f.T_SPD.Parent)
             Assert.True(f.FLP.Controls.GetChildIndex(f.T_ALT) < f.FLP.Controls.GetChildIndex(f.T_CPA))
-            Assert.Equal(14.0!, f.f3.Font.Size)
-            Assert.Equal(Color.NavajoWhite, f.f3.BackColor)
+            Assert.Equal(14.0!, f.f9.Font.Size)
+            Assert.Equal(Color.Violet, f.f9.BackColor)
         Finally
             CloseMain(f)
         End Try
@@ -64,6 +64,10 @@ Public Class LayoutTests
             UI.Raise(f.stdSizes, "OnSelectionChangeCommitted", EventArgs.Empty)
             Assert.All({f.f1, f.f5, f.f9, f.f13}, Sub(l) Assert.Equal(24.0!, l.Font.Size))
             Assert.Equal("Large", Global.oziTarget.My.MySettings.Default.mainScale)
+            CloseMain(f)
+            f = New Main
+            f.Show()
+            Assert.Equal("Large", f.stdSizes.Text)
         Finally
             f.ToolStripMenuItem4.PerformClick()
             CloseMain(f)

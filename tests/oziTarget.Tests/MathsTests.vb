@@ -17,6 +17,12 @@ Public Class MathsTests
     End Sub
 
     <Fact>
+    Public Sub APointPlacedByVincDirLiesAtTheGivenDistance()
+        vincDir(51D, 0D, 45, 4000)
+        Assert.Equal(4000, distVincenty(51, 0, vinDirect.lat, vinDirect.lon), 2)
+    End Sub
+
+    <Fact>
     Public Sub AnotherDatumIsRefusedAndShowsNoGridReference()
         Main.mapdatum = "European 1950"
         LL2Grid(1, 51.5, 0.0)
