@@ -17,6 +17,7 @@ Partial Public Class AltSimFrm
     End Sub
 
     Private Sub Form_Closing(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.FormClosing
+        Main.AltSim = False
         My.Settings.Save()
     End Sub
 

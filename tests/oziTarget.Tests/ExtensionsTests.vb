@@ -128,7 +128,7 @@ Public Class ExtensionsTests
     End Sub
 
     <Fact>
-    Public Sub SimulatorClosedFromItsMenuGivesAltBackAndTakesItAgainWhenReopened()
+    Public Sub SimulatorClosedFromItsMenuOrTitleBarGivesAltBackAndTakesItAgainWhenReopened()
         Dim f As Form = Open("Altitude Simulator", "AltSimFrm")
         Click(f.ContextMenuStrip.Items("CloseToolStripMenuItem"))
         Assert.False(Main.AltSim)
@@ -136,6 +136,8 @@ Public Class ExtensionsTests
         Assert.Same(f, Open("Altitude Simulator", "AltSimFrm"))
         Assert.True(Main.AltSim)
         Assert.True(f.Visible)
+        f.Close()
+        Assert.False(Main.AltSim)
     End Sub
 
     <Fact>
