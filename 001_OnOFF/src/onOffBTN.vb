@@ -79,8 +79,9 @@ Public Class onOffBTN
 
     ''' <summary>
     ''' The base control is painted first so the stripe is drawn on top of it; in the reverse order
-    ''' the base paint would cover it. Text is reassigned here so it matches Checked on every paint,
-    ''' including changes to CheckTextON or CheckTextOFF made without a toggle.
+    ''' the base paint would cover it. Padding and Text are set before it, so the text it draws fits
+    ''' the state drawn; Text is reassigned so it matches Checked on every paint, including changes
+    ''' to CheckTextON or CheckTextOFF made without a toggle.
     ''' </summary>
     Protected Overrides Sub OnPaint(ByVal pEvent As PaintEventArgs)
         Dim Perimetro As Rectangle
@@ -88,34 +89,34 @@ Public Class onOffBTN
             If Me.Checked Then
                 ' The stripe is 15 pixels wide on the right edge: a width of 60 puts it at x = 45.
                 Perimetro = New Rectangle(Me.Width - 15, 0, 15, Me.Height)
-                MyBase.OnPaint(pEvent)
-                pEvent.Graphics.FillRectangle(New SolidBrush(Me._checkedONColor), Perimetro)
                 ' The 15-pixel padding on the stripe side keeps the text centred in the space left
                 ' beside it.
                 Me.Padding = New Padding(0, 0, 15, 0)
                 Me.Text = _checkedONText
+                MyBase.OnPaint(pEvent)
+                pEvent.Graphics.FillRectangle(New SolidBrush(Me._checkedONColor), Perimetro)
             Else
                 Perimetro = New Rectangle(0, 0, 15, Me.Height)
-                MyBase.OnPaint(pEvent)
-                pEvent.Graphics.FillRectangle(New SolidBrush(Me._checkedOFFColor), Perimetro)
                 Me.Padding = New Padding(15, 0, 0, 0)
                 Me.Text = _checkedOFFText
+                MyBase.OnPaint(pEvent)
+                pEvent.Graphics.FillRectangle(New SolidBrush(Me._checkedOFFColor), Perimetro)
             End If
         Else
             If Me.Checked Then
                 ' The zero width means nothing is drawn, so no stripe appears when Indication is
                 ' False.
                 Perimetro = New Rectangle(0, 0, 0, Me.Height)
-                MyBase.OnPaint(pEvent)
-                pEvent.Graphics.FillRectangle(New SolidBrush(Me._checkedONColor), Perimetro)
                 Me.Padding = New Padding(0, 0, 0, 0)
                 Me.Text = _checkedONText
+                MyBase.OnPaint(pEvent)
+                pEvent.Graphics.FillRectangle(New SolidBrush(Me._checkedONColor), Perimetro)
             Else
                 Perimetro = New Rectangle(0, 0, 0, Me.Height)
-                MyBase.OnPaint(pEvent)
-                pEvent.Graphics.FillRectangle(New SolidBrush(Me._checkedOFFColor), Perimetro)
                 Me.Padding = New Padding(0, 0, 0, 0)
                 Me.Text = _checkedOFFText
+                MyBase.OnPaint(pEvent)
+                pEvent.Graphics.FillRectangle(New SolidBrush(Me._checkedOFFColor), Perimetro)
             End If
         End If
     End Sub
