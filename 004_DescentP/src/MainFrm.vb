@@ -581,7 +581,7 @@ Public Class MainFrm
         ' to 15), so the interval runs from 1000 to 15000 ms.
         If loading = False Then
             Timer1.Stop()
-            Timer1.Interval = Convert.ToInt32(My.Settings.updateRate) * 1000
+            Timer1.Interval = Convert.ToInt32(NumericUpDown1.Value) * 1000
             Timer1.Start()
         End If
     End Sub

@@ -201,6 +201,16 @@ Public Class ExtensionsTests
     End Sub
 
     <Fact>
+    Public Sub DescentUpdateRateTakesTheValueJustChosen()
+        Dim f As Form = Open("Descent", "MainFrm")
+        Dim rate As NumericUpDown = DirectCast(Part(f, "NumericUpDown1"), NumericUpDown)
+        For Each seconds As Integer In {2, 1, 5}
+            rate.Value = seconds
+            Assert.Equal(seconds * 1000, DirectCast(Part(f, "Timer1"), Windows.Forms.Timer).Interval)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub DescentKeypadTypesIntoTheSettingsBoxLastEntered()
         Dim f As Form = Open("Descent", "MainFrm")
         Click(Part(f, "settingsBtn"))
