@@ -473,7 +473,8 @@ Public Class Tasks2
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
-        ' The label reads taskUnits, which ComboBox1 is bound to.
+        ' Under Mono a list choice raises no TextChanged, so the binding doesn't store it.
+        My.Settings.taskUnits = ComboBox1.Text
         radnote2.Text = "Radius in " & My.Settings.taskUnits
     End Sub
 

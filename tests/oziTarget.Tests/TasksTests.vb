@@ -1,0 +1,57 @@
+Imports System.IO
+Imports oziTarget
+Imports oziTarget.OziDotNet
+
+''' <summary>
+''' The Task Rings window (Tasks2) through its own controls, with the host stand-in drawing its
+''' rings. Settings and tasks are put back afterwards.
+''' </summary>
+Public Class TasksTests
+    Implements IDisposable
+
+    Private ReadOnly s As Global.oziTarget.My.MySettings = Global.oziTarget.My.MySettings.Default
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "TasksTests") & "/"
+    Private ReadOnly was As Object() = {Main.appData, s.taskUnits, s.t1R1}
+    Private t As Tasks2
+
+    Public Sub New()
+        Maths.changeTracks()
+        Directory.CreateDirectory(dir)
+        Main.appData = dir
+        Main.OEfound = True
+        Tasks2.tasks.Clear()
+        oziStandInInput("wpt Goal 51.5 -0.12")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        t?.Close()
+        Main.OEfound = False
+        Main.appData = was(0) : s.taskUnits = was(1) : s.t1R1 = was(2)
+        Waypoints.RemoveAll(Function(w) w.Name = "Goal")
+        Tracks.Remove(Main.T08)
+        Tasks2.tasks.Clear()
+        Directory.Delete(dir, True)
+    End Sub
+
+    Private Sub Open()
+        Global.oziTarget.My.MyProject.Forms.Tasks2 = Nothing
+        t = Global.oziTarget.My.MyProject.Forms.Tasks2
+        t.Show()
+    End Sub
+
+    Private Sub Click(target As Object)
+        UI.Raise(target, "OnClick", EventArgs.Empty)
+    End Sub
+
+    <Fact>
+    Public Sub TheChosenUnitLabelsAndDrawsTheRings()
+        s.taskUnits = "Km"
+        s.t1R1 = "800"
+        Tasks2.tasks.Rows.Add("1", "Goal", 51.5, -0.12, "")
+        Open()
+        t.ComboBox1.SelectedItem = "M"
+        Assert.Equal({"M", "Radius in M"}, {s.taskUnits, t.radnote2.Text})
+        Click(t.ringBTN)
+        Assert.InRange(Tracks(Main.T08).Points.Max(Function(p) Maths.distHalversine(51.5, -0.12, p.Lat, p.Lon)), 790, 810)
+    End Sub
+End Class
