@@ -76,7 +76,7 @@ Public Class Tasks2
     Private Sub RowDeleteBTN_Click(sender As Object, e As EventArgs) Handles RowDeleteBTN.Click
         If taskDGV.SelectedRows.Count > 0 Then
             Dim aRow = taskDGV.SelectedRows(0)
-            If Not aRow.IsNewRow Then taskDGV.Rows.RemoveAt(aRow.Index)
+            If Not aRow.IsNewRow Then CType(aRow.DataBoundItem, DataRowView).Row.Delete()
         End If
         ' AcceptChanges removes the deleted row from tasks.Rows. The row index used when adding a
         ' waypoint therefore stays the last live row.
@@ -85,10 +85,10 @@ Public Class Tasks2
     End Sub
 
     Private Sub DeleteAllBTN_Click(sender As Object, e As EventArgs) Handles DeleteAllBTN.Click
-        ' The bound is read once, and each RemoveAt(0) shifts the rest up. Only rows of the
-        ' current task are removed, because the grid shows the filtered view.
+        ' The bound is read once, and each delete of row 0 shifts the rest up. Only rows of the
+        ' current task are deleted, because the grid shows the filtered view.
         For a As Integer = 1 To taskDGV.Rows.Count
-            taskDGV.Rows.RemoveAt(0)
+            CType(taskDGV.Rows(0).DataBoundItem, DataRowView).Row.Delete()
         Next a
         ' Only this task's map track is cleared.
         If Main.OEfound Then OziDotNet.oziClearTrack(trackNumber)

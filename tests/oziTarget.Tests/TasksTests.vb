@@ -54,4 +54,22 @@ Public Class TasksTests
         Click(t.ringBTN)
         Assert.InRange(Tracks(Main.T08).Points.Max(Function(p) Maths.distHalversine(51.5, -0.12, p.Lat, p.Lon)), 790, 810)
     End Sub
+
+    <Fact>
+    Public Sub DeleteRowAndDeleteAllRemoveOnlyTheCurrentTasksWaypoints()
+        Tasks2.tasks.Rows.Add("1", "A", 51.5, -0.12, "")
+        Tasks2.tasks.Rows.Add("1", "B", 51.6, -0.12, "")
+        Tasks2.tasks.Rows.Add("1", "C", 51.7, -0.12, "")
+        Tasks2.tasks.Rows.Add("2", "D", 51.8, -0.12, "")
+        Open()
+        t.taskDGV.Rows(1).Selected = True
+        Click(t.RowDeleteBTN)
+        Assert.Equal({"A", "C", "D"}, Tasks2.tasks.Rows.Cast(Of DataRow).Select(Function(r) r("Wpt")))
+        Assert.Equal(2, t.taskDGV.Rows.Count)
+        Assert.DoesNotContain(">B<", File.ReadAllText(dir & "tasks.xml"))
+        Click(t.DeleteAllBTN)
+        Assert.Equal({"D"}, Tasks2.tasks.Rows.Cast(Of DataRow).Select(Function(r) r("Wpt")))
+        Assert.Equal(0, t.taskDGV.Rows.Count)
+        Assert.DoesNotContain(">A<", File.ReadAllText(dir & "tasks.xml"))
+    End Sub
 End Class
