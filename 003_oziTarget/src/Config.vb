@@ -104,6 +104,7 @@ Partial Public Class Config
         ' Only a value strictly between -30 and 30 is stored; at 30, -30 or beyond, magVar keeps
         ' its old value. Main._MagVar is read after the message box is closed.
         If Main._MagVar > -30 And Main._MagVar < 30 Then My.Settings.magVar = Main._MagVar
+        NumericUpDown1.Value = My.Settings.magVar
     End Sub
 
 
@@ -127,13 +128,25 @@ Partial Public Class Config
             System.Windows.Forms.DialogResult.Yes Then
             ' Reset restores defaults in memory and Save below writes them to disk.
             My.Settings.Reset()
-            Me.Refresh()
+            readBindings(Me)
             My.Settings.Save()
             ' Main.appData is joined to the file name with no separator, so it must end with one.
             If File.Exists(Main.appData & "OpenTools.txt") Then File.Delete(Main.appData & "OpenTools.txt")
         End If
     End Sub
 
+    ''' <summary>
+    ''' Under Mono a bound control doesn't follow a change made in code to its setting, so each
+    ''' control inside parent reads its setting again.
+    ''' </summary>
+    Private Sub readBindings(parent As Control)
+        For Each ctrl As Control In parent.Controls
+            For Each b As Binding In ctrl.DataBindings
+                b.ReadValue()
+            Next
+            readBindings(ctrl)
+        Next
+    End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Dim sfd As New SaveFileDialog

@@ -126,14 +126,21 @@ Public Class ConfigTests
     <Fact>
     Public Sub ResetAsksFirstThenRestoresDefaultsAndForgetsTheOpenTools()
         s.AltitudeUnits = "Meters"
+        s.heldColour = Color.Red
+        s.magVar = 7.5D
         File.WriteAllText(Main.appData & "OpenTools.txt", "guide")
         c.Show()
+        c.TabControl1.SelectedTab = c.Lines
         Answer(DialogResult.No)
         Click(c.Button2)
         Assert.Equal("Meters", s.AltitudeUnits)
         Answer(DialogResult.Yes)
         Click(c.Button2)
         Assert.Equal("Feet", s.AltitudeUnits)
+        ' the open window shows the defaults too
+        Assert.Equal("Feet", c.altitudeUnits.Text)
+        Assert.Equal(s.heldColour, c.heldColour.BackColor)
+        Assert.Equal(s.magVar, c.NumericUpDown1.Value)
         Assert.False(File.Exists(Main.appData & "OpenTools.txt"))
     End Sub
 
@@ -186,12 +193,14 @@ Public Class ConfigTests
 
     <Fact>
     Public Sub MagneticVariationIsTakenFromTheHostOnlyStrictlyInsideThirtyDegrees()
+        s.magVar = 1
         c.Show()
         For Each v In {5.0, 30.0, -30.0, 45.0}
             Main._MagVar = v
             Answer(DialogResult.OK)
             Click(c.Button1)
             Assert.Equal(5D, s.magVar)
+            Assert.Equal(5D, c.NumericUpDown1.Value)
         Next
     End Sub
 End Class
