@@ -192,6 +192,9 @@ Partial Public Class Winds
             If .MagVariation <> "" Then winds_MV.Text = .MagVariation
             .Elevation = winds_elev.Text
             .MagVariation = winds_MV.Text
+            ' The boxes' bindings push these settings into them when the panel first shows.
+            My.Settings.WindsElev = .Elevation
+            My.Settings.WindsMV = .MagVariation
         End With
         SaveUnits()
     End Sub

@@ -220,6 +220,17 @@ Public Class WindsTests
     End Sub
 
     <Fact>
+    Public Sub AFilesElevationAndVariationStayWhenTheSettingsPanelFirstOpens()
+        Open()
+        LoadFile("e.xml", "<Windreading>|<wR><Alt>300</Alt><Spd>10</Spd><Dir>90</Dir></wR>|<wRs><AltUnits>Feet</AltUnits><AglAmsl>AGL</AglAmsl><Elevation>250</Elevation><MagVariation>3</MagVariation></wRs>|</Windreading>")
+        Click(w.settingsBtn)
+        Assert.Equal({"250", "3"}, {Main.wrs(0).Elevation, Main.wrs(0).MagVariation})
+        w.UnitsConv.Checked = True
+        Click(w.ConvertAgl)
+        Assert.Equal("550/90/10", Readings())
+    End Sub
+
+    <Fact>
     Public Sub WindLinesAreDrawnForTheSelectedReadingsAtAPickedPointOrWaypoint()
         Open()
         LoadFile("a.csv", WindWatch)
