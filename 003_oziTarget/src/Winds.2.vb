@@ -678,6 +678,7 @@ Partial Public Class Winds
             wp2_btn.BackColor = Color.LightSteelBlue
             wp3_btn.BackColor = Color.LightSteelBlue
         End If
+        WindP_Vspd.Value = My.Settings.WindP_Vspd
 
     End Sub
 
@@ -768,6 +769,7 @@ Partial Public Class Winds
     End Sub
     Private Sub Button1_Click_4(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         My.Settings.WindsMV = CStr(My.Settings.magVar)
+        winds_MV.Text = My.Settings.WindsMV
     End Sub
 
     Private Sub WindP_Redraw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindP_Redraw.Click

@@ -156,6 +156,8 @@ Partial Public Class Winds
             If b.Text = CStr(cWR) Then b.BackColor = Color.SteelBlue
         Next
         WindPathTbl.Enabled = True
+        WindP_DrawCB.SelectedIndex = My.Settings.WindP_selection
+        My.Settings.WP_DrawSel = WindP_DrawCB.Text
         ImportUpdate()
         loadingDone = True
     End Sub

@@ -231,6 +231,18 @@ Public Class WindsTests
     End Sub
 
     <Fact>
+    Public Sub TheSettingsPanelShowsTheDrawStyleAndFollowsItsButtons()
+        S.WindP_selection = 1 : S.WP_DrawSel = "1 Colour" : S.magVar = -1
+        Open()
+        Click(w.settingsBtn)
+        Assert.Equal("10 Colour", w.WindP_DrawCB.Text)
+        Click(w.Button1)
+        Assert.Equal({"-1", "-1"}, {w.winds_MV.Text, Main.wrs(0).MagVariation})
+        Click(w.wp3_btn)
+        Assert.Equal(600D, w.WindP_Vspd.Value)
+    End Sub
+
+    <Fact>
     Public Sub WindLinesAreDrawnForTheSelectedReadingsAtAPickedPointOrWaypoint()
         Open()
         LoadFile("a.csv", WindWatch)
