@@ -159,7 +159,15 @@ Partial Public Class Winds
         WindP_DrawCB.SelectedIndex = My.Settings.WindP_selection
         My.Settings.WP_DrawSel = WindP_DrawCB.Text
         ImportUpdate()
+        AddHandler My.Settings.PropertyChanged, AddressOf Settings_PropertyChanged
         loadingDone = True
+    End Sub
+
+    ' Under Mono a bound label doesn't follow a change to its setting, so the three read theirs again.
+    Private Sub Settings_PropertyChanged(sender As Object, e As System.ComponentModel.PropertyChangedEventArgs)
+        For Each l As Label In {Winds_id_Lbl, WindsD_Elev, WindsD_Mv}
+            l.DataBindings(0).ReadValue()
+        Next
     End Sub
 
     Private Sub Winds_Closing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -171,6 +179,7 @@ Partial Public Class Winds
             oziMapSingleClickOFF()
         End If
         My.Settings.Save()
+        RemoveHandler My.Settings.PropertyChanged, AddressOf Settings_PropertyChanged
         Main.hsh.Remove(Me.Name)
     End Sub
 

@@ -204,8 +204,11 @@ Module WindsImport
     End Sub
 
 
-    Private Sub ProcessFile_C()
-
+    Private Sub ProcessFile_C() 'windsond winds
+        findUnits()
+        Main.wrs.Clear()
+        Main.wr.Clear()
+        ProcessFile_C2()
     End Sub
 
     Private Sub ProcessFile_C2()

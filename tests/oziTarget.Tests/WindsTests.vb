@@ -110,6 +110,7 @@ Public Class WindsTests
     <Theory>
     <InlineData("a.csv", WindWatch, "Feet", "Kts", "500/270/5 1000/280/8 2000/300/12")>
     <InlineData("b.txt", "Version 1.0 Alt [m] Spd [m/s]|LAUNCH01,Launch elev.  350ft|         100       270    3|         400       280    5", "Meters", "M/S", "100/270/3 400/280/5")>
+    <InlineData("c.csv", "Windsond measurement|Alt [m],Dir,Spd [m/s]|300,200,5|900,240,8", "Meters", "M/S", "300/200/5 900/240/8")>
     <InlineData("f.xml", "<Windreading>|<wR><Alt>500</Alt><Spd>10</Spd><Dir>90</Dir></wR>|<wR><Alt>1500</Alt><Spd>20</Spd><Dir>120</Dir></wR>|<wRs><Id>F1</Id><AltUnits>Meters</AltUnits><SpdUnits>Km/h</SpdUnits></wRs>|</Windreading>", "Meters", "Km/h", "500/90/10 1500/120/20")>
     <InlineData("g.xml", "<TeamWinds>|<wR><Alt>300</Alt><Spd>4</Spd><Dir>10</Dir></wR>|<wR><Alt>600</Alt><Spd>6</Spd><Dir>20</Dir></wR>|</TeamWinds>", "Feet", "Km/h", "300/10/4 600/20/6")>
     Public Sub ImportsEachRecognisedFormatWithItsUnits(name As String, text As String, altUnits As String, spdUnits As String, expected As String)
@@ -214,7 +215,10 @@ Public Class WindsTests
         w.winds_iD.Text = "Morning pibal"
         Assert.Equal("Morning pibal", Main.wrs(0).Id)
         Assert.Equal("Morning pibal", S.WRid)
+        Assert.Equal("Morning pibal", w.Winds_id_Lbl.Text)
+        Click(w.settingsBtn)
         w.winds_elev.Text = "250"
+        Assert.Equal("250", w.WindsD_Elev.Text)
         w.winds_elev.Text = "25x"
         Assert.Equal("250", Main.wrs(0).Elevation)
     End Sub
@@ -237,7 +241,7 @@ Public Class WindsTests
         Click(w.settingsBtn)
         Assert.Equal("10 Colour", w.WindP_DrawCB.Text)
         Click(w.Button1)
-        Assert.Equal({"-1", "-1"}, {w.winds_MV.Text, Main.wrs(0).MagVariation})
+        Assert.Equal({"-1", "-1", "-1"}, {w.winds_MV.Text, Main.wrs(0).MagVariation, w.WindsD_Mv.Text})
         Click(w.wp3_btn)
         Assert.Equal(600D, w.WindP_Vspd.Value)
     End Sub
