@@ -25,7 +25,7 @@ Public NotInheritable Class About
         Link1.Links.Clear()
         ' The link region runs from character 0 for 100 characters, so the whole text is clickable
         ' while it stays shorter. LinkData, not the displayed text, is what gets opened.
-        Link1.Links.Add(0, 100).LinkData = "mailto://sales@product.example"
+        Link1.Links.Add(0, 100).LinkData = "mailto:sales@product.example"
         Link2.Links.Clear()
         Link2.Links.Add(0, 100).LinkData = "Http://www.product.example"
         Link3.Links.Clear()

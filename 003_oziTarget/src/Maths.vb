@@ -484,7 +484,7 @@ Public Module Maths
         Dim iterLimit As Integer = 10
 
         Do While Math.Abs(lambda - lambdaP) > 1.0E-12 AndAlso _
-                -(-iterLimit) > 0
+                Threading.Interlocked.Decrement(iterLimit) > 0
 
             sinLambda = Math.Sin(lambda)
             cosLambda = Math.Cos(lambda)
@@ -503,8 +503,8 @@ Public Module Maths
 
             cos2SigmaM = cosSigma - 2 * sinU1 * sinU2 / cosSqAlpha
 
-            If -(IsNumeric(cos2SigmaM)) * cos2SigmaM = 0 Then
-                cosSqAlpha = 0 ' line is N/S or on the equator
+            If Double.IsNaN(cos2SigmaM) Then
+                cos2SigmaM = 0 ' line is N/S or on the equator
             End If
 
             Dim C As Double = f / 16 * cosSqAlpha * (4 + f * (4 - 3 * cosSqAlpha))
@@ -571,7 +571,7 @@ Public Module Maths
         Dim iterLimit As Integer = 100
 
 
-        While Math.Abs(lambda - lambdaP) > 1.0E-12 AndAlso -(-iterLimit) > 0
+        While Math.Abs(lambda - lambdaP) > 1.0E-12 AndAlso Threading.Interlocked.Decrement(iterLimit) > 0
             sinLambda = Math.Sin(lambda)
             cosLambda = Math.Cos(lambda)
             sinSigma = Math.Sqrt((cosU2 * sinLambda) * (cosU2 * sinLambda) + (cosU1 * sinU2 - sinU1 * cosU2 * cosLambda) * (cosU1 * sinU2 - sinU1 * cosU2 * cosLambda))
@@ -583,8 +583,8 @@ Public Module Maths
             Dim sinAlpha As Double = cosU1 * cosU2 * sinLambda / sinSigma
             cosSqAlpha = 1 - sinAlpha * sinAlpha
             cos2SigmaM = cosSigma - 2 * sinU1 * sinU2 / cosSqAlpha
-            If -(IsNumeric(cos2SigmaM)) * cos2SigmaM = 0 Then
-                cosSqAlpha = 0
+            If Double.IsNaN(cos2SigmaM) Then
+                cos2SigmaM = 0
                 ' line is N/S or on the equator
             End If
             Dim C As Double = f / 16 * cosSqAlpha * (4 + f * (4 - 3 * cosSqAlpha))
@@ -1239,7 +1239,7 @@ Public Module Maths
 
     Public Function snapTo(ByVal input As Double, ByVal gap As Double, ByVal start As Double) As Double
         If gap = 0 Then
-            input = input
+            Return input
         End If
 
         input -= start
@@ -2881,7 +2881,7 @@ Public Module Maths
         Dim g As Integer
         Dim b As Integer
 
-        speed = (Math.Ceiling(speed) - (speed Mod 5))
+        speed = (Math.Ceiling(speed) - (Math.Ceiling(speed) Mod 5))
 
         Select Case speed
             Case 0
@@ -2951,7 +2951,7 @@ Public Module Maths
         Dim g As Integer
         Dim b As Integer
 
-        ll = Math.Round(((level - mn)/mx)*total, 0)
+        ll = Math.Round(((level - mn)/bigN)*total, 0)
         If ll > 964 Then
             ll = 964
         End If

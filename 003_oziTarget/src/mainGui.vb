@@ -286,14 +286,14 @@ Partial Public Class Main
             If Me.Location.Y < 1 Then
                 Me.Location = New Point(Me.Location.X, 1)
             End If
-            ' Example: with winW 1920 and Width 400, any X above 1520 becomes 1521. A window wider
+            ' Example: with winW 1920 and Width 400, any X above 1520 becomes 1520. A window wider
             ' than the working area ends with a negative X, because this check runs after the
             ' left-edge check.
             If Me.Location.X > (winW - Me.Width) Then
-                Me.Location = New Point(winW - Me.Width + 1, Me.Location.Y)
+                Me.Location = New Point(winW - Me.Width, Me.Location.Y)
             End If
             If Me.Location.Y > (winH - Me.Height) Then
-                Me.Location = New Point(Me.Location.X, winH - Me.Height + 1)
+                Me.Location = New Point(Me.Location.X, winH - Me.Height)
             End If
         End If
     End Sub

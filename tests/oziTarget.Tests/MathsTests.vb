@@ -23,6 +23,19 @@ Public Class MathsTests
     End Sub
 
     <Fact>
+    Public Sub NearlyAntipodalPointsEndTheIterationAsNotConverging()
+        Dim dist = Threading.Tasks.Task.Run(Function() distVincenty(0, 0, 0.5, 179.7))
+        Assert.True(dist.Wait(10000))
+        Assert.Equal(1, dist.Result)
+    End Sub
+
+    <Fact>
+    Public Sub ASpeedBetweenWholeNumbersTakesItsBandsColour()
+        Dim c As Color
+        Assert.Equal(colourSpeed(5, c), colourSpeed(7.3, c))
+    End Sub
+
+    <Fact>
     Public Sub AnotherDatumIsRefusedAndShowsNoGridReference()
         Main.mapdatum = "European 1950"
         LL2Grid(1, 51.5, 0.0)
