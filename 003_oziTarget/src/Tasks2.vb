@@ -642,9 +642,8 @@ Public Class Tasks2
             currentLon = CDbl(row.Cells("dlon").Value?.ToString)
             dv = wptList.DefaultView
             dv.RowFilter = "Name = '" & Replace(wptName, "'", "''") & "'"
-            ' If a task waypoint is not found in the file, the whole pass ends with no filter
-            ' reset and no redraw.
-            If dv.Count = 0 Then Exit Sub
+            ' A task waypoint not found in the file is skipped; the others are still checked.
+            If dv.Count = 0 Then Continue For
             fileLat = CDbl(dv(0).Item("Lat").ToString)
             filelon = CDbl(dv(0).Item("Lon").ToString)
             'if the waypoints do not match.
@@ -653,9 +652,9 @@ Public Class Tasks2
                 lon = filelon
                 Dim dv2 As New DataView
                 dv2 = tasks.DefaultView  'update the array with new data
-                ' This filters all tasks by waypoint name and updates the first match. The task
-                ' grid has a view of its own, which filterTasks below makes anew.
-                dv2.RowFilter = "Wpt = '" & Replace(wptName, "'", "''") & "'"
+                ' This filters the shown task by waypoint name and updates the first match. The
+                ' task grid has a view of its own, which filterTasks below makes anew.
+                dv2.RowFilter = "TaskNo = '" & taskNumber & "' AND Wpt = '" & Replace(wptName, "'", "''") & "'"
                 dv2(0).Item("Lat") = fileLat
                 dv2(0).Item("Lon") = filelon
                 dv2(0).Item("utm") = Update8Fig(fileLat, filelon)

@@ -27,7 +27,7 @@ Public Class TasksTests
         t?.Close()
         Main.OEfound = False
         Main.appData = was(0) : s.taskUnits = was(1) : s.t1R1 = was(2)
-        Waypoints.RemoveAll(Function(w) w.Name = "Goal")
+        Waypoints.RemoveAll(Function(w) w.Name = "Goal" Or w.Name = "Far")
         Tracks.Remove(Main.T08)
         Tasks2.tasks.Clear()
         Directory.Delete(dir, True)
@@ -71,5 +71,18 @@ Public Class TasksTests
         Assert.Equal({"D"}, Tasks2.tasks.Rows.Cast(Of DataRow).Select(Function(r) r("Wpt")))
         Assert.Equal(0, t.taskDGV.Rows.Count)
         Assert.DoesNotContain(">A<", File.ReadAllText(dir & "tasks.xml"))
+    End Sub
+
+    <Fact>
+    Public Sub FollowMovesTheShownTasksWaypointsNotAnotherTasks()
+        Tasks2.tasks.Rows.Add("1", "Goal", 51.5, -0.12, "")
+        Tasks2.tasks.Rows.Add("2", "Goal", 51.5, -0.12, "")
+        Tasks2.tasks.Rows.Add("2", "Far", 51.6, -0.12, "")
+        Open()
+        Click(t.TB2)
+        oziStandInInput("wpt Goal 51.51 -0.12" & vbLf & "wpt Far 51.61 -0.12")
+        Main.timer1Count = 0
+        UI.Raise(t.followTimer, "OnTick", EventArgs.Empty)
+        Assert.Equal({51.5, 51.51, 51.61}, Tasks2.tasks.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("Lat"))))
     End Sub
 End Class
