@@ -19,7 +19,8 @@ Public Class form1
     End Structure
 
     ''' <summary>
-    ''' The tick handler shows this field; the locals named st in Load and GetTime shadow it.
+    ''' The tick handler fills and shows this field; the locals named st in Load and GetTime
+    ''' shadow it.
     ''' </summary>
     Private st As SYSTEMTIME
 
@@ -50,6 +51,7 @@ Public Class form1
 
     Private Sub AlarmsTimer_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         ' Values are UTC with no zero padding, so 9:05:03 shows as "9:5:3".
+        GetSystemTime(st)
         systime.Text = st.wHour.ToString + ":" & st.wMinute.ToString + ":" & st.wSecond.ToString
 
     End Sub
@@ -58,9 +60,9 @@ Public Class form1
         Dim stSystem As SYSTEMTIME
         stSystem = New SYSTEMTIME()
         GetSystemTime(stSystem)
-        ' adjSec spans -30 to 30. A negative sum makes CUShort throw OverflowException. A sum
-        ' above 59 is kept as is, e.g. 50 + 30 = 80.
-        stSystem.wSecond = CUShort(stSystem.wSecond + adjSec.Value)
+        ' adjSec spans -30 to 30. The sum wraps into 0 to 59, e.g. 50 + 30 gives 20 and 10 - 30
+        ' gives 40.
+        stSystem.wSecond = CUShort((stSystem.wSecond + adjSec.Value + 60) Mod 60)
 
     End Sub
 End Class

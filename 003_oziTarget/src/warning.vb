@@ -35,7 +35,7 @@ Public Class warning
         If Main.altAlarmLevel = 2 AndAlso (count Mod 10 = 0) Then
             Opacity = 0.4
             If My.Settings.AltWtype <> "Visual only" Then sound2()
-        Else
+        ElseIf Main.altAlarmLevel = 2 Then
             Opacity = 0.8
         End If
         Label1.Text = "Alt: " & Maths.displayAltitude(Main._Altitude)

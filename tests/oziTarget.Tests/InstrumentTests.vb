@@ -118,6 +118,15 @@ Public Class InstrumentTests
         Return Application.OpenForms.OfType(Of warning)().Any()
     End Function
 
+    Private Function WarningOpacities() As Double()
+        Dim w As warning = Application.OpenForms.OfType(Of warning)().Single(), seen As New HashSet(Of Double)
+        For i = 1 To 30
+            UI.Raise(w.Timer1, "OnTick", EventArgs.Empty)
+            seen.Add(w.Opacity)
+        Next
+        Return seen.OrderBy(Function(o) o).ToArray()
+    End Function
+
     <Fact>
     Public Sub AlarmOpensPastAltW1AndClosesBelow()
         s.AltWtype = "Visual only"
@@ -125,9 +134,11 @@ Public Class InstrumentTests
         Tick()
         Assert.Equal(1, Main.altAlarmLevel)
         Assert.True(WarningOpen())
+        Assert.Equal({0.4, 0.6}, WarningOpacities())   ' level 1 dims every 30th tick
         Fix(2900, 45)          ' 9514 ft, past AltW2 9500
         Tick()
         Assert.Equal(2, Main.altAlarmLevel)
+        Assert.Equal({0.4, 0.8}, WarningOpacities())
         ' f1 flashes red and its own colour in turn; its colour setting stays as it was.
         Dim own As Color = s.T_ALT_c, seen As New HashSet(Of Color)
         For i = 1 To 10
