@@ -60,7 +60,8 @@ Partial Public Class AltSimFrm
         ' Resetting startDT each tick makes each tick add only its own elapsed time, so the rate
         ' holds at any interval: 600 ft/min over 100 ms adds 1 ft.
         startDT = nowDT
-        dblDiff = ROC.Value * decTime
+        ' HighLow unchecked reads "Simulated Descent", so the rate then takes height away.
+        dblDiff = If(HighLow.Checked, ROC.Value, -ROC.Value) * decTime
         dblAlt = simAlt
 
         dblAlt = dblAlt + dblDiff

@@ -128,6 +128,15 @@ Public Class ExtensionsTests
     End Sub
 
     <Fact>
+    Public Sub SimulatedDescentTakesHeightAwayAtTheSetRate()
+        Dim f As Form = Open("Altitude Simulator", "AltSimFrm")
+        DirectCast(Part(f, "HighLow"), CheckBox).Checked = False
+        DirectCast(Part(f, "ROC"), NumericUpDown).Value = 600
+        Dim seconds As Double = Simulate(f, 1500)
+        Assert.InRange(CDbl(DirectCast(Part(f, "Label2"), Label).Text), 1000 - 10 * seconds - 1, 1000 - 10 * (seconds - 0.5))
+    End Sub
+
+    <Fact>
     Public Sub SimulatorClosedFromItsMenuOrTitleBarGivesAltBackAndTakesItAgainWhenReopened()
         Dim f As Form = Open("Altitude Simulator", "AltSimFrm")
         Click(f.ContextMenuStrip.Items("CloseToolStripMenuItem"))
