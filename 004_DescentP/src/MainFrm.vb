@@ -421,7 +421,7 @@ Public Class MainFrm
         ' 0-360 degree inputs ONLY
         ' dt - distance travelled
         Dim x As Double
-        Select Case d
+        Select Case True
             Case d <= 90
                 x = Sin(degtorad(d)) * dt
             Case (d > 90 And d <= 180)
@@ -437,7 +437,7 @@ Public Class MainFrm
         ' 0-360 degree inputs ONLY
         ' dt - distance travelled
         Dim y As Double
-        Select Case d
+        Select Case True
             Case d <= 90
                 y = Cos(degtorad(d)) * dt
             Case (d > 90 And d <= 180)

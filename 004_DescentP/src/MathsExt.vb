@@ -29,14 +29,14 @@ Module MathsExt
     Public Sub writePlot(lat As Double, lon As Double, brk As Integer, alt As Double)
 
         ' Converting to Decimal keeps the text out of exponent form, and InvariantCulture forces a
-        ' "." decimal point, since "," separates the fields.
+        ' "." decimal point in each number, the altitude too, since "," separates the fields.
         Dim sLat As Decimal = lat
         Dim sLon As Decimal = lon
 
         Dim plat = sLat.ToString(CultureInfo.InvariantCulture)
         Dim plon = sLon.ToString(CultureInfo.InvariantCulture)
 
-        plotStr = plotStr & plat & "," & plon & "," & brk & "," & alt & Environment.NewLine
+        plotStr = plotStr & plat & "," & plon & "," & brk & "," & alt.ToString(CultureInfo.InvariantCulture) & Environment.NewLine
 
     End Sub
 

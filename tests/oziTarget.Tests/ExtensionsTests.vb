@@ -189,6 +189,22 @@ Public Class ExtensionsTests
         Next
     End Sub
 
+    ' A layer at 2500.5 ft keeps its fraction in the track file under a culture writing "2500,5".
+    <Fact>
+    Public Sub DescentWritesAFractionalAltitudeWithADotUnderACommaCulture()
+        Main.flightwindsData.Rows.Add(0, False, 2500.5, 36, 90)
+        Dim culture As Globalization.CultureInfo = Thread.CurrentThread.CurrentCulture
+        Try
+            Dim f As Form = Open("Descent", "MainFrm")
+            Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            DirectCast(Part(f, "OnOffBTN1"), CheckBox).Checked = True
+            UI.Raise(Part(f, "Timer1"), "OnTick", EventArgs.Empty)
+        Finally
+            Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Contains(2500.5, Tracks(Main.T40).Points.Select(Function(p) p.Alt))
+    End Sub
+
     <Fact>
     Public Sub DescentWithoutTheSubscriptionOffersNothingToRun()
         Main.ext2 = False
