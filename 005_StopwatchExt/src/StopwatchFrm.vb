@@ -102,7 +102,10 @@ Public Class StopwatchFrm
         Else
             SW.Stop()
             StopWatch.Stop()
-            swLast = StopWatch.Elapsed
+            ' The run's time moves into swLast, which the display adds to the clock's, so it
+            ' counts once.
+            swLast += StopWatch.Elapsed
+            StopWatch.Reset()
         End If
 
     End Sub
@@ -119,7 +122,7 @@ Public Class StopwatchFrm
         Else
             StopWatch.Reset()
             countDisplay.Text = "00:00:00"
-            SWStart = New TimeSpan()
+            swLast = New TimeSpan()
             SW.Stop()
 
         End If
@@ -237,15 +240,17 @@ Public Class StopwatchFrm
     End Sub
 
     Private Sub s_MouseEnter(sender As Object, e As EventArgs) Handles h.Enter, m.Enter, s.Enter
+        ' Clears the other boxes first, so the slider edits only the box entered.
+        TrackBar1_Leave(sender, e)
         sender.Backcolor = Color.LightBlue
         If sender Is h Then
             ' Maximum is set before Value so hours up to 12 and minutes or seconds up to 59 fit
-            ' the slider.
+            ' the slider; a larger value leaves the slider where it is.
             Me.TrackBar1.Maximum = 12
         Else
             Me.TrackBar1.Maximum = 59
         End If
-        Me.TrackBar1.Value = sender.text
+        If CInt(sender.text) <= Me.TrackBar1.Maximum Then Me.TrackBar1.Value = sender.text
     End Sub
 
     Private Sub TrackBar1_ValueChanged(sender As Object, e As EventArgs) Handles TrackBar1.ValueChanged
@@ -285,7 +290,7 @@ Public Class StopwatchFrm
     End Sub
 
     Private Sub SW_Tick(sender As Object, e As EventArgs) Handles SW.Tick
-        Dim swResult As TimeSpan = StopWatch.Elapsed
+        Dim swResult As TimeSpan = StopWatch.Elapsed + swLast
         If CB1.Checked = False Then
             countDisplay.Text = String.Format("{0:00}:{1:00}:{2:00}", Math.Floor(swResult.TotalHours), swResult.Minutes, swResult.Seconds)
         End If
@@ -351,7 +356,7 @@ Public Class StopwatchFrm
             Application.RemoveMessageFilter(DirectCast(Me, IMessageFilter))
 
             ' Read back into swLast at the next load.
-            My.Settings.lastSW = StopWatch.Elapsed
+            My.Settings.lastSW = StopWatch.Elapsed + swLast
             My.Settings.lastCD = CountDown.Elapsed
             My.Settings.Save()
         End If

@@ -291,6 +291,56 @@ Public Class ExtensionsTests
         Assert.True(f.Visible)
     End Sub
 
+    ' 1.3 s kept from the last session: a start counts on from it, the hidden Stop button adds the
+    ' run to it once, and a reset clears it.
+    <Fact>
+    Public Sub StopwatchCountsOnFromTheLastSessionUntilReset()
+        Dim f As Form = Open("Stopwatch", "StopwatchFrm")
+        DirectCast(Part(f, "CB1"), CheckBox).Checked = False
+        Click(Part(f, "ResetBtn"))
+        Click(Part(f, "StartBtn"))
+        Wait(1300)
+        Click(Part(f, "StartBtn"))
+        f.Close()
+        f = Open("Stopwatch", "StopwatchFrm")
+        Dim mode As CheckBox = DirectCast(Part(f, "CB1"), CheckBox)
+        Dim display As Label = DirectCast(Part(f, "countDisplay"), Label)
+        Assert.Equal("00:00:01", display.Text)
+        Click(Part(f, "StartBtn"))
+        Wait(2300)
+        Assert.Equal("00:00:03", display.Text)
+        Click(Part(f, "StopBtn"))
+        For Each toggle As Boolean In {True, False}
+            mode.Checked = toggle
+        Next
+        Assert.Equal("00:00:03", display.Text)
+        Click(Part(f, "ResetBtn"))
+        For Each toggle As Boolean In {True, False}
+            mode.Checked = toggle
+        Next
+        Assert.Equal("00:00:00", display.Text)
+    End Sub
+
+    ' Entering hours, then minutes, leaves the slider to the minutes; hours above the slider's 12
+    ' are kept when the box is entered again.
+    <Fact>
+    Public Sub CountdownSliderEditsOnlyTheBoxLastEntered()
+        Dim f As Form = Open("Stopwatch", "StopwatchFrm")
+        DirectCast(Part(f, "CB1"), CheckBox).Checked = True
+        Dim hours As TextBox = DirectCast(Part(f, "h"), TextBox)
+        Dim minutes As TextBox = DirectCast(Part(f, "m"), TextBox)
+        hours.Text = "01"
+        minutes.Text = "30"
+        UI.Raise(hours, "OnEnter", EventArgs.Empty)
+        UI.Raise(minutes, "OnEnter", EventArgs.Empty)
+        DirectCast(Part(f, "TrackBar1"), TrackBar).Value = 45
+        Assert.Equal("01", hours.Text)
+        Assert.Equal("45", minutes.Text)
+        hours.Text = "15"
+        UI.Raise(hours, "OnEnter", EventArgs.Empty)
+        Assert.Equal("15", hours.Text)
+    End Sub
+
     <Fact>
     Public Sub StopwatchSettingsItemKeepsTheControlsShownWithoutTheMouse()
         Dim f As Form = Open("Stopwatch", "StopwatchFrm")
