@@ -94,13 +94,17 @@ Public Class onOffBTN
                 Me.Padding = New Padding(0, 0, 15, 0)
                 Me.Text = _checkedONText
                 MyBase.OnPaint(pEvent)
-                pEvent.Graphics.FillRectangle(New SolidBrush(Me._checkedONColor), Perimetro)
+                Using brush As New SolidBrush(Me._checkedONColor)
+                    pEvent.Graphics.FillRectangle(brush, Perimetro)
+                End Using
             Else
                 Perimetro = New Rectangle(0, 0, 15, Me.Height)
                 Me.Padding = New Padding(15, 0, 0, 0)
                 Me.Text = _checkedOFFText
                 MyBase.OnPaint(pEvent)
-                pEvent.Graphics.FillRectangle(New SolidBrush(Me._checkedOFFColor), Perimetro)
+                Using brush As New SolidBrush(Me._checkedOFFColor)
+                    pEvent.Graphics.FillRectangle(brush, Perimetro)
+                End Using
             End If
         Else
             If Me.Checked Then
@@ -110,13 +114,17 @@ Public Class onOffBTN
                 Me.Padding = New Padding(0, 0, 0, 0)
                 Me.Text = _checkedONText
                 MyBase.OnPaint(pEvent)
-                pEvent.Graphics.FillRectangle(New SolidBrush(Me._checkedONColor), Perimetro)
+                Using brush As New SolidBrush(Me._checkedONColor)
+                    pEvent.Graphics.FillRectangle(brush, Perimetro)
+                End Using
             Else
                 Perimetro = New Rectangle(0, 0, 0, Me.Height)
                 Me.Padding = New Padding(0, 0, 0, 0)
                 Me.Text = _checkedOFFText
                 MyBase.OnPaint(pEvent)
-                pEvent.Graphics.FillRectangle(New SolidBrush(Me._checkedOFFColor), Perimetro)
+                Using brush As New SolidBrush(Me._checkedOFFColor)
+                    pEvent.Graphics.FillRectangle(brush, Perimetro)
+                End Using
             End If
         End If
     End Sub
