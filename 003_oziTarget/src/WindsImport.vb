@@ -24,6 +24,7 @@ Module WindsImport
     Public Sub identifyFile()
         Dim headder As String
         headder = IO.File.ReadAllText(Winds.loadPath)
+        fDate = Nothing
         Dim q As Integer = headder.IndexOf("WindWatch Measurement")
         Dim s As Integer = headder.IndexOf("Version 1.0")
         Dim u As Integer = headder.IndexOf("Windsond measurement")
@@ -90,6 +91,8 @@ Module WindsImport
                                 If Counter = 3 Then Spd = CDbl(m.Trim)
 
                                 Counter += 1
+                            ElseIf fDate = Nothing Then
+                                Date.TryParse(fieldData, fDate)
                             End If
                         Next
                         'add results to datatable; a line without a number (a header) adds none
@@ -142,8 +145,8 @@ Module WindsImport
             MyReader.SetFieldWidths(12, 10, -1)
 
             Try
-                ' Only the first line is skipped here. The header row read by
-                ' ProcessFile_B_Headder is parsed again as data.
+                ' The title line and the header row read by ProcessFile_B_Headder are skipped.
+                MyReader.ReadLine()
                 MyReader.ReadLine()
             Catch ex As Exception
             End Try
@@ -239,6 +242,8 @@ Module WindsImport
                                 If Counter = 3 Then Spd = CDbl(m.Trim)
 
                                 Counter += 1
+                            ElseIf fDate = Nothing Then
+                                Date.TryParse(fieldData, fDate)
                             End If
                         Next
                         'add results to datatable; a line without a number (a header) adds none
@@ -406,10 +411,9 @@ Module WindsImport
                     If currentColumn = 1 Then 'First column
                         newID = Trim(currentField)
 
-                    Else
-                        ' Each field after the first must be at least 13 characters long and end
-                        ' in a two-character unit. A shorter field throws an exception that the
-                        ' MalformedLineException catch does not handle.
+                    ElseIf currentColumn = 2 Then
+                        ' The elevation field must be at least 13 characters long and end in a
+                        ' two-character unit; any other ends the header read with a message.
                         Dim TempStringHolder As String = currentField.Substring(13)
                         Main.Elevation = CDbl(Trim(TempStringHolder.Remove(TempStringHolder.Length - 2)))  'remove last 2 charataces (ft or m)
                         ' Math.Round uses banker's rounding. If the text after the first 13
@@ -429,6 +433,8 @@ Module WindsImport
 
             Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
                 MsgBox("Line " & ex.Message & "is not valid and will be skipped.")
+            Catch ex As Exception
+                MsgBox("The header line is not valid and will be skipped.")
             End Try
         End Using
     End Sub
