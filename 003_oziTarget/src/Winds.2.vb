@@ -453,7 +453,7 @@ Partial Public Class Winds
             Clr = drv("Colour") ' get colour
 
             ' alt difference
-            If fileCnt = 0 Then
+            If linesCnt = 0 Then
                 ground = plotStr_lat - plotStr_lon
             Else
                 ground = altDelta - prevAlt
@@ -516,7 +516,7 @@ Partial Public Class Winds
                 ' plot  it
                 Dim r As Short = linesCnt Mod breakNum
                 ' A row where linesCnt mod breakNum is 0 opens a file, a row where it is breakNum
-                ' minus 1 closes it, and rows between only append.
+                ' minus 1 or the last row closes it, and rows between only append.
                 If r = 0 Then
                     ' first line of a .plt file, so need to start a new .plt file
 
@@ -536,12 +536,12 @@ Partial Public Class Winds
                     WindP_writePlot(tempX, tempY, 1, altDelta)
 
                     WindP_writePlot(X, Y, 0, altDelta)
-                    If fileCnt = dv.Count Then
+                    If linesCnt = dv.Count - 1 Then
                         ' close the file and draw on map
                         CloseWPfile(fileCnt)
                     End If
                 Else
-                    If r = breakNum - 1 Then
+                    If r = breakNum - 1 OrElse linesCnt = dv.Count - 1 Then
                         WindP_writePlot(X, Y, 0, altDelta)
                         tempX = X
                         tempY = Y
@@ -827,7 +827,7 @@ Partial Public Class Winds
 
         ' Each point is one line of lat, lon, break flag and altitude. The flag is 1 on the first
         ' point of a segment and 0 after it.
-        plotStr = plotStr & String.Join(",", lat_str, lon_str, brk, alt) & Environment.NewLine
+        plotStr = plotStr & String.Join(",", lat_str, lon_str, brk, alt.ToString(CultureInfo.InvariantCulture)) & Environment.NewLine
     End Sub
 
     ' update track colour and width

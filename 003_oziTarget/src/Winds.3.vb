@@ -273,7 +273,7 @@ Partial Public Class Winds
             '---------------- -------------------------------------------
             ' now we have the correct values plot accordingly
             '----------------------------------------------------------
-            If Not ProjPreviousAlt = 0 Then
+            If i > 0 Then
 
                 '----------------------------------------------------------
                 ' calc distance from profile to projection
@@ -282,9 +282,7 @@ Partial Public Class Winds
 
             End If
 
-            ' On the first row ProjPreviousAlt is 0, so vectorDistLowBand is still 0 and the first
-            ' leg has no length. A reading at altitude 0 also skips the update, so the row after
-            ' it reuses the previous leg time.
+            ' On the first row vectorDistLowBand is still 0, so the first leg has no length.
             VectorDist = convSpd * vectorDistLowBand
 
             ' --------------------------------------------------------------
@@ -314,9 +312,7 @@ Partial Public Class Winds
                 Case 0
 
                     If WindP_Add.Checked Then
-                        ' Keys here start at Trk2 + j, while DrawMedium and DrawHigh use Trk2 + 1
-                        ' + j.
-                        plotStr = drawing(Trk2 + j)
+                        plotStr = drawing(Trk2 + 1 + j)
                     Else
                         PrepPlot("Wind path", My.Settings.WindP_TrkW, ColourToRGB(c1))
                     End If
@@ -409,7 +405,7 @@ Partial Public Class Winds
             '---------------- -------------------------------------------
             ' now we have the correct values plot accordingly
             '----------------------------------------------------------
-            If Not ProjPreviousAlt = 0 Then
+            If i > 0 Then
 
                 '----------------------------------------------------------
                 ' calc distance from profile to projection
@@ -418,8 +414,7 @@ Partial Public Class Winds
 
             End If
 
-            ' On the first row ProjPreviousAlt is 0, so this leg has no length. A reading at
-            ' altitude 0 makes the next row reuse the previous leg time.
+            ' On the first row vectorDistLowBand is still 0, so this leg has no length.
             VectorDist = convSpd * vectorDistLowBand
 
             ' --------------------------------------------------------------
@@ -530,7 +525,7 @@ Partial Public Class Winds
 
             ' now we have the correct values plot accordingly
             '----------------------------------------------------------
-            If Not ProjPreviousAlt = 0 Then
+            If i > 0 Then
 
                 '----------------------------------------------------------
                 ' calc distance from profile to projection
@@ -539,8 +534,7 @@ Partial Public Class Winds
 
             End If
 
-            ' On the first row ProjPreviousAlt is 0, so this leg has no length. A reading at
-            ' altitude 0 makes the next row reuse the previous leg time.
+            ' On the first row vectorDistLowBand is still 0, so this leg has no length.
             VectorDist = convSpd * vectorDistLowBand
 
             '--------------------------------------------------------------

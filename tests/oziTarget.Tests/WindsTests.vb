@@ -133,6 +133,21 @@ Public Class WindsTests
     End Sub
 
     <Fact>
+    Public Sub HeaderLinesGiveTheIdAndElevationButNoReading()
+        Open()
+        LoadFile("a.csv", WindWatch)
+        Assert.Equal("2019-05-01_0630", w.winds_iD.Text)
+        ' a Version 1.0 header whose id is a number, then one with a variation column after the elevation
+        LoadFile("b.txt", "Version 1.0 [m] [m/s]|201905010630,Launch elev.  350ft|         100       270    3|         400       280    5")
+        Assert.Equal("100/270/3 400/280/5", Readings())
+        Assert.Null(MessageOf(Sub() LoadFile("b.txt", "Version 1.0 [m] [m/s]|LAUNCH01,Launch elev.  350ft,MV -2|         100       270    3")))
+        Assert.Equal({"LAUNCH01", "350", "100/270/3"}, {Main.wrs(0).Id, Main.wrs(0).Elevation, Readings()})
+        ' an elevation field too short: the readings still load
+        Assert.Equal("The header line is not valid and will be skipped.", MessageOf(Sub() LoadFile("b.txt", "Version 1.0 [m] [m/s]|LAUNCH02,350m|         400       280    5")))
+        Assert.Equal("400/280/5", Readings())
+    End Sub
+
+    <Fact>
     Public Sub GetFlightwindsTakesTheRecordedWindsWithTheProgramsUnits()
         Dim recorded = Global.oziTarget.My.MyProject.Forms.Main.FWindsDS.fWindsT
         recorded.Clear()
@@ -304,6 +319,36 @@ Public Class WindsTests
         Click(w.WindP_Clear)
         Assert.Empty(Pts(Main.T23))
         Assert.Equal(0, oziGetWpNumberFromName("WindPstart"))
+    End Sub
+
+    <Fact>
+    Public Sub TheColouredWindPathEndsWhereTheOneColourPathEnds()
+        ' 23 readings at uneven heights: 10 Colour puts three in each track, two in the last
+        Dim rows = Enumerable.Range(1, 23).Select(Function(i) $"{i * 100 + (i Mod 3) * 40};{60 + i * 5};{5 + i Mod 4}")
+        Open()
+        LoadFile("many.csv", "WindWatch Measurement|Altitude [m];Direction [deg];Speed [m/s]|" & String.Join("|", rows))
+        Click(w.WindP_Locate)
+        oziStandInInput("mapclick 51.6 -0.1")
+        Dim one = Pts(Main.T23).Last
+        S.WindP_selection = 1
+        Click(w.WindP_Redraw)
+        Dim last = Pts(Enumerable.Range(Main.T23 + 1, 22).Last(Function(t) Pts(t).Count > 0)).Last
+        Assert.Equal({one.Lat, one.Lon}, {last.Lat, last.Lon})
+    End Sub
+
+    <Fact>
+    Public Sub UnderACommaCultureThePathKeepsItsAltitudes()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Open()
+        LoadFile("a.csv", WindWatch)
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            Click(w.WindP_Locate)
+            oziStandInInput("mapclick 51.6 -0.1")
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal({152.4, 304.8, 609.6}, Pts(Main.T23).Skip(1).Select(Function(p) Math.Round(p.Alt, 1)))
     End Sub
 
     <Fact>
