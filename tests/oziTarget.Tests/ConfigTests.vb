@@ -44,10 +44,6 @@ Public Class ConfigTests
         Directory.Delete(dir, True)
     End Sub
 
-    Private Sub Click(target As Control)
-        UI.Raise(target, "OnClick", EventArgs.Empty)
-    End Sub
-
     Private Sub Answer(act As Action(Of Form))
         answering = New Timer With {.Interval = 100}
         Dim t As Timer = answering

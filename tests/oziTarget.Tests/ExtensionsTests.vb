@@ -69,10 +69,6 @@ Public Class ExtensionsTests
         Return f.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
     End Function
 
-    Private Sub Click(c As Object)
-        UI.Raise(c, "OnClick", EventArgs.Empty)
-    End Sub
-
     ' Lets the windows' timers run for that long.
     Private Sub Wait(ms As Integer)
         Dim until As Date = Now.AddMilliseconds(ms)

@@ -66,10 +66,6 @@ Public Class InstrumentTests
         UI.Raise(m.Timer1, "OnTick", EventArgs.Empty)
     End Sub
 
-    Private Sub Click(c As Object)
-        UI.Raise(c, "OnClick", EventArgs.Empty)
-    End Sub
-
     <Fact>
     Public Sub PanelShowsWhatMathsGivesForTheFixAndFollowsIt()
         Dim count As Integer = Main.timer1Count

@@ -48,10 +48,6 @@ Public Class MenuTests
         Return t
     End Function
 
-    Private Sub Click(item As Object)
-        UI.Raise(item, "OnClick", EventArgs.Empty)
-    End Sub
-
     <Fact>
     Public Sub SaveNewThenLoadLastOrRecentBringsBackTracksWaypointsAndData()
         Main.wr.Rows.Add(0, True, 1000, 20, 90)

@@ -39,10 +39,6 @@ Public Class TasksTests
         t.Show()
     End Sub
 
-    Private Sub Click(target As Object)
-        UI.Raise(target, "OnClick", EventArgs.Empty)
-    End Sub
-
     <Fact>
     Public Sub TheChosenUnitLabelsAndDrawsTheRings()
         s.taskUnits = "Km"

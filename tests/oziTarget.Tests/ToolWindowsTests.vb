@@ -44,10 +44,6 @@ Public Class ToolWindowsTests
         s.SA_Snap = False
     End Sub
 
-    Private Sub Click(c As Object)
-        UI.Raise(c, "OnClick", EventArgs.Empty)
-    End Sub
-
     Private Function Open(Of T As Form)(item As ToolStripMenuItem) As T
         Click(item)
         Return CType(Application.OpenForms(GetType(T).Name), T)

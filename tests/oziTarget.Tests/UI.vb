@@ -10,6 +10,13 @@ Module UI
     End Sub
 
     ''' <summary>
+    ''' Clicks a control or menu item.
+    ''' </summary>
+    Public Sub Click(target As Object)
+        Raise(target, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
     ''' Closes a shown Main and the About window its unregistered Load opened; mode is True only
     ''' while About closes, so closing it doesn't end the test process.
     ''' </summary>

@@ -31,10 +31,6 @@ Public Class WPrepositionTests
         Waypoints.RemoveAll(Function(w) w.Name.StartsWith("WT"))
     End Sub
 
-    Private Sub Click(c As Object)
-        UI.Raise(c, "OnClick", EventArgs.Empty)
-    End Sub
-
     Private Function Wpt(name As String) As OziDotNetWrapper.StandInWaypoint
         Return Waypoints.Single(Function(w) w.Name = name)
     End Function

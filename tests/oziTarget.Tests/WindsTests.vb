@@ -48,10 +48,6 @@ Public Class WindsTests
         w.Show()
     End Sub
 
-    Private Sub Click(target As Object)
-        UI.Raise(target, "OnClick", EventArgs.Empty)
-    End Sub
-
     ' Loads a wind file as Reload does; "|" in text stands for a line break.
     Private Sub LoadFile(name As String, text As String)
         File.WriteAllText(dir & name, text.Replace("|", vbLf) & vbLf)
