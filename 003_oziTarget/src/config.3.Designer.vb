@@ -1,4 +1,0 @@
-Partial Class Config
-    Inherits System.Windows.Forms.Form
-
-End Class
