@@ -5,7 +5,7 @@ Public Class onOffBTN
     Private _checkedOFFText As String
     Private _checkedONColor As Color = Color.DarkSeaGreen
     Private _checkedOFFColor As Color = Color.Crimson
-    Private _indicaton As Boolean = True
+    Private _indication As Boolean = True
 
     Public Property checkedOFFColor As Color
         Get
@@ -27,10 +27,10 @@ Public Class onOffBTN
 
     Public Property Indication As Boolean
         Get
-            Return _indicaton
+            Return _indication
         End Get
         Set(value As Boolean)
-            _indicaton = value
+            _indication = value
         End Set
     End Property
 
