@@ -35,7 +35,7 @@ Partial Public Class AltSimFrm
         End If
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles startStop.CheckedChanged
+    Private Sub startStop_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles startStop.CheckedChanged
         If sender.Checked = True Then
             simAlt = Convert.ToDouble(alt1x.Value)
             Label2.Text = alt1x.Value
@@ -76,7 +76,7 @@ Partial Public Class AltSimFrm
         simAlt = Convert.ToDouble(alt1x.Value)
     End Sub
 
-    Private Sub TrackBar1_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar1.ValueChanged
+    Private Sub TrackBar1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar1.ValueChanged
         Dim ti As Object
         ti = sender.value
 
