@@ -52,7 +52,7 @@ Public Class StopwatchFrm
 
     Private Sub Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Application.AddMessageFilter(DirectCast(Me, IMessageFilter))
+        Application.AddMessageFilter(Me)
 
         Me.TopMost = True
         swLast = My.Settings.lastSW
@@ -110,7 +110,7 @@ Public Class StopwatchFrm
 
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles ResetBtn.Click
+    Private Sub ResetBtn_Click(sender As Object, e As EventArgs) Handles ResetBtn.Click
 
         countDisplay.BackColor = SystemColors.Control
         StartBtn.Text = "Start"
@@ -239,7 +239,7 @@ Public Class StopwatchFrm
 
     End Sub
 
-    Private Sub s_MouseEnter(sender As Object, e As EventArgs) Handles h.Enter, m.Enter, s.Enter
+    Private Sub h_Enter(sender As Object, e As EventArgs) Handles h.Enter, m.Enter, s.Enter
         ' Clears the other boxes first, so the slider edits only the box entered.
         TrackBar1_Leave(sender, e)
         sender.Backcolor = Color.LightBlue
@@ -277,7 +277,7 @@ Public Class StopwatchFrm
 
     End Sub
 
-    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Alarm.Tick
+    Private Sub Alarm_Tick(sender As Object, e As EventArgs) Handles Alarm.Tick
 
         My.Computer.Audio.Play(My.Resources.alarm, AudioPlayMode.Background)
         alarmCount += 1
@@ -297,9 +297,7 @@ Public Class StopwatchFrm
     End Sub
 
     Private Sub CD_Tick(sender As Object, e As EventArgs) Handles CD.Tick
-        Dim CDstop As TimeSpan = CountDown.Elapsed
-
-        Dim CDend As TimeSpan = CDresult - CDstop
+        Dim CDend As TimeSpan = CDresult - CountDown.Elapsed
         ' Brings back a window hidden by closing during a run when 30 seconds are left.
         If CDend.TotalSeconds <= 30 AndAlso Not Visible Then Show()
         ' Switches from the stopwatch view to the countdown view two seconds before the end.
@@ -342,7 +340,7 @@ Public Class StopwatchFrm
         End If
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged_1(sender As Object, e As EventArgs) Handles CB1.CheckedChanged
+    Private Sub CB1_CheckedChanged(sender As Object, e As EventArgs) Handles CB1.CheckedChanged
         setView()
     End Sub
 
@@ -353,7 +351,7 @@ Public Class StopwatchFrm
             e.Cancel = True
             Hide()
         Else
-            Application.RemoveMessageFilter(DirectCast(Me, IMessageFilter))
+            Application.RemoveMessageFilter(Me)
 
             ' Read back into swLast at the next load.
             My.Settings.lastSW = StopWatch.Elapsed + swLast
