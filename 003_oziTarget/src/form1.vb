@@ -24,7 +24,7 @@ Public Class form1
     ''' </summary>
     Private st As SYSTEMTIME
 
-    Private Sub Alarms_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         System.Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("En", True)
         Me.Icon = Main.Icon
         Me.TopMost = True
@@ -38,7 +38,7 @@ Public Class form1
 
     End Sub
 
-    Private Sub alarms_closing(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.FormClosing
+    Private Sub form1_FormClosing(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.FormClosing
         My.Settings.Save()
     End Sub
 
@@ -49,7 +49,7 @@ Public Class form1
         MessageBox.Show("Current Time: " + st.wHour.ToString + ":" + st.wMinute.ToString)
     End Sub
 
-    Private Sub AlarmsTimer_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
+    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         ' Values are UTC with no zero padding, so 9:05:03 shows as "9:5:3".
         GetSystemTime(st)
         systime.Text = st.wHour.ToString + ":" & st.wMinute.ToString + ":" & st.wSecond.ToString
