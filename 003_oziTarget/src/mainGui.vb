@@ -230,7 +230,7 @@ Partial Public Class Main
     End Sub
 
 
-    Private Sub stdSizes_SelectedIndexChanged(sender As Object, e As EventArgs) Handles stdSizes.SelectionChangeCommitted
+    Private Sub stdSizes_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles stdSizes.SelectionChangeCommitted
         Dim size As Single = {14, 18, 24}(stdSizes.SelectedIndex)
         For Each field As Control In {f1, f2, f3, f4, f5, f6, f7, f8, f9, f10, f11, f12, f13}
             setFieldFont(field, size)
