@@ -544,14 +544,14 @@ Public Module Maths
     Public Function distVincenty2(ByVal lat_a As Double, _
                 ByVal lon_a As Double, _
                 ByVal lat_b As Double, _
-                ByVal lon1 As Double) As Double
+                ByVal lon_b As Double) As Double
 
         Dim a As Double = 6378137
         Dim b As Double = 6356752.314245
         Dim f As Double = 1 / 298.257223563 ' WGS-84 ellipsiod
 
 
-        Dim L As Double = degtorad(lon1 - lon_a)
+        Dim L As Double = degtorad(lon_b - lon_a)
         Dim U1 As Double = Math.Atan((1 - f) * Math.Tan(degtorad(lat_a)))
         Dim U2 As Double = Math.Atan((1 - f) * Math.Tan(degtorad(lat_b)))
         Dim sinU1 As Double = Math.Sin(U1)
