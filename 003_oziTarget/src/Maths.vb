@@ -431,7 +431,7 @@ Public Module Maths
     End Function
 
     Public Sub projectLL(ByVal bearingT As Double, ByVal distanceM As Double)
-        ' convert to a point at distance distanceM and bearing bearingD
+        ' convert to a point at distance distanceM and bearing bearingT
         Dim lat2 As Double
         Dim lon2 As Double
 
