@@ -2601,11 +2601,11 @@ Public Module Maths
         If Main._turnVal > 90 Then
             Return 0
         End If
-        Dim cpaNM As Double
-        cpaNM = Math.Sin(degtorad(Main._turnVal))*Main._Dist
-        cpaNM = Math.Round(cpaNM, 0)
+        Dim cpaMetres As Double
+        cpaMetres = Math.Sin(degtorad(Main._turnVal))*Main._Dist
+        cpaMetres = Math.Round(cpaMetres, 0)
 
-        Return cpaNM
+        Return cpaMetres
     End Function
 
     Public Sub navTransit()
@@ -2623,8 +2623,8 @@ Public Module Maths
             Dim iWp As String
             Dim iLat As Double
             Dim iLon As Double
-            Dim cpaNM As Double
-            Dim twoNm As Double
+            Dim cpaMetres As Double
+            Dim lineWidth As Double
 
             If Main._turnVal > 90 Then
                 MsgBox("Drop now - you are going the wrong way!")
@@ -2632,7 +2632,7 @@ Public Module Maths
             End If
 
             iCog = Main._Track
-            twoNm = CDbl(My.Settings.transitLW)
+            lineWidth = CDbl(My.Settings.transitLW)
             iBrg = Main._Bearing
             iDist = Main._Dist
             iWp = Main._WptName
@@ -2649,12 +2649,12 @@ Public Module Maths
                 brg = (iCog - 90) Mod 360
             End If
 
-            cpaNM = Math.Sin(degtorad(Main._turnVal))*iDist
-            Main.transitLBL.Text = "Transit   " + CStr(Math.Round(cpaNM, 0)) + "m"
+            cpaMetres = Math.Sin(degtorad(Main._turnVal))*iDist
+            Main.transitLBL.Text = "Transit   " + CStr(Math.Round(cpaMetres, 0)) + "m"
 
             OziDotNet.oziClearTrack(Main.T07)
             PrepPlot("Transit Line", CInt(My.Settings.transitLW), ColourToRGB(My.Settings.transitLC.ToArgb))
-            drawArc(Main._wptLat, Main._wptLon, (cpaNM)/1000, brg)
+            drawArc(Main._wptLat, Main._wptLon, (cpaMetres)/1000, brg)
             Using sw As StreamWriter = New StreamWriter(Main.appData + "tempTransit.plt", True)
                 sw.WriteLine(plotStr)
             End Using
