@@ -1610,20 +1610,20 @@ Public Module Maths
         End If
 
 
-        Dim ebkt As Double = dist/((Main._Speed*1000)/3600)
+        Dim eteSeconds As Double = dist/((Main._Speed*1000)/3600)
 
-        If Double.IsInfinity(ebkt) Then
+        If Double.IsInfinity(eteSeconds) Then
             Return TimeSpan.FromSeconds(99999)
         End If
 
-        If Double.IsNegativeInfinity(ebkt) Then
+        If Double.IsNegativeInfinity(eteSeconds) Then
             Return TimeSpan.FromSeconds(99999)
         End If
-        If ebkt > 86399 Then
+        If eteSeconds > 86399 Then
             Return TimeSpan.FromSeconds(99999)
         End If
 
-        Return TimeSpan.FromSeconds(CInt(ebkt))
+        Return TimeSpan.FromSeconds(CInt(eteSeconds))
 
     End Function
 
