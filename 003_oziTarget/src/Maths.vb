@@ -2791,7 +2791,7 @@ Public Module Maths
 
     End Sub
 
-    Public Sub WptLocation_bakup()
+    Public Sub WptLocation_backup()
 
         If Main.OEfound Then
 
