@@ -53,21 +53,21 @@ Module MathsExt
         lat2 = easting
         lat3 = northing
         Dim dummy1, dummy2 As Double
-        Dim dummyString As String = ""
+        Dim datum As String = ""
         dummy1 = 0
 
         ' The map's datum, which the conversions below are given, as oziTarget reads it.
         Maths.SetMapDatum()
-        dummyString = oziTarget.Main.mapdatum
+        datum = oziTarget.Main.mapdatum
 
         ' Converts a grid point 5000 north of the given one. The difference over 5 is latitude
         ' change per 1000 grid units, e.g. 49.000 against 49.045 gives -0.009.
-        OziDotNet.oziConvertGrid2LL(1, UTMzone, ns, easting, northing + 5000, dummyString, lat4, lon4, dummy1, dummy1, dummy1, dummy1, dummy2, dummy1, dummy1)
+        OziDotNet.oziConvertGrid2LL(1, UTMzone, ns, easting, northing + 5000, datum, lat4, lon4, dummy1, dummy1, dummy1, dummy1, dummy2, dummy1, dummy1)
         lat2 = lat4
         oziTarget.Main._latScale = CStr((lat - lat2) / 5)
 
         ' Same for a point 5000 east, giving longitude change per 1000 units.
-        OziDotNet.oziConvertGrid2LL(1, UTMzone, ns, easting + 5000, northing, dummyString, lat4, lon4, dummy1, dummy1, dummy1, dummy1, dummy2, dummy1, dummy1)
+        OziDotNet.oziConvertGrid2LL(1, UTMzone, ns, easting + 5000, northing, datum, lat4, lon4, dummy1, dummy1, dummy1, dummy1, dummy2, dummy1, dummy1)
         lon2 = lon4
         oziTarget.Main._lonScale = CStr((lon - lon2) / 5)
         oziTarget.Main.mapKnown = True
