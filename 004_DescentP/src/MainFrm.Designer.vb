@@ -25,7 +25,7 @@ Partial Class MainFrm
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainFrm))
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.HideCalcsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ShowWindsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.cAltTB = New System.Windows.Forms.TextBox()
@@ -106,15 +106,15 @@ Partial Class MainFrm
         Me.SuspendLayout()
         'ContextMenuStrip1
         Me.ContextMenuStrip1.Font = New System.Drawing.Font("Segoe UI", 12.0!)
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HideCalcsToolStripMenuItem, Me.ToolStripMenuItem1})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ShowWindsToolStripMenuItem, Me.ToolStripMenuItem1})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(168, 56)
-        'HideCalcsToolStripMenuItem
-        Me.HideCalcsToolStripMenuItem.CheckOnClick = True
-        Me.HideCalcsToolStripMenuItem.Name = "HideCalcsToolStripMenuItem"
-        Me.HideCalcsToolStripMenuItem.Size = New System.Drawing.Size(167, 26)
-        Me.HideCalcsToolStripMenuItem.Text = "Show Winds"
-        Me.HideCalcsToolStripMenuItem.Visible = False
+        'ShowWindsToolStripMenuItem
+        Me.ShowWindsToolStripMenuItem.CheckOnClick = True
+        Me.ShowWindsToolStripMenuItem.Name = "ShowWindsToolStripMenuItem"
+        Me.ShowWindsToolStripMenuItem.Size = New System.Drawing.Size(167, 26)
+        Me.ShowWindsToolStripMenuItem.Text = "Show Winds"
+        Me.ShowWindsToolStripMenuItem.Visible = False
         'ToolStripMenuItem1
         Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
         Me.ToolStripMenuItem1.Size = New System.Drawing.Size(167, 26)
@@ -1084,7 +1084,7 @@ Partial Class MainFrm
     Friend WithEvents cAltTB As System.Windows.Forms.TextBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents tAltTB As System.Windows.Forms.TextBox
-    Friend WithEvents HideCalcsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowWindsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents pointsTxt As System.Windows.Forms.TextBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents taColour As System.Windows.Forms.Label

@@ -501,8 +501,8 @@ Public Class MainFrm
         End If
 
     End Sub
-    Private Sub HideCalcsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HideCalcsToolStripMenuItem.Click
-        If HideCalcsToolStripMenuItem.Checked = True Then
+    Private Sub ShowWindsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowWindsToolStripMenuItem.Click
+        If ShowWindsToolStripMenuItem.Checked = True Then
             DGV1.Visible = True
         Else
             DGV1.Visible = False
