@@ -91,8 +91,7 @@ Public Class MainFrm
         CurrentThread.CurrentCulture = New CultureInfo("En", True)
 
         TopMost = True
-        Dim Loc As Point = My.Settings.LP_Locn
-        Location = Loc
+        Location = My.Settings.LP_Locn
 
         ' The "DescentP" key marks this window as open and is removed again in Form_Closing.
         If Not hsh.ContainsKey("DescentP") Then
@@ -269,8 +268,7 @@ Public Class MainFrm
         sw.Close()
 
 
-        Dim y = T40
-        oziLoadTrackFile(y, Application.StartupPath & "/tempLine.plt")
+        oziLoadTrackFile(T40, Application.StartupPath & "/tempLine.plt")
 
         File.Delete(Application.StartupPath & "/tempLine.plt")
 
@@ -564,8 +562,8 @@ Public Class MainFrm
     Private Sub updateTrk()
         If OEfound Then
 
-            OziDotNet.oziSetTrackColor(T40, ColourToRGB(CInt(My.Settings.Colour.ToArgb)))
-            OziDotNet.oziSetTrackWidth(T40, CInt(My.Settings.trackWidth))
+            OziDotNet.oziSetTrackColor(T40, ColourToRGB(My.Settings.Colour.ToArgb))
+            OziDotNet.oziSetTrackWidth(T40, My.Settings.trackWidth)
             OziDotNet.oziRefreshMap()
 
         End If
