@@ -723,7 +723,7 @@ Partial Public Class Winds
 
     End Sub
 
-    Private Sub WindP__SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WindP_DrawCB.SelectedIndexChanged
+    Private Sub WindP_DrawCB_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WindP_DrawCB.SelectedIndexChanged
         ' Option Compare Text makes this check and the unit checks in the draw routines
         ' case-insensitive.
         If WindP_DrawCB.Text = "1 Colour" Then
@@ -767,7 +767,7 @@ Partial Public Class Winds
         oziRefreshMap()
 
     End Sub
-    Private Sub Button1_Click_4(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         My.Settings.WindsMV = CStr(My.Settings.magVar)
         winds_MV.Text = My.Settings.WindsMV
     End Sub
