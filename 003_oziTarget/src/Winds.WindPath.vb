@@ -143,15 +143,15 @@ Partial Public Class Winds
 
     ' start drawing routine
     Private Sub DrawOneColour()
-        Dim vector As Double
-        Dim vectorDelta As Double
-        Dim ground As Double
-        Dim altDelta As Double
+        Dim windDir As Double
+        Dim windSpd As Double
+        Dim layerDepth As Double
+        Dim layerAlt As Double
         Dim prevAlt As Double
-        Dim distScaleLat As Double
-        Dim distScaleLon As Double
-        Dim plotStr_lat As Double
-        Dim plotStr_lon As Double
+        Dim layerSecs As Double
+        Dim drift As Double
+        Dim secondAlt As Double
+        Dim lowestAlt As Double
         Dim tempX As Double
         Dim tempY As Double
         Dim X As Double
@@ -243,14 +243,14 @@ Partial Public Class Winds
         ' get the first two altitudes
 
         Dim q As Short = 0
-        ' This runs after the sort, so plotStr_lon gets the lowest altitude and plotStr_lat the
+        ' This runs after the sort, so lowestAlt gets the lowest altitude and secondAlt the
         ' next one.
         For Each drv In dv
             If q = 0 Then
-                plotStr_lon = drv("Alt") ' get altitude
+                lowestAlt = drv("Alt") ' get altitude
             End If
             If q = 1 Then
-                plotStr_lat = drv("Alt") ' get altitude
+                secondAlt = drv("Alt") ' get altitude
                 Exit For
             End If
 
@@ -262,43 +262,43 @@ Partial Public Class Winds
 
         ' loop round the data and plot the winds path
         For Each drv In dv
-            altDelta = drv("Alt") ' get altitude
+            layerAlt = drv("Alt") ' get altitude
 
-            vector = drv("Dir") ' get direction
+            windDir = drv("Dir") ' get direction
 
-            vectorDelta = drv("Spd") ' get windspeed
+            windSpd = drv("Spd") ' get windspeed
 
             ' alt difference
             If q = 0 Then
                 ' The lowest row has no previous altitude, so its depth is taken as the gap to the
                 ' second row.
-                ground = plotStr_lat - plotStr_lon
+                layerDepth = secondAlt - lowestAlt
             Else
-                ground = altDelta - prevAlt
+                layerDepth = layerAlt - prevAlt
             End If
 
-            ' ground is the layer depth in metres, and dividing it by the converted vertical speed
+            ' layerDepth is in metres, and dividing it by the converted vertical speed
             ' gives the seconds spent in that layer. Multiplied by the wind speed in m/s below,
             ' this gives the drift in metres. For example, 300 m at 2 m/s takes 150 s, and a 10
             ' m/s wind then gives 1500 m.
-            distScaleLat = ground / fpm2ms(CDbl(My.Settings.WindP_Vspd))
+            layerSecs = layerDepth / fpm2ms(CDbl(My.Settings.WindP_Vspd))
 
             ' new winds method
-            distScaleLon = vectorDelta * distScaleLat
-            ProjectPoint(tempX, tempY, distScaleLon, vector)
+            drift = windSpd * layerSecs
+            ProjectPoint(tempX, tempY, drift, windDir)
 
             ' plot the point
-            WindP_writePlot(projected.lat, projected.lon, 0, altDelta)
+            WindP_writePlot(projected.lat, projected.lon, 0, layerAlt)
 
             tempX = projected.lat
             tempY = projected.lon
 
             ' the new vector
-            X = X + VectorCalcX(vector, distScaleLon)
-            Y = Y + VectorCalcY(vector, distScaleLon)
+            X = X + VectorCalcX(windDir, drift)
+            Y = Y + VectorCalcY(windDir, drift)
 
             ' keep this altitude for the next step
-            prevAlt = altDelta
+            prevAlt = layerAlt
 
             q = q + 1
 
@@ -339,15 +339,15 @@ Partial Public Class Winds
 
     ' start drawing routine
     Private Sub DrawMultiColour()
-        Dim vector As Double
-        Dim vectorDelta As Double
-        Dim ground As Double
-        Dim altDelta As Double
+        Dim windDir As Double
+        Dim windSpd As Double
+        Dim layerDepth As Double
+        Dim layerAlt As Double
         Dim prevAlt As Double
-        Dim distScaleLat As Double
-        Dim distScaleLon As Double
-        Dim plotStr_lat As Double
-        Dim plotStr_lon As Double
+        Dim layerSecs As Double
+        Dim drift As Double
+        Dim secondAlt As Double
+        Dim lowestAlt As Double
         Dim tempX As Double
         Dim tempY As Double
         Dim X As Double
@@ -428,10 +428,10 @@ Partial Public Class Winds
 
         For Each drv In dv
             If fileCnt = 0 Then
-                plotStr_lon = drv("Alt") ' get altitude
+                lowestAlt = drv("Alt") ' get altitude
             End If
             If fileCnt = 1 Then
-                plotStr_lat = drv("Alt") ' get altitude
+                secondAlt = drv("Alt") ' get altitude
                 Exit For
             End If
 
@@ -443,29 +443,29 @@ Partial Public Class Winds
 
         ' loop round the data and plot the winds path
         For Each drv In dv
-            altDelta = drv("Alt") ' get altitude
+            layerAlt = drv("Alt") ' get altitude
 
-            vector = drv("Dir") ' get direction
+            windDir = drv("Dir") ' get direction
 
-            vectorDelta = drv("Spd") ' get windspeed
+            windSpd = drv("Spd") ' get windspeed
 
             ' colour
             Clr = drv("Colour") ' get colour
 
             ' alt difference
             If linesCnt = 0 Then
-                ground = plotStr_lat - plotStr_lon
+                layerDepth = secondAlt - lowestAlt
             Else
-                ground = altDelta - prevAlt
+                layerDepth = layerAlt - prevAlt
             End If
 
             ' This is the same time-in-layer and drift calculation as the one-colour path, so Spd
             ' must already be in m/s and Alt in metres here.
-            distScaleLat = ground / fpm2ms(CDbl(My.Settings.WindP_Vspd))
+            layerSecs = layerDepth / fpm2ms(CDbl(My.Settings.WindP_Vspd))
 
             ' new winds method
-            distScaleLon = vectorDelta * distScaleLat
-            ProjectPoint(tempX, tempY, distScaleLon, vector)
+            drift = windSpd * layerSecs
+            ProjectPoint(tempX, tempY, drift, windDir)
 
             X = projected.lat
             Y = projected.lon
@@ -501,11 +501,11 @@ Partial Public Class Winds
                 End If
 
                 ' prep the plotting sting
-                WindP_writePlot(tempX, tempY, 1, altDelta)
+                WindP_writePlot(tempX, tempY, 1, layerAlt)
 
                 ' Each segment runs from the previous end point to the new point, so the
                 ' single-row files join end to end.
-                WindP_writePlot(X, Y, 0, altDelta)
+                WindP_writePlot(X, Y, 0, layerAlt)
 
                 ' close the file and draw on map
                 CloseWPfile(fileCnt)
@@ -533,16 +533,16 @@ Partial Public Class Winds
                     End If
 
                     ' prep the plotting sting
-                    WindP_writePlot(tempX, tempY, 1, altDelta)
+                    WindP_writePlot(tempX, tempY, 1, layerAlt)
 
-                    WindP_writePlot(X, Y, 0, altDelta)
+                    WindP_writePlot(X, Y, 0, layerAlt)
                     If linesCnt = dv.Count - 1 Then
                         ' close the file and draw on map
                         CloseWPfile(fileCnt)
                     End If
                 Else
                     If r = breakNum - 1 OrElse linesCnt = dv.Count - 1 Then
-                        WindP_writePlot(X, Y, 0, altDelta)
+                        WindP_writePlot(X, Y, 0, layerAlt)
                         tempX = X
                         tempY = Y
                         ' close the file and draw on map
@@ -551,7 +551,7 @@ Partial Public Class Winds
                         ' new file !
                         fileCnt = fileCnt + 1
                     Else
-                        WindP_writePlot(X, Y, 0, altDelta)
+                        WindP_writePlot(X, Y, 0, layerAlt)
                         tempX = X
                         tempY = Y
                     End If
@@ -565,7 +565,7 @@ Partial Public Class Winds
             tempY = Y
 
             ' keep this altitude for the next step
-            prevAlt = altDelta
+            prevAlt = layerAlt
         Next
 
         oziRefreshMap()
