@@ -22,30 +22,30 @@ Module WindsImport
     ''' "&lt;TeamWinds&gt;" checks.
     ''' </summary>
     Public Sub identifyFile()
-        Dim headder As String
-        headder = IO.File.ReadAllText(Winds.loadPath)
+        Dim header As String
+        header = IO.File.ReadAllText(Winds.loadPath)
         fDate = Nothing
-        Dim q As Integer = headder.IndexOf("WindWatch Measurement")
-        Dim s As Integer = headder.IndexOf("Version 1.0")
-        Dim u As Integer = headder.IndexOf("Windsond measurement")
-        Dim v As Integer = headder.IndexOf("Altitude")
-        Dim W As Integer = headder.IndexOf("<Units>")
-        Dim Y As Integer = headder.IndexOf("<Windreading>")
-        Dim Z As Integer = headder.IndexOf("<TeamWinds>")
+        Dim windWatchAt As Integer = header.IndexOf("WindWatch Measurement")
+        Dim version1At As Integer = header.IndexOf("Version 1.0")
+        Dim windsondAt As Integer = header.IndexOf("Windsond measurement")
+        Dim altitudeAt As Integer = header.IndexOf("Altitude")
+        Dim unitsAt As Integer = header.IndexOf("<Units>")
+        Dim windreadingAt As Integer = header.IndexOf("<Windreading>")
+        Dim teamWindsAt As Integer = header.IndexOf("<TeamWinds>")
 
-        If q >= 0 Then
+        If windWatchAt >= 0 Then
             ProcessFile_A()
-        ElseIf s >= 0 Then
+        ElseIf version1At >= 0 Then
             ProcessFile_B()
-        ElseIf u >= 0 Then
+        ElseIf windsondAt >= 0 Then
             ProcessFile_C()
-        ElseIf v >= 0 Then
+        ElseIf altitudeAt >= 0 Then
             ProcessFile_D()
-        ElseIf W >= 0 Then
+        ElseIf unitsAt >= 0 Then
             ProcessFile_E()
-        ElseIf Y >= 0 Then
+        ElseIf windreadingAt >= 0 Then
             ProcessFile_F()
-        ElseIf Z >= 0 Then
+        ElseIf teamWindsAt >= 0 Then
             ProcessFile_G()
         Else
             MsgBox("Sorry, file not recognised")
@@ -129,11 +129,11 @@ Module WindsImport
 
     Private Sub ProcessFile_B()
         Dim windReader As New windreader
-        'get unit details from headder
+        'get unit details from header
         findUnits()
 
-        'read in headder rows
-        ProcessFile_B_Headder()
+        'read in header rows
+        ProcessFile_B_Header()
 
         Dim m As String = ""
 
@@ -145,7 +145,7 @@ Module WindsImport
             MyReader.SetFieldWidths(12, 10, -1)
 
             Try
-                ' The title line and the header row read by ProcessFile_B_Headder are skipped.
+                ' The title line and the header row read by ProcessFile_B_Header are skipped.
                 MyReader.ReadLine()
                 MyReader.ReadLine()
             Catch ex As Exception
@@ -384,7 +384,7 @@ Module WindsImport
     End Sub
 
 
-    Private Sub ProcessFile_B_Headder()
+    Private Sub ProcessFile_B_Header()
         If System.IO.File.Exists(Winds.loadPath) = False Then
             MsgBox("File location not set", MsgBoxStyle.Exclamation, "Warning")
             Exit Sub
@@ -401,7 +401,7 @@ Module WindsImport
             'Skip over top row in file
             MyReader.ReadLine()
 
-            'Read the headder row - do not need RH column for magnet error, use settings value
+            'Read the header row - do not need RH column for magnet error, use settings value
             Try
                 currentRow = MyReader.ReadFields()
                 currentRecord += 1
