@@ -80,12 +80,11 @@ Module WindsImport
                             m = fieldData
                             'check to see if this "a real latitude" and handle it
                             m = m.Replace(",", ".")
-                            Dim x = m
                             Dim ae As Double = 0.0
                             ' Counter only advances on numeric fields. Text or empty fields are
                             ' skipped, and the next number takes their slot. Numbers after the
                             ' third are ignored.
-                            If Double.TryParse(x, ae) = True Then
+                            If Double.TryParse(m, ae) = True Then
                                 If Counter = 1 Then Alt = CDbl(m.Trim)
                                 If Counter = 2 Then Dir = CDbl(m.Trim)
                                 If Counter = 3 Then Spd = CDbl(m.Trim)
@@ -168,9 +167,8 @@ Module WindsImport
                         m = fieldData
                         'check to see if this "a real latitude" and handle it
                         m = m.Replace(",", ".")
-                        Dim x = m
                         Dim ae As Double = 0.0
-                        If Double.TryParse(x, ae) = True Then
+                        If Double.TryParse(m, ae) = True Then
                             If Counter = 1 Then Alt = CDbl(m.Trim)
                             If Counter = 2 Then Dir = CDbl(m.Trim)
                             If Counter = 3 Then Spd = CDbl(m.Trim)
@@ -234,9 +232,8 @@ Module WindsImport
                             m = fieldData
                             'check to see if this "a real latitude" and handle it
                             m = m.Replace(",", ".")
-                            Dim x = m
                             Dim ae As Double = 0.0
-                            If Double.TryParse(x, ae) = True Then
+                            If Double.TryParse(m, ae) = True Then
                                 If Counter = 1 Then Alt = CDbl(m.Trim)
                                 If Counter = 2 Then Dir = CDbl(m.Trim)
                                 If Counter = 3 Then Spd = CDbl(m.Trim)
@@ -302,10 +299,8 @@ Module WindsImport
                 End If
             Next
         Catch ex As Exception
-            Dim headderText As String = "There were problems in the XML file so your windreader data may have errors."
-            Dim headderCaption As String = "Import Error"
             ' Displays the MessageBox.
-            MessageBox.Show(headderText, headderCaption, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("There were problems in the XML file so your windreader data may have errors.", "Import Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 
@@ -327,10 +322,8 @@ Module WindsImport
                 End If
             Next
         Catch ex As Exception
-            Dim headderText As String = "There were problems in the XML file so your windreader data may have errors."
-            Dim headderCaption As String = "Import Error"
             ' Displays the MessageBox.
-            MessageBox.Show(headderText, headderCaption, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("There were problems in the XML file so your windreader data may have errors.", "Import Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 
