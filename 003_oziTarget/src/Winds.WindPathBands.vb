@@ -46,7 +46,7 @@ Partial Public Class Winds
         Dim altHighBand As Double
         Dim altLowBand As Double
         Dim altBandDiff As Double
-        Dim vectorDistLowBand As Double
+        Dim bandSecs As Double
         Dim ProjPreviousAlt As Double = 0
         Dim VectorDist As Double
 
@@ -157,12 +157,12 @@ Partial Public Class Winds
             '----------------------------------------------------------
             ' calc distance from profile to projection
             '----------------------------------------------------------
-            vectorDistLowBand = altBandDiff / fpm2ms(CType(My.Settings.WindP_Vspd, Double))
+            bandSecs = altBandDiff / fpm2ms(CType(My.Settings.WindP_Vspd, Double))
 
-            ' vectorDistLowBand is the time spent crossing the band, the gap over the descent
+            ' bandSecs is the time spent crossing the band, the gap over the descent
             ' rate. A gap of 200 with fpm2ms returning 5 gives 40; a wind speed of 10 then gives a
             ' leg of 400 along dr1.
-            VectorDist = windSpd * vectorDistLowBand
+            VectorDist = windSpd * bandSecs
 
             ' --------------------------------------------------------------
             ' calc the wind projection
@@ -235,7 +235,7 @@ Partial Public Class Winds
         '--------------------------------------------------------------------------
         Dim ProjPreviousAlt As Double = 0
         Dim VectorDist As Double
-        Dim vectorDistLowBand As Double
+        Dim bandSecs As Double
         Dim total As Integer = dgvCount
         Dim pc100 As Integer = Math.Ceiling(total / 100)
         Dim SumOfAllVectorsX As Double = 0
@@ -278,12 +278,12 @@ Partial Public Class Winds
                 '----------------------------------------------------------
                 ' calc distance from profile to projection
                 '----------------------------------------------------------
-                vectorDistLowBand = f2m(CType(altMilBand - ProjPreviousAlt, Double)) / fpm2ms(CType(My.Settings.WindP_Vspd, Double))
+                bandSecs = f2m(altMilBand - ProjPreviousAlt) / fpm2ms(CType(My.Settings.WindP_Vspd, Double))
 
             End If
 
-            ' On the first row vectorDistLowBand is still 0, so the first leg has no length.
-            VectorDist = convSpd * vectorDistLowBand
+            ' On the first row bandSecs is still 0, so the first leg has no length.
+            VectorDist = convSpd * bandSecs
 
             ' --------------------------------------------------------------
             ' calc the wind projection
@@ -367,7 +367,7 @@ Partial Public Class Winds
         '--------------------------------------------------------------------------
         Dim ProjPreviousAlt As Double = 0
         Dim VectorDist As Double
-        Dim vectorDistLowBand As Double
+        Dim bandSecs As Double
         Dim total As Integer = dgvCount
         Dim pc100 As Integer = Math.Ceiling(total / 100)
         Dim SumOfAllVectorsX As Double = 0
@@ -410,12 +410,12 @@ Partial Public Class Winds
                 '----------------------------------------------------------
                 ' calc distance from profile to projection
                 '----------------------------------------------------------
-                vectorDistLowBand = f2m(CType(altMilBand - ProjPreviousAlt, Double)) / fpm2ms(CType(My.Settings.WindP_Vspd, Double))
+                bandSecs = f2m(altMilBand - ProjPreviousAlt) / fpm2ms(CType(My.Settings.WindP_Vspd, Double))
 
             End If
 
-            ' On the first row vectorDistLowBand is still 0, so this leg has no length.
-            VectorDist = convSpd * vectorDistLowBand
+            ' On the first row bandSecs is still 0, so this leg has no length.
+            VectorDist = convSpd * bandSecs
 
             ' --------------------------------------------------------------
             ' calc the wind projection
@@ -487,7 +487,7 @@ Partial Public Class Winds
         '--------------------------------------------------------------------------
         Dim ProjPreviousAlt As Double = 0
         Dim VectorDist As Double
-        Dim vectorDistLowBand As Double
+        Dim bandSecs As Double
         Dim total As Integer = dgvCount
         Dim pc100 As Integer = Math.Ceiling(total / 100)
         Dim SumOfAllVectorsX As Double = 0
@@ -530,12 +530,12 @@ Partial Public Class Winds
                 '----------------------------------------------------------
                 ' calc distance from profile to projection
                 '----------------------------------------------------------
-                vectorDistLowBand = f2m(CType(altMilBand - ProjPreviousAlt, Double)) / fpm2ms(CType(My.Settings.WindP_Vspd, Double))
+                bandSecs = f2m(altMilBand - ProjPreviousAlt) / fpm2ms(CType(My.Settings.WindP_Vspd, Double))
 
             End If
 
-            ' On the first row vectorDistLowBand is still 0, so this leg has no length.
-            VectorDist = convSpd * vectorDistLowBand
+            ' On the first row bandSecs is still 0, so this leg has no length.
+            VectorDist = convSpd * bandSecs
 
             '--------------------------------------------------------------
             ' calc the wind projection
