@@ -152,8 +152,8 @@ Partial Public Class Winds
         Dim drift As Double
         Dim secondAlt As Double
         Dim lowestAlt As Double
-        Dim tempX As Double
-        Dim tempY As Double
+        Dim pathLat As Double
+        Dim pathLon As Double
         Dim X As Double
         Dim Y As Double
 
@@ -234,11 +234,11 @@ Partial Public Class Winds
         dv.Sort = "Alt ASC"
 
 
-        tempX = wgsLat
-        tempY = wgsLon
+        pathLat = wgsLat
+        pathLon = wgsLon
 
         ' prep the plotting sting
-        WindP_writePlot(tempX, tempY, 1, -777)
+        WindP_writePlot(pathLat, pathLon, 1, -777)
 
         ' get the first two altitudes
 
@@ -285,13 +285,13 @@ Partial Public Class Winds
 
             ' new winds method
             drift = windSpd * layerSecs
-            ProjectPoint(tempX, tempY, drift, windDir)
+            ProjectPoint(pathLat, pathLon, drift, windDir)
 
             ' plot the point
             WindP_writePlot(projected.lat, projected.lon, 0, layerAlt)
 
-            tempX = projected.lat
-            tempY = projected.lon
+            pathLat = projected.lat
+            pathLon = projected.lon
 
             ' the new vector
             X = X + VectorCalcX(windDir, drift)
@@ -348,10 +348,10 @@ Partial Public Class Winds
         Dim drift As Double
         Dim secondAlt As Double
         Dim lowestAlt As Double
-        Dim tempX As Double
-        Dim tempY As Double
-        Dim X As Double
-        Dim Y As Double
+        Dim pathLat As Double
+        Dim pathLon As Double
+        Dim nextLat As Double
+        Dim nextLon As Double
         Dim Clr As Integer
         Dim linesCnt As Short
         Dim fileCnt As Short
@@ -420,8 +420,8 @@ Partial Public Class Winds
         dv.Sort = "Alt ASC"
 
 
-        tempX = wgsLat
-        tempY = wgsLon
+        pathLat = wgsLat
+        pathLon = wgsLon
 
 
         ' get the first two altitudes
@@ -465,10 +465,10 @@ Partial Public Class Winds
 
             ' new winds method
             drift = windSpd * layerSecs
-            ProjectPoint(tempX, tempY, drift, windDir)
+            ProjectPoint(pathLat, pathLon, drift, windDir)
 
-            X = projected.lat
-            Y = projected.lon
+            nextLat = projected.lat
+            nextLon = projected.lon
 
 
             ' set break to be every 10 lines
@@ -501,11 +501,11 @@ Partial Public Class Winds
                 End If
 
                 ' prep the plotting sting
-                WindP_writePlot(tempX, tempY, 1, layerAlt)
+                WindP_writePlot(pathLat, pathLon, 1, layerAlt)
 
                 ' Each segment runs from the previous end point to the new point, so the
                 ' single-row files join end to end.
-                WindP_writePlot(X, Y, 0, layerAlt)
+                WindP_writePlot(nextLat, nextLon, 0, layerAlt)
 
                 ' close the file and draw on map
                 CloseWPfile(fileCnt)
@@ -533,36 +533,36 @@ Partial Public Class Winds
                     End If
 
                     ' prep the plotting sting
-                    WindP_writePlot(tempX, tempY, 1, layerAlt)
+                    WindP_writePlot(pathLat, pathLon, 1, layerAlt)
 
-                    WindP_writePlot(X, Y, 0, layerAlt)
+                    WindP_writePlot(nextLat, nextLon, 0, layerAlt)
                     If linesCnt = dv.Count - 1 Then
                         ' close the file and draw on map
                         CloseWPfile(fileCnt)
                     End If
                 Else
                     If r = breakNum - 1 OrElse linesCnt = dv.Count - 1 Then
-                        WindP_writePlot(X, Y, 0, layerAlt)
-                        tempX = X
-                        tempY = Y
+                        WindP_writePlot(nextLat, nextLon, 0, layerAlt)
+                        pathLat = nextLat
+                        pathLon = nextLon
                         ' close the file and draw on map
                         CloseWPfile(fileCnt)
 
                         ' new file !
                         fileCnt = fileCnt + 1
                     Else
-                        WindP_writePlot(X, Y, 0, layerAlt)
-                        tempX = X
-                        tempY = Y
+                        WindP_writePlot(nextLat, nextLon, 0, layerAlt)
+                        pathLat = nextLat
+                        pathLon = nextLon
                     End If
                 End If
             End If
 
             linesCnt = linesCnt + 1
 
-            ' reset tempX, tempY
-            tempX = X
-            tempY = Y
+            ' reset pathLat, pathLon
+            pathLat = nextLat
+            pathLon = nextLon
 
             ' keep this altitude for the next step
             prevAlt = layerAlt
