@@ -25,7 +25,7 @@ Partial Public Class Config
     ''' Settings are saved before the unit values are copied into Main, so Main and the saved file
     ''' agree.
     ''' </summary>
-    Private Sub frmConfig_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Config_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         savePrefs()
         Main._AltUnits = My.Settings.AltitudeUnits
         Main._SpeedUnits = My.Settings.SpeedUnits
@@ -61,7 +61,7 @@ Partial Public Class Config
     ''' <summary>
     ''' Settings are saved here and again in FormClosing when Close runs below.
     ''' </summary>
-    Private Sub saveBtn(sender As Object, e As System.EventArgs) Handles settingsSaveBtn.Click
+    Private Sub settingsSaveBtn_Click(sender As Object, e As System.EventArgs) Handles settingsSaveBtn.Click
 
         My.Settings.Save()
         updateVars()
