@@ -138,7 +138,7 @@ Public NotInheritable Class About
     End Sub
 
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Link1.LinkClicked _
+    Private Sub Link_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Link1.LinkClicked _
         , Link3.LinkClicked, Link2.LinkClicked
 
         ' Open the link.
