@@ -96,7 +96,7 @@ Public Class Tasks2
         filterTasks(taskNumber)
     End Sub
 
-    Private Sub btn3_Click(sender As Object, e As EventArgs) Handles clrBTN.Click
+    Private Sub clrBTN_Click(sender As Object, e As EventArgs) Handles clrBTN.Click
         'clear track
         If Main.OEfound Then OziDotNet.oziClearTrack(trackNumber)
     End Sub
@@ -189,7 +189,7 @@ Public Class Tasks2
         ResumeLayout()
     End Sub
 
-    Private Sub btn6_Click(sender As Object, e As EventArgs) Handles keyBTN.Click
+    Private Sub keyBTN_Click(sender As Object, e As EventArgs) Handles keyBTN.Click
         'if not original, launch windows keyboard
         If My.Settings.Keypad = "Original" Then
             If Not KeypadFLP.Visible Then
@@ -328,7 +328,7 @@ Public Class Tasks2
         OziDotNet.oziRefreshMap()
     End Sub
 
-    Private Sub BtnDrawRings_Click(sender As Object, e As EventArgs) Handles ringBTN.Click
+    Private Sub ringBTN_Click(sender As Object, e As EventArgs) Handles ringBTN.Click
         If taskDGV.Rows.Count = 0 Then
             MessageBox.Show("Please select a waypoint first", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
@@ -558,19 +558,19 @@ Public Class Tasks2
         SendKeys.Send("{TAB}")
     End Sub
 
-    Private Sub TR_TextChanged1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TR1.Enter, TR2.Enter, TR3.Enter, TR4.Enter
+    Private Sub TR_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TR1.Enter, TR2.Enter, TR3.Enter, TR4.Enter
         CType(sender, Control).BackColor = Color.Honeydew
         last = CType(sender, Control).Text.ToString
         eRing = sender
     End Sub
 
-    Private Sub TR_TextChanged2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TR1.Leave, TR2.Leave, TR3.Leave, TR4.Leave
+    Private Sub TR_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TR1.Leave, TR2.Leave, TR3.Leave, TR4.Leave
         CType(sender, Control).BackColor = Color.White
         ' eRing keeps the box just left, so keypad labels, which take no focus, still target it.
         eRing = sender
     End Sub
 
-    Private Sub TR_TextChanged3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TR1.TextChanged, TR2.TextChanged, TR3.TextChanged, TR4.TextChanged
+    Private Sub TR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TR1.TextChanged, TR2.TextChanged, TR3.TextChanged, TR4.TextChanged
         eRing = sender
         ' Keyboard typing keeps last current, so later keypad presses append to what is shown.
         last = CType(sender, Control).Text.ToString
