@@ -22,7 +22,7 @@ Partial Public Class WPreposition
         Maths.CheckAndCenterForm(Me)
 
     End Sub
-    Private Sub WPrepostion_Closing(sender As Object, e As System.EventArgs) Handles Me.FormClosing
+    Private Sub WPreposition_Closing(sender As Object, e As System.EventArgs) Handles Me.FormClosing
         WptCleanup()
 
         My.Settings.Save()
@@ -30,7 +30,7 @@ Partial Public Class WPreposition
         hsh.Remove(CType(bobkey, Object))
     End Sub
 
-    Private Sub btnWPsel_Click(sender As Object, e As System.EventArgs) Handles btnSelect.Click
+    Private Sub btnSelect_Click(sender As Object, e As System.EventArgs) Handles btnSelect.Click
         ' Without OziExplorer, the message goes in the elevation label and the mode is left
         ' unchanged.
         If OEfound = False Then
@@ -143,7 +143,7 @@ Partial Public Class WPreposition
         Return Maths.trimGrid(Math.Floor(Math.Round(s) / 10) * 10, grid)
     End Function
 
-    Private Sub PaintSelectBtn_Click(sender As Object, e As System.EventArgs) Handles BtnPaintSelect.Click
+    Private Sub BtnPaintSelect_Click(sender As Object, e As System.EventArgs) Handles BtnPaintSelect.Click
         If OEfound = False Then
             wpElev_Main.Text = "Start Oziexplorer"
             Exit Sub
