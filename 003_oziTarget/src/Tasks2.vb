@@ -167,11 +167,11 @@ Public Class Tasks2
     End Sub
 
     Private Sub tasksHeight()
-        Dim Rcount As Integer, ColHed As Double, RowHeight As Double, ListBoxVector As Integer
+        Dim Rcount As Integer, ColHed As Double, RowHeight As Double
         SuspendLayout()
         ' The grid has no scrollbars, so its height grows to fit every row. For example, a header
         ' of 23, three rows of 22 and 4 gives 93. An empty grid is sized as one row of 20.
-        Rcount = CInt(taskDGV.Rows.Count)
+        Rcount = taskDGV.Rows.Count
         If Rcount < 1 Then Rcount = 1
         Try
             If taskDGV.Rows.Count > 0 Then
@@ -184,8 +184,7 @@ Public Class Tasks2
         Catch ex As Exception
             RowHeight = 23
         End Try
-        ListBoxVector = CInt(ColHed + (Rcount * RowHeight) + 4)
-        taskDGV.Height = ListBoxVector
+        taskDGV.Height = CInt(ColHed + (Rcount * RowHeight) + 4)
         ResumeLayout()
     End Sub
 
@@ -301,10 +300,10 @@ Public Class Tasks2
         ' These are the same keys LoadTasks reads, so both methods must use the same names.
         Dim s As String = "t" & taskNumber
         'save track settings to My.Settings
-        My.Settings.Item(s & "R1") = CStr(TR1.Text)
-        My.Settings.Item(s & "R2") = CStr(TR2.Text)
-        My.Settings.Item(s & "R3") = CStr(TR3.Text)
-        My.Settings.Item(s & "R4") = CStr(TR4.Text)
+        My.Settings.Item(s & "R1") = TR1.Text
+        My.Settings.Item(s & "R2") = TR2.Text
+        My.Settings.Item(s & "R3") = TR3.Text
+        My.Settings.Item(s & "R4") = TR4.Text
         My.Settings.Item(s & "Colour") = taColour.BackColor
         My.Settings.Item(s & "Marker") = wptID_CB.Checked
         My.Settings.Item(s & "Width") = taWidth.Value
@@ -637,7 +636,7 @@ Public Class Tasks2
         Dim dv As New DataView
         Dim stat As Boolean = False
         For Each row As DataGridViewRow In taskDGV.Rows
-            wptName = CStr(row.Cells("dWpt").Value?.ToString)
+            wptName = row.Cells("dWpt").Value?.ToString
             CurrentLat = CDbl(row.Cells("dlat").Value?.ToString)
             currentLon = CDbl(row.Cells("dlon").Value?.ToString)
             dv = wptList.DefaultView
