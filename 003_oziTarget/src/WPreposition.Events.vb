@@ -11,10 +11,9 @@ Partial Public Class WPreposition
 
         Me.Location = New Point(Maths.reposition(My.Settings.LP_wpttools))
 
-        Dim bobkey As String = Me.Name
         ' The check stops a second load from adding the same form name twice.
-        If hsh.ContainsKey(CType(bobkey, Object)) = False Then
-            hsh.Add(CType(bobkey, Object), "Open")
+        If hsh.ContainsKey(Me.Name) = False Then
+            hsh.Add(Me.Name, "Open")
         End If
 
         Maths.mapDetails()
@@ -26,8 +25,7 @@ Partial Public Class WPreposition
         WptCleanup()
 
         My.Settings.Save()
-        Dim bobkey As String = Me.Name
-        hsh.Remove(CType(bobkey, Object))
+        hsh.Remove(Me.Name)
     End Sub
 
     Private Sub btnSelect_Click(sender As Object, e As System.EventArgs) Handles btnSelect.Click
