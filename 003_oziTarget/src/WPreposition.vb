@@ -92,7 +92,7 @@ Partial Public Class WPreposition
     ''' form is closed and disposed, and every open instance reads and writes the same copy.
     ''' </summary>
     Public Shared mode As String   ' returning selection
-    Public Shared last As String   ' to remember the last seletion to the ComboBox
+    Public Shared last As String   ' the text of the keypad's field (eRing), which its figures extend
     Public Shared data As String
     ''' <summary>
     ''' The single As clause gives both eData and eLine the type Object.
