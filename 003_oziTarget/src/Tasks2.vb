@@ -598,7 +598,7 @@ Public Class Tasks2
         readWPTtoDT()
         ' Follow mode: Ozi's waypoints are re-read, and the rings are redrawn only when a task
         ' waypoint has moved.
-        ReadWPTfile()
+        UpdateMovedWpts()
     End Sub
 
     Private Sub readWPTtoDT()
@@ -626,15 +626,15 @@ Public Class Tasks2
             wptList.Rows.Add(newRow)
         Next
         DataGridView1.DataSource = wptList
-        ReadWPTfile()
+        UpdateMovedWpts()
     End Sub
 
 
-    Private Sub ReadWPTfile()
+    Private Sub UpdateMovedWpts()
         Dim wptName As String
         Dim fileLat, filelon, CurrentLat, currentLon As Double
         Dim dv As New DataView
-        Dim stat As Boolean = False
+        Dim moved As Boolean = False
         For Each row As DataGridViewRow In taskDGV.Rows
             wptName = row.Cells("dWpt").Value?.ToString
             CurrentLat = CDbl(row.Cells("dlat").Value?.ToString)
@@ -657,13 +657,13 @@ Public Class Tasks2
                 dv2(0).Item("Lat") = fileLat
                 dv2(0).Item("Lon") = filelon
                 dv2(0).Item("utm") = Update8Fig(fileLat, filelon)
-                stat = True
+                moved = True
             End If
         Next
         ' This restores the TaskNo filter and writes the moved positions to tasks.xml.
         filterTasks(taskNumber)
         ' Rings, not arcs, are redrawn, and only when a waypoint has moved.
-        If stat Then DrawRings()
+        If moved Then DrawRings()
     End Sub
 
     Private Function Update8Fig(lat As Double, lon As Double) As String
