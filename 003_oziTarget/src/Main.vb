@@ -288,7 +288,7 @@ Partial Public Class Main
         f9.Text = Maths.dropAngleCalc(_Speed)
         oziGetElevation(_Lat, _Lon, Elevation, eFilename, eResolution)
         f10.Text = CStr(Maths.displayAltitude(Elevation))
-        f11.Text = CStr(Maths.displayAltitude2(alt - Elevation))
+        f11.Text = CStr(Maths.displayAgl(alt - Elevation))
         f12.Text = CStr(vario)
         f13.Text = Maths.CPAdist(Maths.CPA())
         ' With no waypoint being navigated to there is no distance, bearing or turn to show.

@@ -218,7 +218,7 @@ Public Module Maths
 
     End Function
 
-    Public Function displayAltitude2(ByVal alt As Double) As Double
+    Public Function displayAgl(ByVal alt As Double) As Double
         If My.Settings.aglUnits = "Feet" Then
             alt = Math.Round(m2f(alt), 0)
         Else
