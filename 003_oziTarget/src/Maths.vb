@@ -379,7 +379,7 @@ Public Module Maths
         Dim wpNumber As Integer
     End Structure
 
-    Public Function distHalversine(ByVal lat_a As Double, ByVal lon_a As Double, ByVal lat_b As Double, ByVal lon_b As Double) As Double
+    Public Function distHaversine(ByVal lat_a As Double, ByVal lon_a As Double, ByVal lat_b As Double, ByVal lon_b As Double) As Double
 
         lat_a = degtorad(lat_a)
         lat_b = degtorad(lat_b)

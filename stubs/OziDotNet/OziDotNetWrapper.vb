@@ -540,7 +540,7 @@ Namespace OziDotNet
                 Main._Bearing = 0
             Else
                 Main._WptName = Waypoints(i).Name
-                Main._Dist = Maths.distHalversine(fixLat, fixLon, Waypoints(i).Lat, Waypoints(i).Lon)
+                Main._Dist = Maths.distHaversine(fixLat, fixLon, Waypoints(i).Lat, Waypoints(i).Lon)
                 Main._Bearing = Maths.gcbearing(fixLat, fixLon, Waypoints(i).Lat, Waypoints(i).Lon) Mod 360
             End If
         End Sub

@@ -164,10 +164,10 @@ Public Class ExtensionsTests
         Assert.Equal({3000.0, 2000.0, 1000.0}, line.Select(Function(p) p.Alt).Distinct)
         Assert.Equal(31, circle.Length)
         Dim last As OziDotNetWrapper.StandInTrackPoint = line.Last
-        Assert.InRange(Maths.distHalversine(52.0, 5.0, last.Lat, last.Lon), 2376, 2424)
+        Assert.InRange(Maths.distHaversine(52.0, 5.0, last.Lat, last.Lon), 2376, 2424)
         Assert.InRange(last.Lat, 51.9999, 52.0001)
         Assert.Equal(1, circle(0).Brk)
-        Assert.All(circle, Sub(p) Assert.InRange(Maths.distHalversine(last.Lat, last.Lon, p.Lat, p.Lon), 23.5, 26.5))
+        Assert.All(circle, Sub(p) Assert.InRange(Maths.distHaversine(last.Lat, last.Lon, p.Lat, p.Lon), 23.5, 26.5))
 
         Click(Part(f, "rowAddBtn"))
         Dim saved As OziDotNetWrapper.StandInTrack = Tracks(Main.T41)

@@ -112,7 +112,7 @@ Public Class MenuTests
     ''' </summary>
     Private Function DrawRings(t As Tasks2) As Double
         Click(t.ringBTN)
-        Return Tracks(Main.T08).Points.Max(Function(p) Maths.distHalversine(51.5, -0.12, p.Lat, p.Lon))
+        Return Tracks(Main.T08).Points.Max(Function(p) Maths.distHaversine(51.5, -0.12, p.Lat, p.Lon))
     End Function
 
     <Fact>

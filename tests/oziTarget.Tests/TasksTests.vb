@@ -48,7 +48,7 @@ Public Class TasksTests
         t.ComboBox1.SelectedItem = "M"
         Assert.Equal({"M", "Radius in M"}, {s.taskUnits, t.radnote2.Text})
         Click(t.ringBTN)
-        Assert.InRange(Tracks(Main.T08).Points.Max(Function(p) Maths.distHalversine(51.5, -0.12, p.Lat, p.Lon)), 790, 810)
+        Assert.InRange(Tracks(Main.T08).Points.Max(Function(p) Maths.distHaversine(51.5, -0.12, p.Lat, p.Lon)), 790, 810)
     End Sub
 
     <Fact>
