@@ -76,9 +76,10 @@ Partial Public Class Main
         If My.Settings.Autoload Then Autoload()
 
         ' The tool windows that were open when the program last closed (Main.hsh, by form name).
+        ' An extension's window, such as DescentP, is no form of My.Forms and is not reopened.
         If IO.File.Exists(appData & "OpenTools.txt") Then
             For Each tool As String In IO.File.ReadAllLines(appData & "OpenTools.txt")
-                CallByName(My.Forms, tool, CallType.Get).Show()
+                If My.Forms.GetType().GetProperty(tool) IsNot Nothing Then CallByName(My.Forms, tool, CallType.Get).Show()
             Next
         End If
     End Sub

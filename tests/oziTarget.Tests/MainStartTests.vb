@@ -33,9 +33,12 @@ Public Class MainStartTests
         Dim f As New Main
         f.Show()
         Main.hsh("guide") = "Open"
+        ' As the Descent extension marks its window, which My.Forms doesn't hold.
+        Main.hsh("DescentP") = "Open"
         f.Location = New Point(30, 40)
         CloseMain(f)
         Main.hsh.Remove("guide")
+        Main.hsh.Remove("DescentP")
         Assert.Equal(New Point(30, 40), s.LP_Main)
         f = New Main
         f.Show()
