@@ -3,7 +3,7 @@ Imports oziTarget
 Imports oziTarget.OziDotNet
 
 ''' <summary>
-''' The Settings window (issue 9) through Config's own handlers. Mono's dialogs are its own forms,
+''' The Settings window through Config's own handlers. Mono's dialogs are its own forms,
 ''' so Answer closes the next one as the user's click would. Every setting is put back afterwards.
 ''' </summary>
 Public Class ConfigTests

@@ -5,7 +5,7 @@ Imports oziTarget
 Imports oziTarget.OziDotNet
 
 ''' <summary>
-''' The three extensions (issue 13) as oziTarget loads them: the MEF export of each MyName from the
+''' The three extensions as oziTarget loads them: the MEF export of each MyName from the
 ''' Extensions folder beside the running exe, run as its Tools menu item runs it, then driven
 ''' through the window's own handlers. Descent runs with Main as a valid subscription leaves it
 ''' (ext2), the host stand-in found, the flight winds below and altitudes in feet.

@@ -4,7 +4,7 @@ Imports oziTarget
 Imports oziTarget.OziDotNet
 
 ''' <summary>
-''' Main's instrument panel (issue 5) through Main's own handlers, with the host stand-in fed a fix
+''' Main's instrument panel through Main's own handlers, with the host stand-in fed a fix
 ''' (51N 0E, 1000 m, 20 km/h, track 45) and navigated waypoint T1 (51.01N 0.01E).
 ''' </summary>
 Public Class InstrumentTests

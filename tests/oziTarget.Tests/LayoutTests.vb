@@ -1,7 +1,7 @@
 Imports oziTarget
 
 ''' <summary>
-''' Main's layout editing (issue 6), through Main's own handlers as a user drives them.
+''' Main's layout editing, through Main's own handlers as a user drives them.
 ''' </summary>
 Public Class LayoutTests
 

@@ -1,7 +1,7 @@
 Imports oziTarget
 
 ''' <summary>
-''' Main's start-up and shut-down (issue 4), driven directly. The licence check stays in force: no
+''' Main's start-up and shut-down, driven directly. The licence check stays in force: no
 ''' registration is stored, so Load runs unregistered and shows About; mode is set True only to
 ''' close About without ending the test process.
 ''' </summary>

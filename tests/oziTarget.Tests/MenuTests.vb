@@ -3,7 +3,7 @@ Imports oziTarget
 Imports oziTarget.OziDotNet
 
 ''' <summary>
-''' Main's Tools and Help menus (issue 7) through Main's handlers, on the host stand-in's waypoints
+''' Main's Tools and Help menus through Main's handlers, on the host stand-in's waypoints
 ''' and tracks. Clean up and Check for Updates ask or tell the user in a dialog, so their tests call
 ''' the routine the handler calls.
 ''' </summary>

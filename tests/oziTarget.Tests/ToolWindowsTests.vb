@@ -3,7 +3,7 @@ Imports oziTarget
 Imports oziTarget.OziDotNet
 
 ''' <summary>
-''' The Tools menu's Flight Winds, Multiple Targets and Scoring Areas windows (issue 12), opened
+''' The Tools menu's Flight Winds, Multiple Targets and Scoring Areas windows, opened
 ''' from Main's menu items, with the host stand-in's fix at 51N 0E and its plain UTM map.
 ''' </summary>
 Public Class ToolWindowsTests

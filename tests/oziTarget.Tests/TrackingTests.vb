@@ -3,7 +3,7 @@ Imports System.Web
 Imports oziTarget
 
 ''' <summary>
-''' Live tracking (issue 8) through Main's TrackingTimer and BWSendData handlers, with Main set as a
+''' Live tracking through Main's TrackingTimer and BWSendData handlers, with Main set as a
 ''' valid tracking subscription leaves it (ext2), the host stand-in's fix, and the tracking stand-in
 ''' on 127.0.0.1.
 ''' </summary>

@@ -4,7 +4,7 @@ Imports oziTarget
 Imports oziTarget.OziDotNet
 
 ''' <summary>
-''' WPT Tools (issue 10) through the form's own handlers, with the host stand-in's plain UTM map
+''' WPT Tools through the form's own handlers, with the host stand-in's plain UTM map
 ''' around the fix 51.5N 1.0W (zone 30, centre E 638819 N 5707326) and a waypoint WTgoal at
 ''' 51.52N 0.98W (E 640145.83 N 5709587.74). Expected positions were worked out apart from the
 ''' program (Krüger series for UTM).
